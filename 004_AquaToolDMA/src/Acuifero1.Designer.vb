@@ -1,0 +1,371 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Acuifero1
+    Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Acuifero1))
+        Me.btnCancelar = New System.Windows.Forms.Button
+        Me.btnAceptar = New System.Windows.Forms.Button
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.txtNombre = New System.Windows.Forms.TextBox
+        Me.TabControl1 = New System.Windows.Forms.TabControl
+        Me.TabPage1 = New System.Windows.Forms.TabPage
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.cmbParamControl = New System.Windows.Forms.ComboBox
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.txtgtValUmbPC = New System.Windows.Forms.TextBox
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.Label6 = New System.Windows.Forms.Label
+        Me.txtaVInicial = New System.Windows.Forms.TextBox
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.txtpAlfa = New System.Windows.Forms.TextBox
+        Me.tbCalidad = New System.Windows.Forms.TabPage
+        Me.tbContaminantes = New System.Windows.Forms.TabControl
+        Me.tbContArbitrarios = New System.Windows.Forms.TabPage
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.dwCondIniciales = New System.Windows.Forms.DataGridView
+        Me.CodEscenario = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.codOrigen = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.TipoContam = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.carga1 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.cargaHipo = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.tbContToxicos = New System.Windows.Forms.TabPage
+        Me.dwToxicos = New System.Windows.Forms.DataGridView
+        Me.NombreContaminante = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ValorDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.CodEscenarioDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.CodElementoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.MCTXConcentracionesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.AQTDataSet = New AquaToolDMA.AQTDataSet
+        Me.MCTX_ConcentracionesTableAdapter = New AquaToolDMA.AQTDataSetTableAdapters.MCTX_ConcentracionesTableAdapter
+        Me.TabControl1.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.tbCalidad.SuspendLayout()
+        Me.tbContaminantes.SuspendLayout()
+        Me.tbContArbitrarios.SuspendLayout()
+        CType(Me.dwCondIniciales, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.tbContToxicos.SuspendLayout()
+        CType(Me.dwToxicos, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MCTXConcentracionesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AQTDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'btnCancelar
+        '
+        resources.ApplyResources(Me.btnCancelar, "btnCancelar")
+        Me.btnCancelar.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCancelar.Name = "btnCancelar"
+        Me.btnCancelar.UseVisualStyleBackColor = True
+        '
+        'btnAceptar
+        '
+        resources.ApplyResources(Me.btnAceptar, "btnAceptar")
+        Me.btnAceptar.Name = "btnAceptar"
+        Me.btnAceptar.UseVisualStyleBackColor = True
+        '
+        'Label1
+        '
+        resources.ApplyResources(Me.Label1, "Label1")
+        Me.Label1.Name = "Label1"
+        '
+        'txtNombre
+        '
+        resources.ApplyResources(Me.txtNombre, "txtNombre")
+        Me.txtNombre.Name = "txtNombre"
+        '
+        'TabControl1
+        '
+        resources.ApplyResources(Me.TabControl1, "TabControl1")
+        Me.TabControl1.Controls.Add(Me.TabPage1)
+        Me.TabControl1.Controls.Add(Me.tbCalidad)
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.SelectedIndex = 0
+        '
+        'TabPage1
+        '
+        Me.TabPage1.Controls.Add(Me.GroupBox1)
+        Me.TabPage1.Controls.Add(Me.Label6)
+        Me.TabPage1.Controls.Add(Me.txtaVInicial)
+        Me.TabPage1.Controls.Add(Me.Label5)
+        Me.TabPage1.Controls.Add(Me.txtpAlfa)
+        resources.ApplyResources(Me.TabPage1, "TabPage1")
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.UseVisualStyleBackColor = True
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.cmbParamControl)
+        Me.GroupBox1.Controls.Add(Me.Label2)
+        Me.GroupBox1.Controls.Add(Me.txtgtValUmbPC)
+        Me.GroupBox1.Controls.Add(Me.Label4)
+        resources.ApplyResources(Me.GroupBox1, "GroupBox1")
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.TabStop = False
+        '
+        'cmbParamControl
+        '
+        Me.cmbParamControl.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbParamControl.FormattingEnabled = True
+        resources.ApplyResources(Me.cmbParamControl, "cmbParamControl")
+        Me.cmbParamControl.Name = "cmbParamControl"
+        '
+        'Label2
+        '
+        resources.ApplyResources(Me.Label2, "Label2")
+        Me.Label2.Name = "Label2"
+        '
+        'txtgtValUmbPC
+        '
+        resources.ApplyResources(Me.txtgtValUmbPC, "txtgtValUmbPC")
+        Me.txtgtValUmbPC.Name = "txtgtValUmbPC"
+        '
+        'Label4
+        '
+        resources.ApplyResources(Me.Label4, "Label4")
+        Me.Label4.Name = "Label4"
+        '
+        'Label6
+        '
+        resources.ApplyResources(Me.Label6, "Label6")
+        Me.Label6.Name = "Label6"
+        '
+        'txtaVInicial
+        '
+        resources.ApplyResources(Me.txtaVInicial, "txtaVInicial")
+        Me.txtaVInicial.Name = "txtaVInicial"
+        '
+        'Label5
+        '
+        resources.ApplyResources(Me.Label5, "Label5")
+        Me.Label5.Name = "Label5"
+        '
+        'txtpAlfa
+        '
+        resources.ApplyResources(Me.txtpAlfa, "txtpAlfa")
+        Me.txtpAlfa.Name = "txtpAlfa"
+        '
+        'tbCalidad
+        '
+        Me.tbCalidad.Controls.Add(Me.tbContaminantes)
+        resources.ApplyResources(Me.tbCalidad, "tbCalidad")
+        Me.tbCalidad.Name = "tbCalidad"
+        Me.tbCalidad.UseVisualStyleBackColor = True
+        '
+        'tbContaminantes
+        '
+        Me.tbContaminantes.Controls.Add(Me.tbContArbitrarios)
+        Me.tbContaminantes.Controls.Add(Me.tbContToxicos)
+        resources.ApplyResources(Me.tbContaminantes, "tbContaminantes")
+        Me.tbContaminantes.Name = "tbContaminantes"
+        Me.tbContaminantes.SelectedIndex = 0
+        '
+        'tbContArbitrarios
+        '
+        Me.tbContArbitrarios.Controls.Add(Me.Label3)
+        Me.tbContArbitrarios.Controls.Add(Me.dwCondIniciales)
+        resources.ApplyResources(Me.tbContArbitrarios, "tbContArbitrarios")
+        Me.tbContArbitrarios.Name = "tbContArbitrarios"
+        Me.tbContArbitrarios.UseVisualStyleBackColor = True
+        '
+        'Label3
+        '
+        resources.ApplyResources(Me.Label3, "Label3")
+        Me.Label3.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.Label3.Name = "Label3"
+        '
+        'dwCondIniciales
+        '
+        resources.ApplyResources(Me.dwCondIniciales, "dwCondIniciales")
+        Me.dwCondIniciales.AllowUserToAddRows = False
+        Me.dwCondIniciales.AllowUserToDeleteRows = False
+        Me.dwCondIniciales.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.dwCondIniciales.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dwCondIniciales.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CodEscenario, Me.codOrigen, Me.TipoContam, Me.carga1, Me.cargaHipo})
+        Me.dwCondIniciales.Name = "dwCondIniciales"
+        '
+        'CodEscenario
+        '
+        Me.CodEscenario.DataPropertyName = "CodEscenario"
+        resources.ApplyResources(Me.CodEscenario, "CodEscenario")
+        Me.CodEscenario.Name = "CodEscenario"
+        Me.CodEscenario.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'codOrigen
+        '
+        Me.codOrigen.DataPropertyName = "codOrigen"
+        resources.ApplyResources(Me.codOrigen, "codOrigen")
+        Me.codOrigen.Name = "codOrigen"
+        Me.codOrigen.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'TipoContam
+        '
+        Me.TipoContam.DataPropertyName = "Contaminante"
+        resources.ApplyResources(Me.TipoContam, "TipoContam")
+        Me.TipoContam.Name = "TipoContam"
+        Me.TipoContam.ReadOnly = True
+        Me.TipoContam.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.TipoContam.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'carga1
+        '
+        Me.carga1.DataPropertyName = "carga1"
+        DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle5.Format = "G5"
+        Me.carga1.DefaultCellStyle = DataGridViewCellStyle5
+        resources.ApplyResources(Me.carga1, "carga1")
+        Me.carga1.Name = "carga1"
+        Me.carga1.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.carga1.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'cargaHipo
+        '
+        Me.cargaHipo.DataPropertyName = "cargaHipo"
+        resources.ApplyResources(Me.cargaHipo, "cargaHipo")
+        Me.cargaHipo.Name = "cargaHipo"
+        Me.cargaHipo.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.cargaHipo.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'tbContToxicos
+        '
+        Me.tbContToxicos.Controls.Add(Me.dwToxicos)
+        resources.ApplyResources(Me.tbContToxicos, "tbContToxicos")
+        Me.tbContToxicos.Name = "tbContToxicos"
+        Me.tbContToxicos.UseVisualStyleBackColor = True
+        '
+        'dwToxicos
+        '
+        Me.dwToxicos.AllowUserToAddRows = False
+        Me.dwToxicos.AllowUserToDeleteRows = False
+        Me.dwToxicos.AutoGenerateColumns = False
+        Me.dwToxicos.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.dwToxicos.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dwToxicos.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NombreContaminante, Me.ValorDataGridViewTextBoxColumn, Me.CodEscenarioDataGridViewTextBoxColumn, Me.CodElementoDataGridViewTextBoxColumn})
+        Me.dwToxicos.DataSource = Me.MCTXConcentracionesBindingSource
+        resources.ApplyResources(Me.dwToxicos, "dwToxicos")
+        Me.dwToxicos.Name = "dwToxicos"
+        '
+        'NombreContaminante
+        '
+        Me.NombreContaminante.DataPropertyName = "NombreContaminante"
+        resources.ApplyResources(Me.NombreContaminante, "NombreContaminante")
+        Me.NombreContaminante.Name = "NombreContaminante"
+        '
+        'ValorDataGridViewTextBoxColumn
+        '
+        Me.ValorDataGridViewTextBoxColumn.DataPropertyName = "Valor"
+        resources.ApplyResources(Me.ValorDataGridViewTextBoxColumn, "ValorDataGridViewTextBoxColumn")
+        Me.ValorDataGridViewTextBoxColumn.Name = "ValorDataGridViewTextBoxColumn"
+        '
+        'CodEscenarioDataGridViewTextBoxColumn
+        '
+        Me.CodEscenarioDataGridViewTextBoxColumn.DataPropertyName = "CodEscenario"
+        resources.ApplyResources(Me.CodEscenarioDataGridViewTextBoxColumn, "CodEscenarioDataGridViewTextBoxColumn")
+        Me.CodEscenarioDataGridViewTextBoxColumn.Name = "CodEscenarioDataGridViewTextBoxColumn"
+        '
+        'CodElementoDataGridViewTextBoxColumn
+        '
+        Me.CodElementoDataGridViewTextBoxColumn.DataPropertyName = "CodElemento"
+        resources.ApplyResources(Me.CodElementoDataGridViewTextBoxColumn, "CodElementoDataGridViewTextBoxColumn")
+        Me.CodElementoDataGridViewTextBoxColumn.Name = "CodElementoDataGridViewTextBoxColumn"
+        '
+        'MCTXConcentracionesBindingSource
+        '
+        Me.MCTXConcentracionesBindingSource.DataMember = "MCTX_Concentraciones"
+        Me.MCTXConcentracionesBindingSource.DataSource = Me.AQTDataSet
+        '
+        'AQTDataSet
+        '
+        Me.AQTDataSet.DataSetName = "AQTDataSet"
+        Me.AQTDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'MCTX_ConcentracionesTableAdapter
+        '
+        Me.MCTX_ConcentracionesTableAdapter.ClearBeforeFill = True
+        '
+        'Acuifero1
+        '
+        Me.AcceptButton = Me.btnAceptar
+        resources.ApplyResources(Me, "$this")
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.CancelButton = Me.btnCancelar
+        Me.Controls.Add(Me.TabControl1)
+        Me.Controls.Add(Me.btnCancelar)
+        Me.Controls.Add(Me.btnAceptar)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.txtNombre)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Acuifero1"
+        Me.ShowInTaskbar = False
+        Me.TabControl1.ResumeLayout(False)
+        Me.TabPage1.ResumeLayout(False)
+        Me.TabPage1.PerformLayout()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.tbCalidad.ResumeLayout(False)
+        Me.tbContaminantes.ResumeLayout(False)
+        Me.tbContArbitrarios.ResumeLayout(False)
+        CType(Me.dwCondIniciales, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.tbContToxicos.ResumeLayout(False)
+        CType(Me.dwToxicos, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MCTXConcentracionesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AQTDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents btnCancelar As System.Windows.Forms.Button
+    Friend WithEvents btnAceptar As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtNombre As System.Windows.Forms.TextBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtaVInicial As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtpAlfa As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtgtValUmbPC As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents cmbParamControl As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents tbCalidad As System.Windows.Forms.TabPage
+    Friend WithEvents dwCondIniciales As System.Windows.Forms.DataGridView
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents CodEscenario As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents codOrigen As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TipoContam As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents carga1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cargaHipo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tbContaminantes As System.Windows.Forms.TabControl
+    Friend WithEvents tbContArbitrarios As System.Windows.Forms.TabPage
+    Friend WithEvents tbContToxicos As System.Windows.Forms.TabPage
+    Friend WithEvents dwToxicos As System.Windows.Forms.DataGridView
+    Friend WithEvents AQTDataSet As AquaToolDMA.AQTDataSet
+    Friend WithEvents MCTXConcentracionesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MCTX_ConcentracionesTableAdapter As AquaToolDMA.AQTDataSetTableAdapters.MCTX_ConcentracionesTableAdapter
+    Friend WithEvents IdContDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NombreContaminante As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ValorDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CodEscenarioDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CodElementoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
