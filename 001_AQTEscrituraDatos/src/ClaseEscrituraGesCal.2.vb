@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 Imports System
-Imports System.Data.OleDb
+Imports OleDb
 
 Partial Friend Class ClaseEscrituraGesCal
 

@@ -17,7 +17,7 @@ Public Class ClaseLectura
     Friend MiConexion As OleDb.OleDbConnection
 
     Friend Function AbrirBDA() As Boolean ' Abre una conexión para trabajar con la BD del escenario
-        MiConexion = New System.Data.OleDb.OleDbConnection
+        MiConexion = New OleDb.OleDbConnection
         MiConexion.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & NomFile
 
         Try
@@ -32,7 +32,7 @@ Public Class ClaseLectura
     Friend Function LeerTabla(ByVal Tabla As String, Optional ByVal CodElemento As Integer = -1, Optional ByVal aOrder As String = "") As DataTable
 
         Dim DT As New DataTable, sTabla As String
-        Dim da As System.Data.OleDb.OleDbDataAdapter
+        Dim da As OleDb.OleDbDataAdapter
 
         sTabla = "Select * from " & Tabla
         If Tabla = "" Then
@@ -50,7 +50,7 @@ Public Class ClaseLectura
             sTabla &= " order by " & aOrder
         End If
 
-        da = New System.Data.OleDb.OleDbDataAdapter(sTabla, MiConexion)
+        da = New OleDb.OleDbDataAdapter(sTabla, MiConexion)
         ' On an OleDb error the message is shown and an empty table is returned.
         Try : da.Fill(DT)
         Catch e As OleDb.OleDbException
@@ -61,7 +61,7 @@ Public Class ClaseLectura
 
     Friend Function leerTipoEnTAuxEscElem(ByVal codTipo As Integer, Optional ByVal aCodElemD As Integer = -1) As DataTable
         Dim _DT As New DataTable
-        Dim da As System.Data.OleDb.OleDbDataAdapter
+        Dim da As OleDb.OleDbDataAdapter
         Dim sSQL As String
         If codTipo <> 100 Then ' DataTable de la tabla corresponciente al TipoElem=codTipo
             sSQL = "SELECT * FROM TAuxEscElem WHERE CodEscenario=" & Escenario
@@ -99,16 +99,16 @@ Public Class ClaseLectura
         Else ' Indicadores de alarma e identificadores de elementos
             sSQL = "SELECT * FROM IndicAlarma WHERE CodEscenario=" & Escenario & " ORDER BY CodElemento"
         End If
-        da = New System.Data.OleDb.OleDbDataAdapter(sSQL, MiConexion)
+        da = New OleDb.OleDbDataAdapter(sSQL, MiConexion)
         da.Fill(_DT)
         Return _DT
     End Function
 
     Friend Function sConsultaBD(ByVal asSQL As String) As String ' Consulta asSQL en la BD que quiere
         Dim _DT As New DataTable
-        Dim da As System.Data.OleDb.OleDbDataAdapter
+        Dim da As OleDb.OleDbDataAdapter
         Try
-            da = New System.Data.OleDb.OleDbDataAdapter(asSQL, MiConexion)
+            da = New OleDb.OleDbDataAdapter(asSQL, MiConexion)
             da.Fill(_DT)
             ' No row, a null cell or any query error all return "".
             Return _DT.Rows(0).Item(0)
@@ -119,9 +119,9 @@ Public Class ClaseLectura
 
     Friend Function dtConsultaBD(ByVal asSQL As String) As DataTable ' Consulta asSQL en la BD que quiere
         Dim _DT As New DataTable
-        Dim da As System.Data.OleDb.OleDbDataAdapter
+        Dim da As OleDb.OleDbDataAdapter
 
-        da = New System.Data.OleDb.OleDbDataAdapter(asSQL, MiConexion)
+        da = New OleDb.OleDbDataAdapter(asSQL, MiConexion)
         da.Fill(_DT)
         Return _DT
 

@@ -1,6 +1,6 @@
 Imports System.Data
 Imports System.Data.Common
-Imports System.Data.OleDb
+Imports OleDb
 
 ''' <summary>
 ''' Imports one model's scenario into another and reports progress through events, so the caller can

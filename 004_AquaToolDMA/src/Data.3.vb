@@ -1,5 +1,5 @@
 Imports System.IO
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Data.Common
 Imports AquaToolDMA.Estructura
 Imports AquaToolDMA.Mensajes

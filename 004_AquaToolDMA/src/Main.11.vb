@@ -1,7 +1,7 @@
 Imports MapWinGIS
 Imports MapWinInterfaces
 Imports System.IO
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Math
 Imports AQTLibValidacionDatosDMA
 Imports AQTEscrituraDatos

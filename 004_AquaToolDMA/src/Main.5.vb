@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System.Windows.Forms
 Imports VB = Microsoft.VisualBasic
-Imports System.Data.OleDb
+Imports OleDb
 Imports MapWinInterfaces
 
 

@@ -1,6 +1,6 @@
 #Region "Imports Statements"
 
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Data.SqlClient
 
 Imports System.IO
