@@ -232,5 +232,19 @@ namespace SolvaNix
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x600300a3)]
         [return: MarshalAs(UnmanagedType.BStr)]
         public virtual extern string ModificaVarios_ConecSec([In, Out] ref int[] aivOrigen, [In, Out] ref int[] aivDestino, [Optional, DefaultParameterValue(true), In, Out] ref bool aBorraAnteriores);
+        public virtual extern event __Esquema_ClickEventHandler Click;
+        public virtual extern event __Esquema_DblClickEventHandler DblClick;
+        public virtual extern event __Esquema_KeyDownEventHandler KeyDown;
+        public virtual extern event __Esquema_KeyPressEventHandler KeyPress;
+        public virtual extern event __Esquema_MouseDownEventHandler MouseDown;
+        public virtual extern event __Esquema_MouseMoveEventHandler MouseMove;
+        public virtual extern event __Esquema_MouseUpEventHandler MouseUp;
+        public virtual extern event __Esquema_KeyUpEventHandler KeyUp;
+        public virtual extern event __Esquema_CreacionNuevoElementoEventHandler CreacionNuevoElemento;
+        public virtual extern event __Esquema_PeticionBorradoEventHandler PeticionBorrado;
+        public virtual extern event __Esquema_EditarElementoEventHandler EditarElemento;
+        public virtual extern event __Esquema_ElementoSeleccionadoEventHandler ElementoSeleccionado;
+        public virtual extern event __Esquema_AdjuntarArchivoEventHandler AdjuntarArchivo;
+        public virtual extern event __Esquema_AdjuntarVerEventHandler AdjuntarVer;
     }
 }

@@ -932,6 +932,21 @@ namespace SolvaNix {
             }
         }
 
+        event __Esquema_ClickEventHandler __Esquema_Event.Click { add { add_Click(value); } remove { remove_Click(value); } }
+        event __Esquema_DblClickEventHandler __Esquema_Event.DblClick { add { add_DblClick(value); } remove { remove_DblClick(value); } }
+        event __Esquema_KeyDownEventHandler __Esquema_Event.KeyDown { add { add_KeyDown(value); } remove { remove_KeyDown(value); } }
+        event __Esquema_KeyPressEventHandler __Esquema_Event.KeyPress { add { add_KeyPress(value); } remove { remove_KeyPress(value); } }
+        event __Esquema_MouseDownEventHandler __Esquema_Event.MouseDown { add { add_MouseDown(value); } remove { remove_MouseDown(value); } }
+        event __Esquema_MouseMoveEventHandler __Esquema_Event.MouseMove { add { add_MouseMove(value); } remove { remove_MouseMove(value); } }
+        event __Esquema_MouseUpEventHandler __Esquema_Event.MouseUp { add { add_MouseUp(value); } remove { remove_MouseUp(value); } }
+        event __Esquema_KeyUpEventHandler __Esquema_Event.KeyUp { add { add_KeyUp(value); } remove { remove_KeyUp(value); } }
+        event __Esquema_CreacionNuevoElementoEventHandler __Esquema_Event.CreacionNuevoElemento { add { add_CreacionNuevoElemento(value); } remove { remove_CreacionNuevoElemento(value); } }
+        event __Esquema_PeticionBorradoEventHandler __Esquema_Event.PeticionBorrado { add { add_PeticionBorrado(value); } remove { remove_PeticionBorrado(value); } }
+        event __Esquema_EditarElementoEventHandler __Esquema_Event.EditarElemento { add { add_EditarElemento(value); } remove { remove_EditarElemento(value); } }
+        event __Esquema_ElementoSeleccionadoEventHandler __Esquema_Event.ElementoSeleccionado { add { add_ElementoSeleccionado(value); } remove { remove_ElementoSeleccionado(value); } }
+        event __Esquema_AdjuntarArchivoEventHandler __Esquema_Event.AdjuntarArchivo { add { add_AdjuntarArchivo(value); } remove { remove_AdjuntarArchivo(value); } }
+        event __Esquema_AdjuntarVerEventHandler __Esquema_Event.AdjuntarVer { add { add_AdjuntarVer(value); } remove { remove_AdjuntarVer(value); } }
+
         /// <summary>
         /// The cast queries the object for IConnectionPointContainer and throws
         /// InvalidCastException if it lacks it. No connection is made until the first add_ call.
@@ -941,10 +956,32 @@ namespace SolvaNix {
             m_ConnectionPointContainer = (IConnectionPointContainer)container;
         }
 
+        ~__Esquema_EventProvider()
+        {
+            ReleaseConnectionPoint();
+        }
+
+        /// <summary>
+        /// Unadvises every sink still connected and releases the connection point.
+        /// </summary>
+        private void ReleaseConnectionPoint()
+        {
+            lock (this)
+            {
+                if (m_ConnectionPoint == null)
+                    return;
+                foreach (__Esquema_SinkHelper aSinkHelper in m_aEventSinkHelpers)
+                    m_ConnectionPoint.Unadvise(aSinkHelper.m_dwCookie);
+                Marshal.ReleaseComObject(m_ConnectionPoint);
+                m_ConnectionPoint = null;
+                m_aEventSinkHelpers = null;
+            }
+        }
+
         public void Dispose()
         {
-            Finalize();
-            // Keeps the runtime from calling the finalizer again after Finalize has already run
+            ReleaseConnectionPoint();
+            // Keeps the runtime from calling the finalizer again after the release has already run
             // here.
             GC.SuppressFinalize(this);
         }
