@@ -23,9 +23,6 @@ Imports AquaTool.ImportarEsquema
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Public AqtData As Data
-    Friend WithEvents Escenario As System.Windows.Forms.ToolStripLabel
-    Public WithEvents chVisor As AquaToolDMA.Visor
 
     ''' <summary>
     ''' Edits one reservoir and returns True only when the dialog is accepted and ValidarElemento

@@ -110,7 +110,7 @@ Partial Public Class Main
     ''' instance moves the handlers to it, and setting the field to Nothing detaches them, so a
     ''' viewer no longer held here stops notifying the form.
     ''' </summary>
-    Private WithEvents chVisor As Visor
+    Friend WithEvents chVisor As Visor
     ''' <summary>
     ''' Same rule as chVisor: only the Masas instance currently stored here raises events into this
     ''' form.
