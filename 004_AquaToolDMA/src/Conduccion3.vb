@@ -454,7 +454,7 @@ Public Class Conduccion3
                 cmbAcciones.Visible = False
             Else
                 Dim acuifero As AQTDataSet.TAuxEscElemRow
-                acuifero = CType(DirectCast(cmbAcuiferos.SelectedItem, Data.DataRowView).Row, AQTDataSet.TAuxEscElemRow)
+                acuifero = CType(DirectCast(cmbAcuiferos.SelectedItem, DataRowView).Row, AQTDataSet.TAuxEscElemRow)
                 Dim iTipoElemento As Integer
                 ' Only codes above zero are looked up. Any other code counts as Desconocido, which
                 ' hides the actions.

@@ -293,15 +293,15 @@ Partial Public Class Data
 Label_Recargar_Seleccionar_Escenario:
                     ' Resets the dialog's selection to 0 before each showing, including repeats
                     ' reached through the GoTo.
-                    SeleccionarEscenario.CodEscenario = 0
-                    SeleccionarEscenario.ShowDialog(Main)
+                    My.Forms.SeleccionarEscenario.CodEscenario = 0
+                    My.Forms.SeleccionarEscenario.ShowDialog(Main)
                    
                     ' If the user cancels, none of the scenario fields change and the topology
                     ' check runs with the previous m_praTopologia.
-                    If SeleccionarEscenario.DialogResult = DialogResult.OK Then
+                    If My.Forms.SeleccionarEscenario.DialogResult = DialogResult.OK Then
 
                         Dim vRowEscenario As AQTDataSet.EscenarioRow
-                        vRowEscenario = SeleccionarEscenario.RowEscenario
+                        vRowEscenario = My.Forms.SeleccionarEscenario.RowEscenario
 
                         Me.praPathEscenario = vRowEscenario.PathEscenario
                         Me.praTopologia = vRowEscenario.ArchTopo

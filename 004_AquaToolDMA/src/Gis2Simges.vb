@@ -24,9 +24,9 @@ Public Class Gis2Simges
 
     Private Sub ToolCapas_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolCapas.SelectedIndexChanged
         Dim praCodEscenario As Integer
-        Dim DBFElementos As Data.DataView
+        Dim DBFElementos As DataView
         Dim GistoSimGesRow As AQTDataSet.GistoSimGesRow
-        Dim elemRowView As Data.DataRowView
+        Dim elemRowView As DataRowView
         Dim CamposActu(1) As String
 
         ' Pending edits are saved before m_Capa and m_GistoSimges are replaced by the new layer's
@@ -100,12 +100,12 @@ Public Class Gis2Simges
     End Sub
 
     Private Sub GistoSimGesBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GistoSimGesBindingSource.CurrentChanged
-        Dim elemRowView As Data.DataRowView
+        Dim elemRowView As DataRowView
         Dim bs As BindingSource
         bs = sender
 
         If bs.Current Is Nothing Then Exit Sub
-        If bs.Current.GetType IsNot GetType(Data.DataRowView) Then Exit Sub
+        If bs.Current.GetType IsNot GetType(DataRowView) Then Exit Sub
 
         elemRowView = bs.Current
         ' Rows added from the grid's new-row line get the active scenario, layer and default

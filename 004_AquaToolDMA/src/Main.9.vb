@@ -172,11 +172,11 @@ Partial Public Class Main
     Private Sub mnuSimGesParametros_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSimGesParametros.Click
         If AqtData.praBaseDatos <> "" Then
             AqtData.SinCambios = False
-            NuevoProyecto.Editar = True
-            NuevoProyecto.Escenario = AqtData.DameEscenarioActual
-            If (NuevoProyecto.ShowDialog() = Windows.Forms.DialogResult.OK) Then
+            My.Forms.NuevoProyecto.Editar = True
+            My.Forms.NuevoProyecto.Escenario = AqtData.DameEscenarioActual
+            If (My.Forms.NuevoProyecto.ShowDialog() = Windows.Forms.DialogResult.OK) Then
                 Me.Cursor = Cursors.WaitCursor
-                AqtData.UpdateEscenario(NuevoProyecto.Escenario)
+                AqtData.UpdateEscenario(My.Forms.NuevoProyecto.Escenario)
                 ' These are disposed only after the scenario is saved, so no instance created
                 ' before the change is used afterwards.
                 Acuifero1.Dispose()
@@ -212,14 +212,14 @@ Partial Public Class Main
 
         If AqtData.praBaseDatos <> "" Then
             AqtData.SinCambios = False
-            NuevoProyecto.Editar = True
+            My.Forms.NuevoProyecto.Editar = True
             'Modelo por defecto
-            NuevoProyecto.Escenario = AqtData.DameEscenarioActual
-            If (NuevoProyecto.ShowDialog() = Windows.Forms.DialogResult.OK) Then
+            My.Forms.NuevoProyecto.Escenario = AqtData.DameEscenarioActual
+            If (My.Forms.NuevoProyecto.ShowDialog() = Windows.Forms.DialogResult.OK) Then
                 Try
                     'Poner el modelo seleccionado
-                    NuevoProyecto.Escenario.TipoModelo = 1
-                    AqtData.UpdateEscenario(NuevoProyecto.Escenario)
+                    My.Forms.NuevoProyecto.Escenario.TipoModelo = 1
+                    AqtData.UpdateEscenario(My.Forms.NuevoProyecto.Escenario)
 
                     'Cambia el directorio por defecto de la b.d. para crear o editar sin problemas, luego se cambia al directorio anterior
                     StrPathActual = Directory.GetCurrentDirectory
