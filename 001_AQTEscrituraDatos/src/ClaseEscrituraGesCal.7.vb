@@ -37,6 +37,27 @@ Partial Friend Class ClaseEscrituraGesCal
         wr.WriteLine(tits)
         wr.Write(condInicTomas(40, vidcont, DatDepuracion, anTox, datGen))
     End Sub
+
+    ' Versiones anteriores (GESCAL 1.x o BD hasta 4.99): cargas difusas y condiciones iniciales sin tóxicos
+    Friend Sub EscribirParteV(ByVal DatCargaContDifusa As DataTable, ByVal Esce As Integer, ByVal DatEle As DataTable, _
+                              ByVal DatCondInicial As DataTable, ByVal DatDepuracion As DataTable, ByVal anTox As Integer)
+        Dim vidcont(100) As Integer
+        Dim tits As String = listaConts(vidcont)
+        wr.WriteLine(My.Resources.Gesc_DatDifusos)
+        wr.WriteLine(tits)
+        wr.Write(condInic(55, vidcont, mDTConds, DatCargaContDifusa, anTox, Nothing))
+        wr.WriteLine(My.Resources.Gesc_DatoCondInic)
+        wr.WriteLine(My.Resources.Gesc_Acuif)
+        wr.WriteLine(tits)
+        wr.Write(condInic(110, vidcont, mCL.leerTipoEnTAuxEscElem(110, -1), DatCondInicial, anTox, Nothing))
+        wr.WriteLine(My.Resources.Gesc_ElemDepurCont)
+        wr.WriteLine(My.Resources.Gesc_ElemRetorno)
+        wr.WriteLine(tits)
+        wr.Write(condInic(90, vidcont, mCL.leerTipoEnTAuxEscElem(90, -1), DatDepuracion, anTox, Nothing))
+        wr.WriteLine(My.Resources.Gesc_Tomas)
+        wr.WriteLine(tits)
+        wr.Write(condInicTomas(40, vidcont, DatDepuracion, anTox, Nothing))
+    End Sub
 #Region " Escritura "
     Private Function datosCondInicporTipo(ByVal aiTipElem As Integer, ByVal asTits As String, ByRef aiCods() As Integer, _
             ByRef adtElems As DataTable, ByRef adtSelec As DataTable, ByRef adtCarga As DataTable, ByVal anTox As Integer, _
@@ -247,7 +268,7 @@ Partial Friend Class ClaseEscrituraGesCal
         End If
         If ModOD Then
             If ModNitrogeno Then
-                npc = npc + 3
+                If Not ModFito Then npc = npc + 3
             Else
                 npc = npc + 6
             End If

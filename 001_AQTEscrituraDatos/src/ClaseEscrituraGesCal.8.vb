@@ -180,6 +180,10 @@ Partial Friend Class ClaseEscrituraGesCal
         Dim codElem As Integer
         Dim vecUmbral() As Double
     End Structure
+    Enum eTipoEnTramoAux
+        Embalse = 12
+        Conduccion = 55
+    End Enum
 
 
 

@@ -11,12 +11,12 @@ Public Class ClaseLectura
         Gescal = 6
     End Enum
 
-    Private NomFile As String
-    Friend Escenario As Integer ' Código del Escenario seleccionado
+    Public NomFile As String
+    Public Escenario As Integer ' Código del Escenario seleccionado
     Private NumFile As Integer
     Friend MiConexion As OleDb.OleDbConnection
 
-    Friend Function AbrirBDA() As Boolean ' Abre una conexión para trabajar con la BD del escenario
+    Public Function AbrirBDA() As Boolean ' Abre una conexión para trabajar con la BD del escenario
         MiConexion = New OleDb.OleDbConnection
         MiConexion.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & NomFile
 
@@ -29,7 +29,7 @@ Public Class ClaseLectura
         Return True
     End Function
 
-    Friend Function LeerTabla(ByVal Tabla As String, Optional ByVal CodElemento As Integer = -1, Optional ByVal aOrder As String = "") As DataTable
+    Public Function LeerTabla(ByVal Tabla As String, Optional ByVal CodElemento As Integer = -1, Optional ByVal aOrder As String = "") As DataTable
 
         Dim DT As New DataTable, sTabla As String
         Dim da As OleDb.OleDbDataAdapter
@@ -59,7 +59,7 @@ Public Class ClaseLectura
         Return DT
     End Function
 
-    Friend Function leerTipoEnTAuxEscElem(ByVal codTipo As Integer, Optional ByVal aCodElemD As Integer = -1) As DataTable
+    Public Function leerTipoEnTAuxEscElem(ByVal codTipo As Integer, Optional ByVal aCodElemD As Integer = -1) As DataTable
         Dim _DT As New DataTable
         Dim da As OleDb.OleDbDataAdapter
         Dim sSQL As String
@@ -104,11 +104,12 @@ Public Class ClaseLectura
         Return _DT
     End Function
 
-    Friend Function sConsultaBD(ByVal asSQL As String) As String ' Consulta asSQL en la BD que quiere
+    Public Function sConsultaBD(ByVal asSQL As String, Optional ByVal abEscenario As Boolean = False) As String ' Consulta asSQL en la BD que quiere
         Dim _DT As New DataTable
         Dim da As OleDb.OleDbDataAdapter
         Try
-            da = New OleDb.OleDbDataAdapter(asSQL, MiConexion)
+            da = New OleDb.OleDbDataAdapter(asSQL & IIf(abEscenario, " AND CodEscenario=?", ""), MiConexion)
+            If abEscenario Then da.SelectCommand.Parameters.AddWithValue("@esc", Escenario)
             da.Fill(_DT)
             ' No row, a null cell or any query error all return "".
             Return _DT.Rows(0).Item(0)
@@ -117,14 +118,25 @@ Public Class ClaseLectura
         End Try
     End Function
 
-    Friend Function dtConsultaBD(ByVal asSQL As String) As DataTable ' Consulta asSQL en la BD que quiere
+    Public Function dtConsultaBD(ByVal asSQL As String, Optional ByVal abEscenario As Boolean = False) As DataTable ' Consulta asSQL en la BD que quiere
         Dim _DT As New DataTable
         Dim da As OleDb.OleDbDataAdapter
 
-        da = New OleDb.OleDbDataAdapter(asSQL, MiConexion)
+        da = New OleDb.OleDbDataAdapter(asSQL & IIf(abEscenario, " AND CodEscenario=?", ""), MiConexion)
+        If abEscenario Then da.SelectCommand.Parameters.AddWithValue("@esc", Escenario)
         da.Fill(_DT)
         Return _DT
 
+    End Function
+
+    Public Function leerSeriDatos(ByVal aTabla As String, ByVal aCod As Integer, ByVal aTipoDato As Integer, ByVal aOrden As String) As DataTable
+        Dim _DT As New DataTable
+        Dim da As New OleDb.OleDbDataAdapter("select * from " & aTabla & " where CodEscenario=? and CodElemento=? and TipoDato=?" & IIf(aOrden = "", "", " order by " & aOrden), MiConexion)
+        da.SelectCommand.Parameters.AddWithValue("@esc", Escenario)
+        da.SelectCommand.Parameters.AddWithValue("@cod", aCod)
+        da.SelectCommand.Parameters.AddWithValue("@tipo", aTipoDato)
+        da.Fill(_DT)
+        Return _DT
     End Function
 
     Friend Sub CerrarBDA()
@@ -262,7 +274,7 @@ Public Class ClaseLectura
                     End If
                     alNumLinea += 1 : asLinea = lectura.ReadLine
                     sValor = Left(asLinea, 3)
-                Loop Until lectura.EndOfStream Or sValor = "Fin" Or sValor = "FIN" Or sValor = "fin"
+                Loop Until asLinea Is Nothing Or sValor = "Fin" Or sValor = "FIN" Or sValor = "fin"
             Catch ex As Exception ' No la usamos en nada
             End Try
             lectura.Close()
@@ -314,14 +326,11 @@ Err_FaltanAportaci:
                 dMsg = My.Resources.Err_AbriendArchi & NomFile
                 Return False
             End If
-            ' Only built when empty, so a path already set is reused. The result always ends with
-            ' a backslash.
-            If MsPathEsc = "" Then
-                MsPathEsc = System.IO.Path.GetDirectoryName(NomFile) & "\" & sConsultaBD("Select PathEscenario from Escenario where " & _
-                        " CodEscenario=" & Escenario)
-                If Right(MsPathEsc, 1) <> "\" Then
-                    MsPathEsc = MsPathEsc & "\"
-                End If
+            ' The result always ends with a backslash.
+            MsPathEsc = System.IO.Path.GetDirectoryName(NomFile) & "\" & sConsultaBD("Select PathEscenario from Escenario where " & _
+                    " CodEscenario=" & Escenario)
+            If Right(MsPathEsc, 1) <> "\" Then
+                MsPathEsc = MsPathEsc & "\"
             End If
             DT = leerTipoEnTAuxEscElem(20) : NumApor = DT.Rows.Count
             dtApo = LeerTabla("Escenario")
@@ -354,7 +363,6 @@ Err_FaltanAportaci:
                 Select Case Modelo
                     Case eModelos.SimGes, eModelos.OPTIGES
                         dtTAuxArchivos = LeerTabla("TAuxArchivos")
-                        ReDim ValoresApo(NumAgnios * 12 - 1)
                         Try
                             ' Progress runs to NumApor*3, and the Gescal loop reports aAporta*2 +
                             ' NumApor. Failures updating the bar are ignored.
@@ -363,6 +371,7 @@ Err_FaltanAportaci:
                         End Try
                         For aAporta = 0 To NumApor - 1
                             aI = DT.Rows(aAporta).Item("CodElemento")
+                            ReDim ValoresApo(NumAgnios * 12 - 1)
                             dtApo = LeerTabla("Aportacion", aI)
                             For Each DR In dtTAuxArchivos.Rows
                                 If DR.Item("CodDato") = aI Then
@@ -470,6 +479,14 @@ Err_FaltanAportaci:
         ' Uses its own connection built from MiConexion's string, opened and disposed per call.
         Using MiConexionAux As New OleDb.OleDbConnection(MiConexion.ConnectionString)
             MiConexionAux.Open()
+            ' La serie leída sustituye a la que hubiera
+            com.CommandText = "delete from TauxMensualHistor where CodElemento=? and TipoDato=? and CodEscenario=?"
+            com.Connection = MiConexionAux
+            com.Parameters.AddWithValue("@cod", lCodApo)
+            com.Parameters.AddWithValue("@tipo", TipoDato)
+            com.Parameters.AddWithValue("@esc", Escenario)
+            com.ExecuteNonQuery()
+            com.Parameters.Clear()
 
             For aI = 0 To NumAgnios * 12 - 1
                 ' This turns an index back into a date, the inverse of the month index the readers
@@ -580,7 +597,7 @@ Err_FaltanAportaci:
         Return EjecutaComando(ssql, aFiltro)
     End Function
 
-    Private Function EjecutaComando(ByVal asSentencia As String, Optional ByVal aValor As Object = Nothing) As Boolean
+    Public Function EjecutaComando(ByVal asSentencia As String, Optional ByVal aValor As Object = Nothing) As Boolean
         Dim com As New OleDb.OleDbCommand()
         Using MiConexionAux As New OleDb.OleDbConnection(MiConexion.ConnectionString)
             MiConexionAux.Open()

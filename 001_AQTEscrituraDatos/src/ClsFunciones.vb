@@ -12,12 +12,11 @@ Friend Class clsFunciones
                 Do
                     lineaFich = inReader.ReadLine()
                     trozosL = lineaFich.Split(CChar(""""))
-                    ' Only the first character of the line is compared with iCod.
-                    If Val(lineaFich.Chars(0)) = iCod Then
+                    If Val(lineaFich) = iCod Then
                         ' The text between the first two double quotes.
                         Return trozosL(1)
                     End If
-                Loop While Val(lineaFich.Chars(0)) <= 0
+                Loop Until inReader.EndOfStream
             End Using
         Catch myerror As System.Exception
             'dejar quieto

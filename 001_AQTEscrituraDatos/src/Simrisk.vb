@@ -351,7 +351,7 @@ Public Class Simrisk
             datosDemandas = datosDemandas & cCom(odrN.Item("NomElem").ToString) & vbCrLf
 
             odt = mEscSimges.mCL.LeerTabla("DemandaCons", iElemDem, "")
-            datosDemandas = datosDemandas & RevisaDato(odt.Rows(0).Item("RKCoefRestr").ToString & vbCrLf)
+            datosDemandas = datosDemandas & RevisaDato(odt.Rows(0).Item("RKCoefRestr").ToString) & vbCrLf
 
             ' percentiles demanda RK12
             str = "Select * from RK_Estadisticas where CodEscenario=" & Escenario & " and CodElemento=" & iElemDem.ToString & " and TipoDato=704 order by Valor"

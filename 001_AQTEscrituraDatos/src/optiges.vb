@@ -194,8 +194,8 @@ Public Class optiges
                     Case 2 'archivo
                         mrApo = mEscSg.mCL.leeTAuxMensual(OTNumOpti, 202, codigo, iAgnio)
                     Case Else
-                        ' Nothing is read here, so the series written is whatever mrApo already
-                        ' holds, which is zeros for the first element.
+                        ' Nothing is read here, so the series written is all zeros.
+                        ReDim mrApo(OTNumOpti * 12 - 1)
                         bDefault = True
                 End Select
 

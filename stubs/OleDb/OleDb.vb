@@ -711,6 +711,37 @@ Namespace OleDb
                         End If
                 End Select
             Loop
+            Return NombraExpresiones(sb.ToString())
+        End Function
+
+        ' Jet names each unnamed calculated column of a SELECT list Expr1000, Expr1001…; SQLite would name
+        ' it after its text (Count(CodElemento)), so such columns get Jet's names as aliases.
+        Private Shared Function NombraExpresiones(ByVal sql As String) As String
+            Dim m As Match = Regex.Match(sql, "^\s*select\s+(distinct\s+)?", RegexOptions.IgnoreCase)
+            If Not m.Success Then Return sql
+            Dim sb As New StringBuilder(sql.Substring(0, m.Length))
+            Dim nivel As Integer = 0, inicio As Integer = m.Length, numExpr As Integer = 1000
+            For i As Integer = m.Length To sql.Length
+                Dim fin As Boolean = i = sql.Length OrElse (nivel = 0 AndAlso Regex.IsMatch(sql.Substring(i), "^\s+from\b", RegexOptions.IgnoreCase))
+                If fin OrElse (nivel = 0 AndAlso sql(i) = ","c) Then
+                    Dim item As String = sql.Substring(inicio, i - inicio)
+                    sb.Append(item)
+                    If item.Contains("(") AndAlso Not Regex.IsMatch(item, "(\)|\sas)\s*\[?\w+\]?\s*$", RegexOptions.IgnoreCase) Then
+                        sb.Append(" AS Expr").Append(numExpr)
+                        numExpr += 1
+                    End If
+                    If fin Then
+                        sb.Append(sql.Substring(i))
+                        Exit For
+                    End If
+                    sb.Append(","c)
+                    inicio = i + 1
+                ElseIf sql(i) = "("c Then
+                    nivel += 1
+                ElseIf sql(i) = ")"c Then
+                    nivel -= 1
+                End If
+            Next
             Return sb.ToString()
         End Function
     End Class
