@@ -363,4 +363,24 @@ Partial Public Class Main
     End Sub
 #End Region
 
+    ''' <summary>
+    ''' Copies the scheme's topology (origin and destination of each element) into TAuxEscElem.
+    ''' </summary>
+    Private Sub CopiaTopologíaABDToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CopiaTopologíaABDToolStripMenuItem.Click
+        If AqtData.praBaseDatos = "" Then
+            MsgBox(My.Resources.errElProyectoNoEstaAberto, MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+        chVisor.GuardarArchivo()
+        Dim elementos As AQTDataSet.TAuxEscElemDataTable = AqtData.DameListaElementos()
+        For Each cod As XElement In XDocument.Load(AqtData.praTopologia).Descendants("gfCodSig")
+            Dim rElem As AQTDataSet.TAuxEscElemRow = elementos.FindByCodEscenarioCodElemento(AqtData.praCodEscenario, CInt(cod.Value))
+            If rElem IsNot Nothing Then
+                rElem.NudoOrigen = CInt(cod.Parent.Element("NudoOrigen").Value)
+                rElem.NudoDestino = CInt(cod.Parent.Element("NudoDestino").Value)
+            End If
+        Next
+        AqtData.UpdateEscElem(elementos)
+    End Sub
+
 End Class
