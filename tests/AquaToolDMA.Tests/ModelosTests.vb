@@ -1,0 +1,146 @@
+Imports System.IO
+Imports System.Reflection
+Imports AQTEscrituraDatos
+Imports AQTLibValidacionDatosDMA
+Imports Xunit
+
+''' <summary>
+''' Los programas de los modelos (los sustitutos de stubs/Modelos, junto a la dll de pruebas) sobre los archivos que
+''' escriben los escritores de AQTEscrituraDatos en el escenario pequeño de EscrituraDatosTests (dos años desde 1980,
+''' aportación media de 1 a 12 de octubre a septiembre, demanda de 5 al mes).
+''' </summary>
+Public Class ModelosTests
+
+    Private ReadOnly mDatos As New EscrituraDatosTests
+    Private ReadOnly mBD As String = CStr(Campo("mBD"))
+    Private ReadOnly mCarpeta As String = CStr(Campo("mCarpeta"))
+
+    Public Sub New()
+        Llama("Escenario", 1)
+    End Sub
+
+    ' Los ayudantes de EscrituraDatosTests (Escenario, Inserta, Mensual) y sus campos.
+    Private Function Campo(ByVal nombre As String) As Object
+        Return GetType(EscrituraDatosTests).GetField(nombre, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(mDatos)
+    End Function
+    Private Sub Llama(ByVal nombre As String, ByVal ParamArray args() As Object)
+        GetType(EscrituraDatosTests).GetMethod(nombre, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mDatos, args)
+    End Sub
+    Private Sub Actualiza(ByVal sql As String, ByVal ParamArray valores() As Object)
+        Using cn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mBD)
+            cn.Open()
+            Dim cmd As New OleDb.OleDbCommand(sql, cn)
+            For Each v As Object In valores : cmd.Parameters.AddWithValue("@p", v) : Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ' Como AquaToolDMA: el programa de la carpeta de la aplicación, en la carpeta del escenario, esperando como mucho 60 s.
+    Private Sub Ejecuta(ByVal programa As String)
+        Dim psi As New ProcessStartInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, programa & ".exe")) With {.WorkingDirectory = mCarpeta, .UseShellExecute = False}
+        Using p As Process = Process.Start(psi)
+            Assert.True(p.WaitForExit(60000))
+        End Using
+    End Sub
+
+    Private Function Lee(ByVal archivo As String) As String()
+        Return File.ReadAllLines(Path.Combine(mCarpeta, archivo))
+    End Function
+
+    <Fact>
+    Public Sub SimgesEscribeLosResultadosQueMuestraElProgramaYLosQueLeeElValidadorDeGesCal()
+        Dim msg As String = ""
+        Call New clsValidador(mBD, 1).Escenario(msg, eModelos.Gescal)
+        Assert.Contains("No se pueden leer las fechas de simulación", msg)
+        Using sg As New simges
+            Assert.Equal("", sg.EscribeSimges(mBD, 1))
+        End Using
+        Ejecuta("simges")
+        Assert.Equal({"INCIDENCIAS DE LA SIMULACION: 0"}, Lee("simges.err"))
+        Assert.Equal("ECO DE DATOS DE SIMGES", Lee("simges.eco")(0))
+        Assert.Equal({"1980/81 78 78 60", "1981/82 78 78 60"}, Lee("simges.anu").Skip(2))
+        Assert.Contains("Balance medio anual (aportación - demanda): 18", Lee("simges.res"))
+        Call New clsValidador(mBD, 1).Escenario(msg, eModelos.Gescal)
+        Assert.DoesNotContain("No se pueden leer las fechas de simulación", msg)
+    End Sub
+
+    <Fact>
+    Public Sub GescalEscribeLosArchivosDeGesArchConLasAportacionesDeCalidadYLosResultadosDeSimges()
+        ' aportación de calidad (temperatura 1001) de la base de datos, escrita por EscrituraGescal en gescal.apo
+        Actualiza("update Escenario set DatosAportacionesGesCal=?", 1)
+        Actualiza("update Aportacion set FuenteDatosCalidad=?", 1)
+        Llama("Mensual", 4, 1001, New Func(Of Integer, Double)(Function(i) 10 + i))
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Coeftes.cal"), Path.Combine(mCarpeta, "coeftes.cal"))
+        Using sg As New simges
+            Assert.Equal("", sg.EscribeSimges(mBD, 1))
+        End Using
+        Ejecuta("simges")
+        Using gc As New EscrituraGescal
+            Assert.Equal(-1, gc.GenerarDatosGesCal(mBD, 1))
+        End Using
+        Ejecuta("gescal")
+        Assert.Equal({"INCIDENCIAS DE GESCAL: 0"}, Lee("gescal.err"))
+        Assert.Equal("""Conducción 1"" 15.5", Lee("cond.res")(2))
+        Assert.Equal("""Embalse 1"" 15.5", Lee("emb.res")(2))
+        Assert.Equal({"Conducción 1;Temperatura;15.5", "Embalse 1;Temperatura;15.5"}, Lee("gescal.csv").Skip(1))
+        Assert.Contains("Simulación de SIMGES: 2 años desde 1980", Lee("gescal.res"))
+        Assert.True(File.Exists(Path.Combine(mCarpeta, "cond.cal")) And File.Exists(Path.Combine(mCarpeta, "emb.cal")))
+    End Sub
+
+    <Fact>
+    Public Sub OptigesEscribeEcoYResumenDeDatgen()
+        Using og As New optiges
+            Assert.Equal("", og.EscribeOptiges(mBD, 1))
+        End Using
+        Ejecuta("optiges")
+        Assert.Equal(File.ReadAllLines(Path.Combine(mCarpeta, "DATGEN.OPT"), Text.Encoding.GetEncoding(28591)), Lee("ecodatos.opt").Skip(2))
+        Dim resumen() As String = Lee("resumen.opt")
+        Assert.Contains("Horizonte: 1 x 2 años desde 1980", resumen)
+        Assert.Contains("DEMANDAS: 1", resumen)
+        Assert.Contains("Demanda anual: 60", resumen)
+    End Sub
+
+    <Fact>
+    Public Sub GenesisGeneraLasSeriesQuePideGenesisIni()
+        Llama("Inserta", "TAuxMensualHistor", New Object() {1980, 11, 7.5, 202, 4, 1})
+        Llama("Inserta", "TAuxMensualHistor", New Object() {1980, 12, 8.5, 202, 4, 1})
+        Using sr As New Simrisk
+            Assert.Equal("", sr.EscribeGenesis(mBD, 1, 1981, 1, 12, 3))
+        End Using
+        Ejecuta("genesis")
+        Dim gen() As String = Lee("genesis.gen")
+        Assert.Contains("Series: 3", gen)
+        Assert.Contains("  Aportación 1: 8.5 7.5", gen)
+        Dim apo() As String = Lee("simrisk.apo")
+        Assert.Equal("3 1 12", apo(1))
+        Assert.Equal(3, apo.Count(Function(l) l.StartsWith("SERIE ")))
+    End Sub
+
+    <Fact>
+    Public Sub PunteoDaEnPunteoNumLasSeriesDelHistoricoQueSimriskLeeDeSimriskApo()
+        ' todas las series de 6 meses desde enero: las de 1981 y 1982 del archivo de aportaciones de dos años
+        Using sr As New Simrisk
+            Assert.Equal("", sr.EscribePunteo(mBD, 1, 1981, 1, 6, -1))
+        End Using
+        Ejecuta("punteo")
+        ' Como OpcionesSimRisk: el número de simulaciones es Val del contenido de punteo.num
+        Dim series As Integer = CInt(Val(File.ReadAllText(Path.Combine(mCarpeta, "punteo.num"))))
+        Assert.Equal(2, series)
+        Assert.Equal({"SERIE 1", "1981 1 4", "1981 2 5"}, Lee("simrisk.apo").Skip(3).Take(3))
+        Actualiza("update ArchivosSimulacion set RKNumeroSimulaciones=?", series)
+        Using sr As New Simrisk
+            Assert.Equal("", sr.EscribeSimrisk(mBD, 1))
+        End Using
+        Ejecuta("simrisk")
+        Dim res() As String = Lee("simrisk.res")
+        Assert.Equal({"  Serie 1: 39", "  Serie 2: 39", "", "INCIDENCIAS: 0"}, res.SkipWhile(Function(l) Not l.StartsWith("SERIES")).Skip(1).Take(4))
+        ' una sola serie con probabilidad de excedencia
+        Using sr As New Simrisk
+            Assert.Equal("", sr.EscribePunteo(mBD, 1, 1981, 1, 6, 50))
+        End Using
+        Ejecuta("punteo")
+        Assert.Equal(1, Val(File.ReadAllText(Path.Combine(mCarpeta, "punteo.num"))))
+        Assert.Equal("1 1 6", Lee("simrisk.apo")(1))
+    End Sub
+
+End Class
