@@ -1,3 +1,6 @@
+' Los trabajos del programa cambian el directorio actual del proceso: las pruebas no corren a la vez.
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Copias de la plantilla de base de datos bdaqt.0 que la compilación deja junto a la dll de pruebas.
 ''' </summary>
