@@ -1055,8 +1055,6 @@ Public Class ImportarEsquema
             T_pos_y.Value = T_pos_y.Value.Replace(",", ".")
         Next
 
-        MsgBox("1")
-
         ' An initial diagram with no posX elements gets an empty rectangle at the origin. The
         ' imported diagram has no such branch, and Max and Min throw on an empty sequence, so it
         ' must contain at least one posX and one posY.
@@ -1074,7 +1072,6 @@ Public Class ImportarEsquema
             rcEsquemaInicial.Height = Y_elem.Max(Function(o) Val(o.Value)) - Y_elem.Min(Function(o) Val(o.Value))
             rcEsquemaInicial.Y = Y_elem.Min(Function(o) Val(o.Value))
         End If
-        MsgBox("2")
 
 
         X_elem = docEsquemaImportar.Descendants(pos_x)
