@@ -680,6 +680,10 @@ Namespace OleDb
                         If fin < 0 Then fin = sql.Length - 1
                         sb.Append(sql, i, fin - i + 1)
                         i = fin + 1
+                    Case "&"c
+                        ' Jet joins text with &, SQLite with ||.
+                        sb.Append("||")
+                        i += 1
                     Case "?"c
                         numParametros += 1
                         sb.Append("@p").Append(numParametros)

@@ -1,0 +1,107 @@
+Imports AquaToolDMA.AQTDataSetTableAdapters
+Imports Xunit
+
+Public Class TableAdaptersTests
+
+    Private ReadOnly mCadena As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & CopiaPlantilla()
+    Private ReadOnly mMesesHidrologicos() As Integer = {10, 11, 12, 1, 2, 3, 4, 5, 6, 7, 8, 9}
+
+    Private Function Conecta(Of A)(ByVal adaptador As A) As A
+        CObj(adaptador).Connection.ConnectionString = mCadena
+        Return adaptador
+    End Function
+
+    ' El primer escenario, con los valores de Data.PrimerEscenario; devuelve el adaptador de escenarios.
+    Private Function PrimerEscenario() As EscenarioTableAdapter
+        Dim escenarios As EscenarioTableAdapter = Conecta(New EscenarioTableAdapter)
+        escenarios.Insert("Título", "Escenario", 1, 0, "esquema.tpa", "escenario001", "simges.apo", "salanupp.tmp", 1980, 1, False, 3, 3, False, False, 2, 1, 20000, 10000, 0, 0, 0)
+        Return escenarios
+    End Function
+
+    <Fact>
+    Public Sub CopiarUnEscenarioLlevaLasFilasDeUnElementoAlEscenarioNuevo()
+        Dim escenarios As EscenarioTableAdapter = PrimerEscenario()
+        Conecta(New TAuxEscElemTableAdapter).Insert(1, 7, 12, "Embalse 1", 0, 0, 1)
+        Conecta(New EmbalsesTableAdapter).Insert(1000, 0, -2, -1, 0, 0, 1, 1, 0, 0, 3, 7, 1)
+        Dim geometria As TAuxGeomEmbTableAdapter = Conecta(New TAuxGeomEmbTableAdapter)
+        geometria.Insert(0, 0, 0, 7, 1)
+        Dim medio As TAuxMensualMedioTableAdapter = Conecta(New TAuxMensualMedioTableAdapter)
+        For Each mes As Byte In mMesesHidrologicos
+            medio.Insert(mes, 1000, 101, 7, 1)
+        Next
+
+        ' Como Data.CrearDesdeEscenario: el escenario nuevo es el de código mayor y cada tabla se copia desde el de origen.
+        escenarios.Insert("Título", "Escenario", 1, 0, "esquema.tpa", "", "simges.apo", "salanupp.tmp", 1980, 1, False, 3, 3, False, False, 2, 1, 20000, 10000, 0, 0, 0)
+        Dim nuevo As Integer = escenarios.MaxCodEscenario
+        For Each adaptador As Object In New Object() {
+                New AcuiferosTableAdapter, New AcuifAutovaloresTableAdapter, New AcuifEstadoInicialTableAdapter, New AcuifMatrizdePasoTableAdapter,
+                New AcuifAEPozosTableAdapter, New TAuxParContTableAdapter, New AportacionTableAdapter, New AportacionArchivoTableAdapter,
+                New BombeosAdicTableAdapter, New CentralHidroTableAdapter, New ConduccionesTableAdapter, New DemandaConsTableAdapter,
+                New ElemRetornoTableAdapter, New EmbalsesTableAdapter, New TAuxGeomEmbTableAdapter, New IndicAlarmaTableAdapter,
+                New TAuxIAEmbalsesTableAdapter, New TAuxIAVolCoefTableAdapter, New RecargaArtifTableAdapter, New TAuxAccElemTableAdapter,
+                New TauxArchivosTableAdapter, New TAuxEscElemTableAdapter, New TAuxMensualHistorTableAdapter, New TAuxMensualMedioTableAdapter,
+                New TomaDemandaTableAdapter, New ArchivosSimulacionTableAdapter, New TAuxInfoAnexTableAdapter, New MC_ctmt1ordenTableAdapter,
+                New MC_curvasModulacionTableAdapter, New MCDatosGeneralesContaminantesTableAdapter, New MC_DatosGeneralesTableAdapter,
+                New MC_DepuracionTableAdapter, New MC_DGConduccionesTableAdapter, New MC_DGEmbalsesTableAdapter, New MC_OxigenoDisueltoTableAdapter,
+                New MC_TAuxCargaContDifusaTableAdapter, New MC_TemperaturaTableAdapter, New MC_CondInicialTableAdapter,
+                New MC_ArchivosSimulacionTableAdapter, New GisCapasTableAdapter, New GistoSimGesTableAdapter}
+            Conecta(adaptador).CopiarDesdeEscenario(nuevo, 1)
+        Next
+
+        Assert.Equal(2, nuevo)
+        Assert.Equal("Embalse 1", Conecta(New TAuxEscElemTableAdapter).NombreElemento(nuevo, 7))
+        Assert.Equal(1000.0F, Conecta(New EmbalsesTableAdapter).GetDataByCodElem(7, nuevo)(0).pQMaxSueltas)
+        Assert.Equal(1, geometria.GetDataByGeometria(7, nuevo).Count)
+        Assert.Equal(12, medio.GetDataByVolumenMaximoEmbalse(7, nuevo).Count)
+        ' El escenario de origen sigue con sus filas, sin duplicar.
+        Assert.Equal(12, medio.GetDataByVolumenMaximoEmbalse(7, 1).Count)
+        Assert.Equal(1, geometria.GetDataByGeometria(7, 1).Count)
+    End Sub
+
+    <Fact>
+    Public Sub LasSeriesMensualesDanLosDoceMesesDelTipoPedidoDeOctubreASeptiembre()
+        Dim medio As TAuxMensualMedioTableAdapter = Conecta(New TAuxMensualMedioTableAdapter)
+        For mes As Byte = 1 To 12
+            medio.Insert(mes, mes, 214, 5, 1)
+            medio.Insert(mes, -mes, 202, 5, 1)
+        Next
+
+        For Each serie As AquaToolDMA.AQTDataSet.TAuxMensualMedioDataTable In {medio.GetDataByDemandaTotal(5, 1), medio.GetDataByApoMedio(5, 1, 214)}
+            Assert.Equal(mMesesHidrologicos, serie.Select(Function(f) CInt(f.Mes)))
+            Assert.All(serie, Sub(f) Assert.Equal(CSng(f.Mes), f.Valor))
+        Next
+        Dim vista As AquaToolDMA.AQTDataSet.AportacionMediaDataTable = Conecta(New AportacionMediaTableAdapter).GetDataBy(1, 5, 202)
+        Assert.Equal(mMesesHidrologicos, vista.Select(Function(f) CInt(f.Mes)))
+        Assert.Equal("10 - Octubre", vista(0).NombreMes)
+        Assert.Equal(-10.0F, vista(0).Valor)
+    End Sub
+
+    <Fact>
+    Public Sub UnaFilaEditadaYGuardadaConUpdateSeLeeCambiada()
+        Dim escenarios As EscenarioTableAdapter = PrimerEscenario()
+        Dim escenario As AquaToolDMA.AQTDataSet.EscenarioRow = escenarios.GetDataByCodEscenario(1)(0)
+        escenario.NomEscenario = "Cambiado"
+        escenarios.Update(escenario)
+
+        Assert.Equal("Cambiado", escenarios.GetData()(0).NomEscenario)
+    End Sub
+
+    ' Update escribe las filas nuevas, busca las editadas por su clave original (aquí Valor es parte de la clave) y borra las borradas.
+    <Fact>
+    Public Sub UpdateInsertaEditaPorLaClaveOriginalYBorra()
+        Dim estadisticas As RK_EstadisticasTableAdapter = Conecta(New RK_EstadisticasTableAdapter)
+        Dim tabla As AquaToolDMA.AQTDataSet.RK_EstadisticasDataTable = estadisticas.GetDataByTipoDato(1, 7, 703)
+        tabla.Rows.Add(1, 7, 703, 10.0)
+        tabla.Rows.Add(1, 7, 703, 20.0)
+        estadisticas.Update(tabla)
+
+        tabla(0).Valor = 30.0
+        tabla(1).Delete()
+        estadisticas.Update(tabla)
+
+        Dim leida As AquaToolDMA.AQTDataSet.RK_EstadisticasDataTable = estadisticas.GetDataByTipoDato(1, 7, 703)
+        Assert.Equal({30.0}, leida.Select(Function(f) f.Valor))
+        Assert.Null(tabla.GetChanges())
+    End Sub
+
+End Class
