@@ -7,6 +7,12 @@ Public Enum TipoResultadoRevision
     FaltaDatos = 2
     ErroresFatales = 3
     ErrorInterno = -1
+    ' Names the main program uses for the same values.
+    Ninguno = SinErrores
+    Warning = Avisos
+    Informacion = FaltaDatos
+    ErrorFatal = ErroresFatales
+    MensajeInformativo = ErrorInterno
 End Enum
 
 Public Enum eModelos

@@ -17,7 +17,7 @@ Friend Class clsFunciones
     Function msg(ByVal iCod As Integer) As String 'en niveles de log que no utilizo
         ' Looks up the text for code iCod, first in aqt001.txt next to the application, then in
         ' the embedded resources. Any failure reading the file is swallowed and falls back to
-        ' msgdeFuente, including a missing file, an empty line or reaching its end.
+        ' msgdeFuente, including a missing file or reaching its end.
         Dim line As String
         Dim sMsg As String()
         Dim sMsg1 As String
@@ -28,11 +28,11 @@ Friend Class clsFunciones
                     ' Lines use the code "text" format that ecoMensajes writes, so the text is the
                     ' first quoted field. For 12 "Texto" the split gives sMsg(1) = "Texto".
                     sMsg = line.Split(""""c)
-                    If Val(line(0)) = iCod Then
+                    If Val(line) = iCod Then
                         sMsg1 = sMsg(1)
                         Return sMsg1
                     End If
-                Loop While Val(line(0)) <= 0
+                Loop
             End Using
         Catch ex As Exception
         End Try
@@ -42,7 +42,7 @@ Friend Class clsFunciones
     End Function
 
     ''' <summary>
-    ''' Fixed map from code to resource string, for codes 0 to 65 and a sparse range from 501 to
+    ''' Fixed map from code to resource string, for codes 0 to 65, 75, 78 and a sparse range from 501 to
     ''' 608. Any code not listed returns an empty string, which ecoMensajes treats as no message.
     ''' </summary>
     Private Function msgdeFuente(ByVal iCod As Integer) As String
@@ -181,6 +181,10 @@ Friend Class clsFunciones
                 Return My.Resources.e64acuifNinguno
             Case 65 'e65accelemFiltNinguna
                 Return My.Resources.e65accelemFiltNinguna
+            Case 75
+                Return My.Resources.e75
+            Case 78
+                Return My.Resources.e78
             Case 501
                 Return My.Resources.e501
             Case 511

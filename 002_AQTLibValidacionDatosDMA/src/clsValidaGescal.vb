@@ -12,8 +12,7 @@ Friend Class clsValidaGescal
     'local variable(s) to hold property value(s)
     Private mCL As ClaseLectura 'objeto local de la clase de conexión a la base de datos
     ''' <summary>
-    ''' Holds the highest severity recorded since the last Elemento call. RevisaError only ever
-    ''' raises it, and Elemento resets it to SinErrores.
+    ''' Holds the highest severity recorded by this instance. RevisaError only ever raises it.
     ''' </summary>
     Friend pInfoErr As TipoResultadoRevision 'información sobre el tipo de error localizado.
     ''' <summary>
@@ -49,8 +48,6 @@ Friend Class clsValidaGescal
         '***** fin parámetros de entrada ****
 
         sReturn = "" 'código de retorno del function
-        ' Resetting the severity here makes pInfoErr describe only the element being checked.
-        pInfoErr = TipoResultadoRevision.SinErrores
 
         'Todos los datos que se comprueban en este function se usaran en Gescal. Si se
         'usaran en Otras aplicaciones se comprobarían en el function LlamadaOtros
@@ -132,7 +129,7 @@ Friend Class clsValidaGescal
         Dim mdrMC_Agua_Superficial As DataRow
 
 
-        mdtMC_Agua_Superficial = mCL.LeerTabla("MC_Depuracion", agfCodSIG, "TipoContam")
+        mdtMC_Agua_Superficial = LeerTablaOrigen("MC_Depuracion", agfCodSIG, "TipoContam")
 
 
         ' An empty table runs no checks.
@@ -167,7 +164,7 @@ Friend Class clsValidaGescal
         Dim mdtMC_CondInicial As DataTable
         Dim mdrMC_CondInicial As DataRow
 
-        mdtMC_CondInicial = mCL.LeerTabla("MC_CondInicial", agfCodSIG, "TipoContam")
+        mdtMC_CondInicial = LeerTablaOrigen("MC_CondInicial", agfCodSIG, "TipoContam")
 
         For miInd = 0 To mdtMC_CondInicial.Rows.Count - 1
             mdrMC_CondInicial = mdtMC_CondInicial.Rows(miInd)
@@ -207,7 +204,7 @@ Friend Class clsValidaGescal
         Dim mdrEmbalses As DataRow
         Dim mliDone As Integer
 
-        mdtEmbalses = mCL.LeerTabla("MC_DGEmbalses", agfCodSIG, "")
+        mdtEmbalses = LeerTablaOrigen("MC_DGEmbalses", agfCodSIG, "")
         ' Exactly one general-data row is required. This return skips RevisaError, so neither
         ' msMsgErr nor pInfoErr records it.
         If mdtEmbalses.Rows.Count <> 1 Then
@@ -245,7 +242,7 @@ Friend Class clsValidaGescal
         'se tienen en cuenta todos los tipos de contaminitación de los embalses aunque
         'en la mayoría se comprueba la tabla sólo para el ctmt Orden 1
         'obtengo la tabla correspondiente a estas condiciones iniciales en el escenario
-        mdtCondInicial = mCL.LeerTabla("MC_CondInicial", agfCodSIG, "TipoContam")
+        mdtCondInicial = LeerTablaOrigen("MC_CondInicial", agfCodSIG, "TipoContam")
 
 
         For miInd = 0 To mdtCondInicial.Rows.Count - 1
@@ -261,7 +258,7 @@ Friend Class clsValidaGescal
         Next miInd
 
         'se obtienen las Temperaturas en superficie y en el fondo
-        mdtTemperaturas = mCL.LeerTabla("MC_Temperatura", agfCodSIG, "")
+        mdtTemperaturas = LeerTablaOrigen("MC_Temperatura", agfCodSIG, "")
         For miInd = 0 To mdtTemperaturas.Rows.Count - 1
             mdrTemperaturas = mdtTemperaturas.Rows(miInd)
             ' Rows with EpiHipolimnion = 0 are checked only when a thermocline exists. All
@@ -288,7 +285,7 @@ Friend Class clsValidaGescal
 
         'se obtienen los ctmts 1er orden. Se comprueba la tabla de Decay Rate
         If mModContArbitrarios > 0 Then
-            mdtMC_ctmt1Orden = mCL.LeerTabla("MC_ctmt1orden", agfCodSIG, "")
+            mdtMC_ctmt1Orden = LeerTablaOrigen("MC_ctmt1orden", agfCodSIG, "")
             Dim minTpC As Integer
             ' Limits are inclusive, so ±500 passes and only values beyond it warn.
             For meInd As Integer = 0 To mdtMC_ctmt1Orden.Rows.Count - 1
@@ -302,7 +299,7 @@ Friend Class clsValidaGescal
 
         If mModOD Then
             'sólo se comprueba la tabla de oxígeno
-            mdtMC_OD = mCL.LeerTabla("MC_OxigenoDisuelto", agfCodSIG, "")
+            mdtMC_OD = LeerTablaOrigen("MC_OxigenoDisuelto", agfCodSIG, "")
 
             ' Oxygen data needs exactly one row. The early return drops the header and keeps
             ' the messages already added to msMsgErr.
@@ -332,7 +329,7 @@ Friend Class clsValidaGescal
                     ' Radiation, Isat, Ke, Alfafit, Kfosf and the three curve ids are fatal
                     ' rather than warnings.
                     If Val(mdrOD("radiacmedia")) < 0 Then RevisaError(TipoResultadoRevision.ErroresFatales, 562)
-                    If Val(mdrOD("Fotoperiodo")) > 1 Or Val(mdrOD("VelSedimFosOrg")) < 0 Then RevisaError(TipoResultadoRevision.Avisos, 563)
+                    If Val(mdrOD("Fotoperiodo")) > 1 Or Val(mdrOD("Fotoperiodo")) < 0 Then RevisaError(TipoResultadoRevision.Avisos, 563)
                     If Val(mdrOD("VelocViento")) > 10 Or Val(mdrOD("VelocViento")) < 0 Then RevisaError(TipoResultadoRevision.Avisos, 564)
                     If Val(mdrOD("Isat")) > 10000 Or Val(mdrOD("Isat")) < 0 Then RevisaError(TipoResultadoRevision.ErroresFatales, 565)
                     If Val(mdrOD("Ke")) > 100 Or Val(mdrOD("Ke")) < 0 Then RevisaError(TipoResultadoRevision.ErroresFatales, 566)
@@ -390,7 +387,7 @@ Friend Class clsValidaGescal
         Dim miCodSigTerr As Integer
 
 
-        mdtMC_Conducciones = mCL.LeerTabla("MC_DGConducciones", agfCodSIG, "")
+        mdtMC_Conducciones = LeerTablaOrigen("MC_DGConducciones", agfCodSIG, "")
 
         'Constantes y situación inicial de la conducción. Función del tipo
         If mdtMC_Conducciones.Rows.Count <> 1 Then
@@ -414,9 +411,9 @@ Friend Class clsValidaGescal
         If Val(mdrMC_Conducciones("FormHidraul")) <> 1 And Val(mdrMC_Conducciones("FormHidraul")) <> 2 Then RevisaError(TipoResultadoRevision.FaltaDatos, 584)
         If Val(mdrMC_Conducciones("FormHidraul")) = 2 Then
             If Val(mdrMC_Conducciones("CoefHidraul")) < 0 Or Val(mdrMC_Conducciones("CoefHidraul")) > 1 Then RevisaError(TipoResultadoRevision.FaltaDatos, 585)
-            If Val(mdrMC_Conducciones("AnchoExpHidraul")) < 0 Or Val(mdrMC_Conducciones("CoefHidraul")) > 1 Then RevisaError(TipoResultadoRevision.FaltaDatos, 585)
-            If Val(mdrMC_Conducciones("ptesocoefhidaul")) < 0 Or Val(mdrMC_Conducciones("CoefHidraul")) > 1 Then RevisaError(TipoResultadoRevision.FaltaDatos, 585)
-            If Val(mdrMC_Conducciones("ptetrexphidraul")) < 0 Or Val(mdrMC_Conducciones("CoefHidraul")) > 1 Then RevisaError(TipoResultadoRevision.FaltaDatos, 585)
+            If Val(mdrMC_Conducciones("AnchoExpHidraul")) < 0 Or Val(mdrMC_Conducciones("AnchoExpHidraul")) > 1 Then RevisaError(TipoResultadoRevision.FaltaDatos, 585)
+            If Val(mdrMC_Conducciones("ptesocoefhidaul")) < 0 Or Val(mdrMC_Conducciones("ptesocoefhidaul")) > 1 Then RevisaError(TipoResultadoRevision.FaltaDatos, 585)
+            If Val(mdrMC_Conducciones("ptetrexphidraul")) < 0 Or Val(mdrMC_Conducciones("ptetrexphidraul")) > 1 Then RevisaError(TipoResultadoRevision.FaltaDatos, 585)
             ' The two exponents together may not exceed 1. For example, 0.6 + 0.5 = 1.1 raises
             ' 588.
             If (Val(mdrMC_Conducciones("AnchoExpHidraul")) + Val(mdrMC_Conducciones("ptetrexphidraul"))) > 1 Then RevisaError(TipoResultadoRevision.FaltaDatos, 588)
@@ -431,7 +428,7 @@ Friend Class clsValidaGescal
         If Val(mdrMC_Conducciones("SalinFinal")) < 0 Then RevisaError(TipoResultadoRevision.FaltaDatos, 589)
 
         'se obtienen las Temperaturas en condicion inicial
-        mdtMC_Temperaturas = mCL.LeerTabla("MC_Temperatura", agfCodSIG, "")
+        mdtMC_Temperaturas = LeerTablaOrigen("MC_Temperatura", agfCodSIG, "")
         ' Exactly one temperature row is required here.
         If mdtMC_Temperaturas.Rows.Count <> 1 Then
             COnducciones = My.Resources.e1
@@ -449,7 +446,7 @@ Friend Class clsValidaGescal
         End If
 
         If mModContArbitrarios > 0 Then 'solo si hay otraos contaminantes
-            mdtMC_Temperaturas = mCL.LeerTabla("MC_Temperatura", agfCodSIG, "")
+            mdtMC_Temperaturas = LeerTablaOrigen("MC_Temperatura", agfCodSIG, "")
             For miInd = 0 To mdtMC_Temperaturas.Rows.Count - 1
                 mdrMC_Temperaturas = mdtMC_Temperaturas.Rows(miInd)
                 If (Val(mdrMC_Temperaturas("TempBase"))) <= 0 Then RevisaError(TipoResultadoRevision.ErroresFatales, 590)
@@ -464,7 +461,7 @@ Friend Class clsValidaGescal
 
         'se comprueba la tabla de oxígeno
         If mModOD Then
-            mdtMC_OD = mCL.LeerTabla("MC_OxigenoDisuelto", agfCodSIG, "")
+            mdtMC_OD = LeerTablaOrigen("MC_OxigenoDisuelto", agfCodSIG, "")
 
             If mdtMC_OD.Rows.Count <> 1 Then
                 Return My.Resources.e1
@@ -488,7 +485,7 @@ Friend Class clsValidaGescal
                     If Val(mdrMC_Od("ctteDegrFosOrg")) > 10 Or Val(mdrMC_Od("ctteDegrFosOrg")) < 0 Then RevisaError(TipoResultadoRevision.Avisos, 560)
                     If Val(mdrMC_Od("VelSedimFosOrg")) > 10 Or Val(mdrMC_Od("VelSedimFosOrg")) < 0 Then RevisaError(TipoResultadoRevision.Avisos, 561)
                     If Val(mdrMC_Od("radiacmedia")) < 0 Then RevisaError(TipoResultadoRevision.ErroresFatales, 562)
-                    If Val(mdrMC_Od("Fotoperiodo")) > 1 Or Val(mdrMC_Od("VelSedimFosOrg")) < 0 Then RevisaError(TipoResultadoRevision.Avisos, 563)
+                    If Val(mdrMC_Od("Fotoperiodo")) > 1 Or Val(mdrMC_Od("Fotoperiodo")) < 0 Then RevisaError(TipoResultadoRevision.Avisos, 563)
                     If Val(mdrMC_Od("VelocViento")) > 10 Or Val(mdrMC_Od("VelocViento")) < 0 Then RevisaError(TipoResultadoRevision.Avisos, 564)
                     If Val(mdrMC_Od("Isat")) > 10000 Or Val(mdrMC_Od("Isat")) < 0 Then RevisaError(TipoResultadoRevision.ErroresFatales, 565)
                     If Val(mdrMC_Od("Ke")) > 100 Or Val(mdrMC_Od("Ke")) < 0 Then RevisaError(TipoResultadoRevision.ErroresFatales, 566)
@@ -512,6 +509,15 @@ FinRevisaMC_Conducciones:
         Else
             COnducciones = ""
         End If
+    End Function
+
+    ''' <summary>
+    ''' The quality tables key the element by gtCodOrigen or codOrigen, not by CodElemento.
+    ''' </summary>
+    Private Function LeerTablaOrigen(ByVal Tabla As String, ByVal agfCodSIG As Integer, ByVal aOrder As String) As DataTable
+        Dim dt As DataTable = mCL.LeerTabla(Tabla, -1, aOrder)
+        Dim sCampo As String = IIf(dt.Columns.Contains("gtCodOrigen"), "gtCodOrigen", "codOrigen")
+        Return New DataView(dt, sCampo & "=" & agfCodSIG, "", DataViewRowState.CurrentRows).ToTable()
     End Function
 
     ''' <summary>

@@ -97,6 +97,7 @@ Friend Class clsValidaOptiges
                 sMsg += My.Resources.ErrOPnivelesQmin
             End If
         End With
+        If sMsg <> "" Then pInfoErr = TipoResultadoRevision.ErroresFatales
         Return sMsg
 
     End Function
@@ -126,6 +127,7 @@ Friend Class clsValidaOptiges
             End If
 
         End With
+        If sMsg <> "" Then pInfoErr = TipoResultadoRevision.ErroresFatales
         Return sMsg
     End Function
 

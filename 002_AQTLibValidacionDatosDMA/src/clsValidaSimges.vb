@@ -391,7 +391,7 @@ Friend Class clsValidaSimges
             If ll < 110 Or ll > 117 Then Me.RevisaError(TipoResultadoRevision.ErroresFatales, 35)
             '' Chequea en destino embalse, toma o central hidroeléctrica
             ll = Val(mCL.sConsultaBD("select CodTipoElem from TAuxEscElem where CodElemento=" & anDest, True))
-            If ll <> 10 And ll <> 11 And ll <> 12 Then Me.RevisaError(TipoResultadoRevision.ErroresFatales, 27)
+            If ll <> 10 And ll <> 11 And ll <> 12 Then Me.RevisaError(TipoResultadoRevision.ErroresFatales, 28)
 
             '' Chequea el acuífero y punto de control
             compruebaAcuiferoConexion(anOrig, .Item("pAccElemBombeo"), .Item("pParContBombeo"))

@@ -28,7 +28,7 @@ Public Class clsValidador
             Return TipoResultadoRevision.ErrorInterno
         End If
         dtDevuelto = mCL.dtConsultaBD("select * from TAuxEscElem where CodEscenario=" & _
-                    mEscenario & "and CodElemento=" & gfCodSIG, False)
+                    mEscenario & " and CodElemento=" & gfCodSIG, False)
         ' Exactly one TAuxEscElem row is required per scenario and element. No row, or more than
         ' one, is fatal.
         If dtDevuelto.Rows.Count <> 1 Then
@@ -39,6 +39,8 @@ Public Class clsValidador
         ' and SIMRISK add their own sections when enabled.
         If mSimulaOptiges Then
             sTxt = clsOPTIGES.Elemento(gfCodSIG, dtDevuelto.Rows(0))
+            I = clsOPTIGES.pInfoErr
+            If clsSIMGES.pInfoErr > I Then I = clsSIMGES.pInfoErr
         Else
 
             sTxt = clsSIMGES.Elemento(gfCodSIG, dtDevuelto.Rows(0))
@@ -68,7 +70,7 @@ Public Class clsValidador
     ''' Runs only the validator for aModelo, which must be one the scenario enables, because
     ''' validators for other models are Nothing.
     ''' </summary>
-    Public Function Escenario(ByRef aMSG As String, Optional ByVal aModelo As eModelos = eModelos.SimGes) As TipoResultadoRevision 'TComponente
+    Public Function Escenario(Optional ByRef aMSG As String = "", Optional ByVal aModelo As eModelos = eModelos.SimGes) As TipoResultadoRevision 'TComponente
         Dim dtDevuelto As DataTable
         Dim sTxt As String, sTxti As String
         Dim I As TipoResultadoRevision

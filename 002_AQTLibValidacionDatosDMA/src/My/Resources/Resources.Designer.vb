@@ -838,6 +838,18 @@ Namespace My.Resources
             End Get
         End Property
         
+        Friend ReadOnly Property e75() As String
+            Get
+                Return ResourceManager.GetString("e75", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property e78() As String
+            Get
+                Return ResourceManager.GetString("e78", resourceCulture)
+            End Get
+        End Property
+        
         Friend ReadOnly Property e8() As String
             Get
                 Return ResourceManager.GetString("e8", resourceCulture)
