@@ -6,8 +6,8 @@ Imports Xunit
 
 Public Class EscrituraDatosTests
 
-    Private ReadOnly mBD As String = CopiaPlantilla()
-    Private ReadOnly mCarpeta As String = Path.Combine(Path.GetDirectoryName(mBD), "escenario001")
+    Friend ReadOnly mBD As String = CopiaPlantilla()
+    Friend ReadOnly mCarpeta As String = Path.Combine(Path.GetDirectoryName(mBD), "escenario001")
     Private ReadOnly mLatin1 As Encoding = Encoding.GetEncoding(28591)
     Private ReadOnly mMeses() As Integer = {10, 11, 12, 1, 2, 3, 4, 5, 6, 7, 8, 9}
 
@@ -22,7 +22,7 @@ Public Class EscrituraDatosTests
     End Function
 
     ' Inserta una fila en tabla ("Tabla" o "Tabla(columnas)") con los valores como parámetros.
-    Private Sub Inserta(ByVal tabla As String, ByVal ParamArray valores() As Object)
+    Friend Sub Inserta(ByVal tabla As String, ByVal ParamArray valores() As Object)
         Using cn As OleDb.OleDbConnection = Conexion()
             Dim cmd As New OleDb.OleDbCommand("insert into " & tabla & " values (" & String.Join(",", Enumerable.Repeat("?", valores.Length)) & ")", cn)
             For Each v As Object In valores
@@ -45,7 +45,7 @@ Public Class EscrituraDatosTests
     Private Sub Elemento(ByVal cod As Integer, ByVal tipo As Integer, ByVal nombre As String, ByVal origen As Integer, ByVal destino As Integer, ByVal numUser As Integer)
         Inserta("TAuxEscElem", 1, cod, tipo, nombre, origen, destino, numUser)
     End Sub
-    Private Sub Mensual(ByVal cod As Integer, ByVal tipo As Integer, ByVal valor As Func(Of Integer, Double))
+    Friend Sub Mensual(ByVal cod As Integer, ByVal tipo As Integer, ByVal valor As Func(Of Integer, Double))
         For i As Integer = 0 To 11
             Inserta("TAuxMensualMedio", mMeses(i), valor(i), tipo, cod, 1)
         Next
@@ -75,7 +75,7 @@ Public Class EscrituraDatosTests
 
     ' Escenario 1 de dos años desde 1980, aportaciones medias: nudos 1 y 2, embalses (3, 9, 10...), la aportación 4 al embalse,
     ' la conducción 5 del embalse al nudo 1, la demanda 6 con su toma 7 desde el nudo 1 y el retorno 8 al nudo 2; temperatura en GESCAL.
-    Private Sub Escenario(Optional ByVal embalses As Integer = 1)
+    Friend Sub Escenario(Optional ByVal embalses As Integer = 1)
         Inserta("Escenario(NomModelo,NomEscenario,TipoModelo,CodNudoFinal,ArchTopo,PathEscenario,ArchAport,ArchResul,Agnio1,NumAgnios,SimulaGescal," &
                 "DatosAportacionesSimGes,DatosAportacionesGesCal,SimulaSimRisk,DatosAportacionesOptiGes,SimulaOptiges,OTTamOpti,OTNumOpti)",
                 "Título", "Escenario", 1, 0, "esquema.tpa", "escenario001", "simges.apo", "salanupp.tmp", 1980, 2, True, 1, 3, True, 1, False, 1, 2)

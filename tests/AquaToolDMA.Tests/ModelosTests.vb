@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports AQTEscrituraDatos
 Imports AQTLibValidacionDatosDMA
 Imports Xunit
@@ -12,19 +11,11 @@ Imports Xunit
 Public Class ModelosTests
 
     Private ReadOnly mDatos As New EscrituraDatosTests
-    Private ReadOnly mBD As String = CStr(Campo("mBD"))
-    Private ReadOnly mCarpeta As String = CStr(Campo("mCarpeta"))
+    Private ReadOnly mBD As String = mDatos.mBD
+    Private ReadOnly mCarpeta As String = mDatos.mCarpeta
 
     Public Sub New()
-        Llama("Escenario", 1)
-    End Sub
-
-    ' Los ayudantes de EscrituraDatosTests (Escenario, Inserta, Mensual) y sus campos.
-    Private Function Campo(ByVal nombre As String) As Object
-        Return GetType(EscrituraDatosTests).GetField(nombre, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(mDatos)
-    End Function
-    Private Sub Llama(ByVal nombre As String, ByVal ParamArray args() As Object)
-        GetType(EscrituraDatosTests).GetMethod(nombre, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mDatos, args)
+        mDatos.Escenario(1)
     End Sub
     Private Sub Actualiza(ByVal sql As String, ByVal ParamArray valores() As Object)
         Using cn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mBD)
@@ -69,7 +60,7 @@ Public Class ModelosTests
         ' aportación de calidad (temperatura 1001) de la base de datos, escrita por EscrituraGescal en gescal.apo
         Actualiza("update Escenario set DatosAportacionesGesCal=?", 1)
         Actualiza("update Aportacion set FuenteDatosCalidad=?", 1)
-        Llama("Mensual", 4, 1001, New Func(Of Integer, Double)(Function(i) 10 + i))
+        mDatos.Mensual(4, 1001, New Func(Of Integer, Double)(Function(i) 10 + i))
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Coeftes.cal"), Path.Combine(mCarpeta, "coeftes.cal"))
         Using sg As New simges
             Assert.Equal("", sg.EscribeSimges(mBD, 1))
@@ -102,8 +93,8 @@ Public Class ModelosTests
 
     <Fact>
     Public Sub GenesisGeneraLasSeriesQuePideGenesisIni()
-        Llama("Inserta", "TAuxMensualHistor", New Object() {1980, 11, 7.5, 202, 4, 1})
-        Llama("Inserta", "TAuxMensualHistor", New Object() {1980, 12, 8.5, 202, 4, 1})
+        mDatos.Inserta("TAuxMensualHistor", 1980, 11, 7.5, 202, 4, 1)
+        mDatos.Inserta("TAuxMensualHistor", 1980, 12, 8.5, 202, 4, 1)
         Using sr As New Simrisk
             Assert.Equal("", sr.EscribeGenesis(mBD, 1, 1981, 1, 12, 3))
         End Using
