@@ -265,7 +265,7 @@ Namespace AQTDataSetTableAdapters
         Inherits AdaptadorTabla(Of AQTDataSet.AcuifAEPozosDataTable)
 
         Public Sub New()
-            MyBase.New("AcuifAEPozos", "CodEscenario, CodAcu, CODAcElem, x, y, valor")
+            MyBase.New("AcuifAEPozos", "CodEscenario, CodAcu, CODAcElem, x, y, valor", Elemento:="CodAcu")
         End Sub
 
         Public Function GetDataByCodElem(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As AQTDataSet.AcuifAEPozosDataTable
@@ -292,7 +292,7 @@ Namespace AQTDataSetTableAdapters
         Inherits AdaptadorTabla(Of AQTDataSet.TAuxAccElemDataTable)
 
         Public Sub New()
-            MyBase.New("TAuxAccElem", "CodEscenario, CodAcu, CODAcElem, NOMBRE, TipoAE, XG, YG, Lx, Ly")
+            MyBase.New("TAuxAccElem", "CodEscenario, CodAcu, CODAcElem, NOMBRE, TipoAE, XG, YG, Lx, Ly", Elemento:="CodAcu")
         End Sub
 
         Public Function GetDataByCodElem(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As AQTDataSet.TAuxAccElemDataTable
@@ -313,7 +313,7 @@ Namespace AQTDataSetTableAdapters
         Inherits AdaptadorTabla(Of AQTDataSet.TAuxParContDataTable)
 
         Public Sub New()
-            MyBase.New("TAuxParCont", "CodParCont, CodAcu, Nombre, CodEscenario")
+            MyBase.New("TAuxParCont", "CodParCont, CodAcu, Nombre, CodEscenario", Elemento:="CodAcu")
         End Sub
 
         Public Function GetDataListaParamControl(ByVal CodEscenario As Integer) As AQTDataSet.TAuxParContDataTable

@@ -204,7 +204,7 @@ Namespace AQTDataSetTableAdapters
         Inherits AdaptadorTabla(Of AQTDataSet.TauxArchivosDataTable)
 
         Public Sub New()
-            MyBase.New("TAuxArchivos", "CodDato, Columna, Titulo, TipoDato, CodEscenario", "Id")
+            MyBase.New("TAuxArchivos", "CodDato, Columna, Titulo, TipoDato, CodEscenario", "Id", Elemento:="CodDato")
         End Sub
 
         Public Function Insert(ByVal CodDato As Integer?, ByVal Columna As Byte?, ByVal Titulo As String, ByVal TipoDato As Integer?, ByVal CodEscenario As Integer?) As Integer
@@ -383,6 +383,10 @@ Namespace AQTDataSetTableAdapters
         Public Sub New()
             MyBase.New("GisCapas", "CodEscenario, Capa, Shapefile, CampoID, CampoEtiqueta, Grupo, Orden, CodTipoMasa, Color")
         End Sub
+
+        Public Function GetDataBy(ByVal CodEscenario As Integer) As AQTDataSet.GisCapasDataTable
+            Return Seleccion("WHERE CodEscenario = ? ORDER BY Orden", CodEscenario)
+        End Function
     End Class
 
     Public Class GistoSimGesTableAdapter
@@ -391,6 +395,10 @@ Namespace AQTDataSetTableAdapters
         Public Sub New()
             MyBase.New("GistoSimGes", "CodEscenario, Capa, CodElem, Coef1, Coef2, CampoEtiqueta, IdGis", "ID")
         End Sub
+
+        Public Function GetDataBy(ByVal CodEscenario As Integer, ByVal Capa As String) As AQTDataSet.GistoSimGesDataTable
+            Return Seleccion("WHERE CodEscenario = ? AND Capa = ?", CodEscenario, Capa)
+        End Function
     End Class
 
     Public Class TAuxTiposMasasAguaTableAdapter

@@ -8,6 +8,10 @@ Namespace AQTDataSetTableAdapters
                        "ArchResul, MetodoTemp, NumToxicos")
         End Sub
 
+        Public Function GetDataBy(ByVal CodEscenario As Integer) As AQTDataSet.MC_DatosGeneralesDataTable
+            Return Seleccion("WHERE CodEscenario = ?", CodEscenario)
+        End Function
+
         Public Function NuevoEscenario(ByVal CodEscenario As Integer) As Integer
             Return CopiarDesdeEscenario(CodEscenario, 0)
         End Function
@@ -21,6 +25,10 @@ Namespace AQTDataSetTableAdapters
                        "ArchCondCalibr, IndEmbCalibr, ArchEmbCalibr, ArchErr")
         End Sub
 
+        Public Function GetDataBy(ByVal CodEscenario As Integer) As AQTDataSet.MC_ArchivosSimulacionDataTable
+            Return Seleccion("WHERE CodEscenario = ?", CodEscenario)
+        End Function
+
         Public Function NuevoEscenario(ByVal CodEscenario As Integer) As Integer
             Return CopiarDesdeEscenario(CodEscenario, 0)
         End Function
@@ -32,6 +40,10 @@ Namespace AQTDataSetTableAdapters
         Public Sub New()
             MyBase.New("MC_curvasModulacion", "id, NomCurva, oct, nov, dic, ene, feb, mar, abr, may, jun, jul, ago, sep, CodEscenario")
         End Sub
+
+        Public Function GetDataBy(ByVal CodEscenario As Integer) As AQTDataSet.MC_curvasModulacionDataTable
+            Return Seleccion("WHERE CodEscenario = ? ORDER BY id", CodEscenario)
+        End Function
 
         Public Function NuevoEscenario(ByVal CodEscenario As Integer) As Integer
             Return CopiarDesdeEscenario(CodEscenario, 0)
@@ -64,7 +76,7 @@ Namespace AQTDataSetTableAdapters
         Inherits AdaptadorTabla(Of AQTDataSet.MC_ctmt1ordenDataTable)
 
         Public Sub New()
-            MyBase.New("MC_ctmt1orden", "gtCodOrigen, codCtte, ctteDegradacion, velocSediment, CodEscenario")
+            MyBase.New("MC_ctmt1orden", "gtCodOrigen, codCtte, ctteDegradacion, velocSediment, CodEscenario", Elemento:="gtCodOrigen", Contaminante:="codCtte")
         End Sub
 
         Public Function Insert(ByVal gtCodOrigen As Integer, ByVal codCtte As Integer, ByVal ctteDegradacion As Double?, ByVal velocSediment As Double?, _
@@ -80,6 +92,10 @@ Namespace AQTDataSetTableAdapters
             MyBase.New("MC_ctmt1orden", "gtCodOrigen, codCtte, ctteDegradacion, velocSediment, CodEscenario", Claves:="gtCodOrigen, codCtte, CodEscenario")
         End Sub
 
+        Public Function GetDataBy(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As AQTDataSet.MC_ContaminantesArbitrariosDataTable
+            Return Datos(Consulta & " WHERE m.CodEscenario = ? AND m.gtCodOrigen = ?", CodEscenario, CodElemento)
+        End Function
+
         Protected Overrides ReadOnly Property Consulta() As String
             Get
                 Return "SELECT c.NombreContaminante AS Contaminante, m.CodEscenario, m.gtCodOrigen, m.codCtte, m.ctteDegradacion, m.velocSediment " & _
@@ -92,7 +108,7 @@ Namespace AQTDataSetTableAdapters
         Inherits AdaptadorTabla(Of AQTDataSet.MC_TAuxCargaContDifusaDataTable)
 
         Public Sub New()
-            MyBase.New("MC_TAuxCargaContDifusa", "codOrigen, TipoContam, carga, CodEscenario")
+            MyBase.New("MC_TAuxCargaContDifusa", "codOrigen, TipoContam, carga, CodEscenario", Elemento:="codOrigen")
         End Sub
 
         Public Function Insert(ByVal codOrigen As Integer, ByVal TipoContam As Integer, ByVal carga As Double?, ByVal CodEscenario As Integer) As Integer
@@ -107,6 +123,10 @@ Namespace AQTDataSetTableAdapters
             MyBase.New("MC_TAuxCargaContDifusa", "codOrigen, TipoContam, carga, CodEscenario", Claves:="codOrigen, TipoContam, CodEscenario")
         End Sub
 
+        Public Function GetDataBy(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As AQTDataSet.MC_ContaminacionDifusaDataTable
+            Return Datos(Consulta & " WHERE m.CodEscenario = ? AND m.codOrigen = ?", CodEscenario, CodElemento)
+        End Function
+
         Protected Overrides ReadOnly Property Consulta() As String
             Get
                 Return "SELECT c.NombreContaminante AS Contaminante, m.carga, m.CodEscenario, m.codOrigen, m.TipoContam " & _
@@ -119,8 +139,12 @@ Namespace AQTDataSetTableAdapters
         Inherits AdaptadorTabla(Of AQTDataSet.MC_DepuracionDataTable)
 
         Public Sub New()
-            MyBase.New("MC_Depuracion", "codOrigen, TipoContam, concSalida, CodEscenario")
+            MyBase.New("MC_Depuracion", "codOrigen, TipoContam, concSalida, CodEscenario", Elemento:="codOrigen")
         End Sub
+
+        Public Function GetDataBy(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As AQTDataSet.MC_DepuracionDataTable
+            Return Seleccion("WHERE CodEscenario = ? AND codOrigen = ?", CodEscenario, CodElemento)
+        End Function
 
         Public Function Insert(ByVal codOrigen As Integer, ByVal TipoContam As Integer, ByVal concSalida As Double?, ByVal CodEscenario As Integer) As Integer
             Return Insertar(codOrigen, TipoContam, concSalida, CodEscenario)
@@ -131,8 +155,12 @@ Namespace AQTDataSetTableAdapters
         Inherits AdaptadorTabla(Of AQTDataSet.MC_CondInicialDataTable)
 
         Public Sub New()
-            MyBase.New("MC_CondInicial", "CodEscenario, codOrigen, TipoContam, carga1, cargaHipo")
+            MyBase.New("MC_CondInicial", "CodEscenario, codOrigen, TipoContam, carga1, cargaHipo", Elemento:="codOrigen")
         End Sub
+
+        Public Function GetDataBy(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As AQTDataSet.MC_CondInicialDataTable
+            Return Seleccion("WHERE CodEscenario = ? AND codOrigen = ?", CodEscenario, CodElemento)
+        End Function
 
         Public Function Insert(ByVal CodEscenario As Integer, ByVal codOrigen As Integer, ByVal TipoContam As Integer, ByVal carga1 As Double?, _
                                ByVal cargaHipo As Double?) As Integer
@@ -145,8 +173,12 @@ Namespace AQTDataSetTableAdapters
 
         Public Sub New()
             MyBase.New("MC_DGConducciones", "gtCodOrigen, seSimula, resultParciales, dispersion, longitud, difCalculo, FormHidraul, coefHidraul, " & _
-                       "anchoExpHidraul, pteSoCoefHidaul, pteTrExpHidraul, salinInicio, salinFinal, CodEscenario, SimulaContDifusa")
+                       "anchoExpHidraul, pteSoCoefHidaul, pteTrExpHidraul, salinInicio, salinFinal, CodEscenario, SimulaContDifusa", Elemento:="gtCodOrigen")
         End Sub
+
+        Public Function GetDataBy(ByVal CodElemento As Integer, ByVal CodEscenario As Integer) As AQTDataSet.MC_DGConduccionesDataTable
+            Return Seleccion("WHERE gtCodOrigen = ? AND CodEscenario = ?", CodElemento, CodEscenario)
+        End Function
 
         Public Function Insert(ByVal gtCodOrigen As Integer, ByVal seSimula As Byte?, ByVal resultParciales As Boolean?, ByVal dispersion As Double?, _
                                ByVal longitud As Double?, ByVal difCalculo As Double?, ByVal FormHidraul As Byte?, ByVal coefHidraul As Double?, _
@@ -162,8 +194,12 @@ Namespace AQTDataSetTableAdapters
 
         Public Sub New()
             MyBase.New("MC_DGEmbalses", "gtCodOrigen, srEpilimnion, srHipolimnion, resParciales, dispEpiHipo, NumCurvaDisp, fracEpiVIni, fracQentEpi, " & _
-                       "ncQentEpi, fracQsalEpi, ncQsalEpi, valTermoclina, ncTermoclina, CodEscenario, SimulaFlujoSedimentos, intTpoCalculo")
+                       "ncQentEpi, fracQsalEpi, ncQsalEpi, valTermoclina, ncTermoclina, CodEscenario, SimulaFlujoSedimentos, intTpoCalculo", Elemento:="gtCodOrigen")
         End Sub
+
+        Public Function GetDataBy(ByVal CodElemento As Integer, ByVal CodEscenario As Integer) As AQTDataSet.MC_DGEmbalsesDataTable
+            Return Seleccion("WHERE gtCodOrigen = ? AND CodEscenario = ?", CodElemento, CodEscenario)
+        End Function
 
         Public Function Insert(ByVal gtCodOrigen As Integer, ByVal srEpilimnion As Boolean?, ByVal srHipolimnion As Boolean?, ByVal resParciales As Boolean?, _
                                ByVal dispEpiHipo As Double?, ByVal NumCurvaDisp As Integer?, ByVal fracEpiVIni As Double?, ByVal fracQentEpi As Double?, _
@@ -181,8 +217,12 @@ Namespace AQTDataSetTableAdapters
         Public Sub New()
             MyBase.New("MC_OxigenoDisuelto", "gtCodOrigen, ctteReairKA, ctteDegrMatOrgKd, ctteSedimMatOrgVsd, ctteDegrNitOrgKnoa, VelSedimNitOrg, " & _
                        "ctteNitrifAmo, ctteDesnitrif, CtteRespirFito, VelSedimFito, ctteDegrFosOrg, velSedimFosOrg, radiacMedia, ncVariacRadAtm, " & _
-                       "Fotoperiodo, ncVariacFotop, velocViento, ncVariacVelocVto, Isat, Ke, AlfaFit, Kfosf, CodEscenario, ctteCrecimFito")
+                       "Fotoperiodo, ncVariacFotop, velocViento, ncVariacVelocVto, Isat, Ke, AlfaFit, Kfosf, CodEscenario, ctteCrecimFito", Elemento:="gtCodOrigen")
         End Sub
+
+        Public Function GetDataBy(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As AQTDataSet.MC_OxigenoDisueltoDataTable
+            Return Seleccion("WHERE CodEscenario = ? AND gtCodOrigen = ?", CodEscenario, CodElemento)
+        End Function
 
         Public Function Insert(ByVal gtCodOrigen As Integer, ByVal ctteReairKA As Double?, ByVal ctteDegrMatOrgKd As Double?, _
                                ByVal ctteSedimMatOrgVsd As Double?, ByVal ctteDegrNitOrgKnoa As Double?, ByVal VelSedimNitOrg As Double?, _
@@ -203,8 +243,14 @@ Namespace AQTDataSetTableAdapters
 
         Public Sub New()
             MyBase.New("MC_Temperatura", "gtCodOrigen, tempBase, numeroCurva, CoefIntercCalor, EpiHipolimnion, CodEscenario, HSW, HumRel, KeLum, Nub, " & _
-                       "Taire, VelViento, ncHSW, ncHumRel, ncNub, ncTaire, ncVelViento")
+                       "Taire, VelViento, ncHSW, ncHumRel, ncNub, ncTaire, ncVelViento", Elemento:="gtCodOrigen")
         End Sub
+
+        ''' <summary>Capa -1 da la fila del epilimnion, 0 la del hipolimnion y -2 todas las del elemento.</summary>
+        Public Function GetDataBy(ByVal CodEscenario As Integer, ByVal CodElemento As Integer, ByVal Capa As Integer) As AQTDataSet.MC_TemperaturaDataTable
+            If Capa = -2 Then Return Seleccion("WHERE CodEscenario = ? AND gtCodOrigen = ?", CodEscenario, CodElemento)
+            Return Seleccion("WHERE CodEscenario = ? AND gtCodOrigen = ? AND EpiHipolimnion = ?", CodEscenario, CodElemento, CBool(Capa))
+        End Function
 
         Public Function Insert(ByVal gtCodOrigen As Integer, ByVal tempBase As Double?, ByVal numeroCurva As Integer?, ByVal CoefIntercCalor As Double?, _
                                ByVal EpiHipolimnion As Boolean, ByVal CodEscenario As Integer, ByVal HSW As Double?, ByVal HumRel As Double?, _
@@ -231,6 +277,10 @@ Namespace AQTDataSetTableAdapters
             MyBase.New("MCTX_DatosGenerales", "CodEscenario, idCont, Valor, NombreContaminante")
         End Sub
 
+        Public Function GetDataBy(ByVal CodEscenario As Integer) As AQTDataSet.MCTX_DatosGeneralesDataTable
+            Return Seleccion("WHERE CodEscenario = ?", CodEscenario)
+        End Function
+
         ''' <summary>Los sólidos en suspensión del escenario se toman de la plantilla (escenario 0).</summary>
         Public Function InsertarSolidosSuspendidos(ByVal CodEscenario As Integer) As Integer
             Return CopiarDesdeEscenario(CodEscenario, 0)
@@ -241,8 +291,16 @@ Namespace AQTDataSetTableAdapters
         Inherits AdaptadorTabla(Of AQTDataSet.MCTX_ConcentracionesDataTable)
 
         Public Sub New()
-            MyBase.New("MCTX_Concentraciones", "CodEscenario, CodElemento, IdCont, Valor")
+            MyBase.New("MCTX_Concentraciones", "CodEscenario, CodElemento, IdCont, Valor", Contaminante:="IdCont")
         End Sub
+
+        Public Function GetDataBy(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As AQTDataSet.MCTX_ConcentracionesDataTable
+            Return Seleccion("WHERE CodEscenario = ? AND CodElemento = ?", CodEscenario, CodElemento)
+        End Function
+
+        Public Function Insert(ByVal CodEscenario As Integer, ByVal CodElemento As Integer, ByVal IdCont As Integer, ByVal Valor As Double?) As Integer
+            Return Insertar(CodEscenario, CodElemento, IdCont, Valor)
+        End Function
     End Class
 
     Public Class MCTX_SolidosSuspTableAdapter
@@ -251,6 +309,15 @@ Namespace AQTDataSetTableAdapters
         Public Sub New()
             MyBase.New("MCTX_SolidosSusp", "CodEscenario, CodElemento, TxVlcSedim, TxVlcResusp, TxVlcCompac, TXDensSedim, TxPorosSedim, TxAltSedim")
         End Sub
+
+        Public Function GetDataBy(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As AQTDataSet.MCTX_SolidosSuspDataTable
+            Return Seleccion("WHERE CodEscenario = ? AND CodElemento = ?", CodEscenario, CodElemento)
+        End Function
+
+        Public Function Insert(ByVal CodEscenario As Integer, ByVal CodElemento As Integer, ByVal TxVlcSedim As Double?, ByVal TxVlcResusp As Double?, _
+                               ByVal TxVlcCompac As Double?, ByVal TXDensSedim As Double?, ByVal TxPorosSedim As Double?, ByVal TxAltSedim As Double?) As Integer
+            Return Insertar(CodEscenario, CodElemento, TxVlcSedim, TxVlcResusp, TxVlcCompac, TXDensSedim, TxPorosSedim, TxAltSedim)
+        End Function
     End Class
 
     Public Class MCTX_ToxicosTableAdapter
@@ -259,6 +326,16 @@ Namespace AQTDataSetTableAdapters
         Public Sub New()
             MyBase.New("MCTX_Toxicos", "CodEscenario, CodElemento, idCont, CttDegrColAgua, VlcVolatilizacion, VlcDifusion, CttDegrSedimento, ConcInicSedimento")
         End Sub
+
+        Public Function GetDataBy(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As AQTDataSet.MCTX_ToxicosDataTable
+            Return Seleccion("WHERE CodEscenario = ? AND CodElemento = ?", CodEscenario, CodElemento)
+        End Function
+
+        Public Function Insert(ByVal CodEscenario As Integer, ByVal CodElemento As Integer, ByVal idCont As Integer, ByVal CttDegrColAgua As Double?, _
+                               ByVal VlcVolatilizacion As Double?, ByVal VlcDifusion As Double?, ByVal CttDegrSedimento As Double?, _
+                               ByVal ConcInicSedimento As Double?) As Integer
+            Return Insertar(CodEscenario, CodElemento, idCont, CttDegrColAgua, VlcVolatilizacion, VlcDifusion, CttDegrSedimento, ConcInicSedimento)
+        End Function
     End Class
 
 End Namespace

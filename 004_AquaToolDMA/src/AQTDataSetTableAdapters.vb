@@ -13,16 +13,23 @@ Namespace AQTDataSetTableAdapters
         Private ReadOnly mColumnas As String
         Private ReadOnly mAuto As String
         Private ReadOnly mClaves As String
+        Private ReadOnly mElemento As String
+        Private ReadOnly mContaminante As String
         Private mConnection As OleDb.OleDbConnection
 
         ''' <param name="Columnas">Columnas que se escriben, en el orden de Insert.</param>
         ''' <param name="Auto">Columna autonumérica: se lee pero no se escribe ni se copia.</param>
         ''' <param name="Claves">Claves de Update; por defecto la clave primaria de la tabla más CodEscenario.</param>
-        Protected Sub New(ByVal Tabla As String, ByVal Columnas As String, Optional ByVal Auto As String = Nothing, Optional ByVal Claves As String = Nothing)
+        ''' <param name="Elemento">Columna del código del elemento, la que filtra BorrarElemento.</param>
+        ''' <param name="Contaminante">Columna del código del contaminante, la que filtra BorrarContaminante.</param>
+        Protected Sub New(ByVal Tabla As String, ByVal Columnas As String, Optional ByVal Auto As String = Nothing, Optional ByVal Claves As String = Nothing, _
+                          Optional ByVal Elemento As String = "CodElemento", Optional ByVal Contaminante As String = "TipoContam")
             mTabla = Tabla
             mColumnas = Columnas
             mAuto = Auto
             mClaves = Claves
+            mElemento = Elemento
+            mContaminante = Contaminante
             ClearBeforeFill = True
         End Sub
 
@@ -106,6 +113,18 @@ Namespace AQTDataSetTableAdapters
             Dim origenes = Partir(mColumnas).Select(Function(c) If(String.Equals(c, "CodEscenario", StringComparison.OrdinalIgnoreCase), "?", c))
             Return Ejecutar("INSERT INTO " & mTabla & " (" & mColumnas & ") SELECT " & String.Join(", ", origenes) & _
                             " FROM " & mTabla & " WHERE CodEscenario = ?", nuevo, origen)
+        End Function
+
+        Public Function BorrarEscenario(ByVal CodEscenario As Integer) As Integer
+            Return Ejecutar("DELETE FROM " & mTabla & " WHERE CodEscenario = ?", CodEscenario)
+        End Function
+
+        Public Function BorrarElemento(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As Integer
+            Return Ejecutar("DELETE FROM " & mTabla & " WHERE CodEscenario = ? AND " & mElemento & " = ?", CodEscenario, CodElemento)
+        End Function
+
+        Public Function BorrarContaminante(ByVal CodEscenario As Integer, ByVal IdCont As Integer) As Integer
+            Return Ejecutar("DELETE FROM " & mTabla & " WHERE CodEscenario = ? AND " & mContaminante & " = ?", CodEscenario, IdCont)
         End Function
 
         Protected Function Insertar(ByVal ParamArray valores() As Object) As Integer

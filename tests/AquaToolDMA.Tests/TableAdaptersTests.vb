@@ -104,4 +104,28 @@ Public Class TableAdaptersTests
         Assert.Null(tabla.GetChanges())
     End Sub
 
+    ' BorrarElemento filtra en cada tabla por su columna del elemento (CodAcu, CodDato, codOrigen, CodElemento) y deja los demás elementos.
+    <Fact>
+    Public Sub BorrarElementoQuitaSoloLasFilasDelElementoEnCadaTabla()
+        Dim acciones As TAuxAccElemTableAdapter = Conecta(New TAuxAccElemTableAdapter)
+        Dim archivos As TauxArchivosTableAdapter = Conecta(New TauxArchivosTableAdapter)
+        Dim difusa As MC_TAuxCargaContDifusaTableAdapter = Conecta(New MC_TAuxCargaContDifusaTableAdapter)
+        Dim medio As TAuxMensualMedioTableAdapter = Conecta(New TAuxMensualMedioTableAdapter)
+        For Each elemento As Integer In {7, 8}
+            acciones.Insert(1, elemento, 1, "Acción", 0, 0, 0, 0, 0)
+            archivos.Insert(elemento, 1, "Serie", 202, 1)
+            difusa.Insert(elemento, 1, 0.5, 1)
+            medio.Insert(10, 1, 101, elemento, 1)
+        Next
+
+        For Each adaptador As Object In New Object() {acciones, archivos, difusa, medio}
+            adaptador.BorrarElemento(1, 7)
+        Next
+
+        Assert.Equal({8}, acciones.GetData().Where(Function(f) f.CodEscenario = 1).Select(Function(f) f.CodAcu))
+        Assert.Equal({8}, archivos.GetData().Where(Function(f) f.CodEscenario = 1).Select(Function(f) f.CodDato))
+        Assert.Equal({8}, difusa.GetData().Where(Function(f) f.CodEscenario = 1).Select(Function(f) f.codOrigen))
+        Assert.Equal({8}, medio.GetData().Where(Function(f) f.CodEscenario = 1).Select(Function(f) f.CodElemento))
+    End Sub
+
 End Class
