@@ -145,7 +145,7 @@ Public Class EscrituraDatosTests
             ' Como AquaToolDMA al arrancar y al registrar: aqt.usl del programa y los datos tecleados en aqt.lic.
             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "aqt.usl"), usl)
             File.WriteAllText(lic, "Usuario de prueba" & vbCrLf & "12345678Z" & vbCrLf & "prueba@ejemplo.es" & vbCrLf & "123456")
-            Dim licencia As New Licencia
+            Dim licencia As New AQTEscrituraDatos.Licencia
             Assert.False(licencia.Ver())
             Assert.Contains("SIMGES: No encuentra la licencia.", licencia.Info)
             Dim limites As String = licencia.verLimites()
