@@ -52,6 +52,7 @@ Partial Public Class Main
                 AqtData.UpdateIndicadoresAlarma(IndicadoresAlarmasAux)
                 AqtData.UpdateIndicadoresElementos(ReglasOperacionEditar.ElementosCalculo)
                 AqtData.UpdateIndicadoresCurvas(ReglasOperacionEditar.Curvas)
+                Cod = NewRowAlarmas.CodElemento
             End If
             ' The new-rule dialog is disposed whether it was accepted or cancelled.
             ReglasOperacionEditar.Dispose()
@@ -69,7 +70,7 @@ Partial Public Class Main
                 AqtData.UpdateIndicadoresCurvas(ReglasOperacion.Curvas)
             End If
         End If
-
+        Return Cod
     End Function
 
 

@@ -1,0 +1,217 @@
+Imports System.IO
+Imports System.Reflection
+Imports Xunit
+
+''' <summary>
+''' Los trabajos de proyecto del programa a través de la ventana principal por defecto, la misma que
+''' Data alcanza como Main: proyecto nuevo, elementos, escenarios, guardar y descartar.
+''' </summary>
+Public Class ProgramaTests
+    Implements IDisposable
+
+    Private Shared ReadOnly Privado As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.Static
+
+    Private Shared Function Principal() As Main
+        Dim formularios As Object = GetType(Main).Assembly.GetType("AquaToolDMA.My.MyProject").GetProperty("Forms", Privado).GetValue(Nothing)
+        Return CType(formularios.GetType().GetProperty("Main").GetValue(formularios), Main)
+    End Function
+
+    Private Shared ReadOnly Property AqtData As Data
+        Get
+            Return Principal.AqtData
+        End Get
+    End Property
+
+    Private Shared Function Llama(ByVal metodo As String, ByVal ParamArray args() As Object) As Object
+        Return GetType(Main).GetMethod(metodo, Privado).Invoke(Principal, args)
+    End Function
+
+    Private Shared Function Cuenta(ByVal bda As String, ByVal sql As String, ByVal ParamArray valores() As Object) As Integer
+        Using cn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & bda)
+            cn.Open()
+            Dim com As New OleDb.OleDbCommand(sql, cn)
+            For Each v As Object In valores
+                com.Parameters.AddWithValue("?", v)
+            Next
+            Return CInt(com.ExecuteScalar())
+        End Using
+    End Function
+
+    ' Respuestas a los diálogos modales en cuanto aparecen: la de los mensajes, la del editor de
+    ' elemento y la del tipo de acuífero (radio r1..r8); el escenario a eliminar se elige por código.
+    Private mRespuestaMensaje As DialogResult = DialogResult.Yes
+    Private mRespuestaEditor As DialogResult = DialogResult.OK
+    Private mRadioAcuifero As String = "r1"
+    Private mEscenarioAEliminar As Integer
+    Private ReadOnly mMensajes As New List(Of String)
+
+    Private Sub Responde(ByVal sender As Object, ByVal e As EventArgs)
+        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList
+            If Not frm.Visible OrElse Not frm.Modal Then Continue For
+            If frm.GetType().Name = "MessageBoxForm" Then
+                mMensajes.Add(frm.Text)
+                frm.DialogResult = mRespuestaMensaje
+            ElseIf TypeOf frm Is AcuiferosTipos Then
+                CType(frm.Controls.Find(mRadioAcuifero, True)(0), RadioButton).Checked = True
+                CType(frm.Controls.Find("Button1", True)(0), Button).PerformClick()
+            ElseIf TypeOf frm Is SeleccionarEscenario Then
+                Dim dg As DataGridView = CType(frm.Controls.Find("dgEscenario", True)(0), DataGridView)
+                dg.CurrentCell = dg.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.DataBoundItem("CodEscenario")) = mEscenarioAEliminar).Cells(0)
+                CType(frm.Controls.Find("btnEliminar", True)(0), Button).PerformClick()
+            Else
+                frm.DialogResult = mRespuestaEditor
+            End If
+        Next
+    End Sub
+
+    Public Sub New()
+        AddHandler Application.Idle, AddressOf Responde
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        AqtData.SinCambios = True
+        AqtData.CerrarProyecto(MsgBoxStyle.YesNo)
+        RemoveHandler Application.Idle, AddressOf Responde
+    End Sub
+
+    ' Como Main.NuevoProyecto con la plantilla: primer escenario, su carpeta, las ventanas y el proyecto abierto.
+    Private Function NuevoProyecto() As String
+        Dim bda As String = CopiaPlantilla()
+        Dim esc As AQTDataSet.EscenarioRow = AqtData.PrimerEscenario(bda)
+        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(bda), esc.PathEscenario))
+        Llama("InicializarForms")
+        Assert.True(AqtData.AbrirProyecto(bda, 0))
+        Llama("MostrarVentanas")
+        Return bda
+    End Function
+
+    Private Sub NuevoElemento(ByVal tipo As Integer, ByVal cod As Integer, Optional ByVal ori As Integer = 0, Optional ByVal des As Integer = 0)
+        Llama("ch_NuevoElemento", tipo, cod, "Elemento " & cod, ori, des, cod)
+    End Sub
+
+    <Fact>
+    Public Sub UnProyectoNuevoAbreSuPrimerEscenario()
+        Dim bda As String = NuevoProyecto()
+
+        Assert.Equal({1, 1}, {AqtData.praCodEscenario, AqtData.praNumEscenarios})
+        Assert.Equal(Path.Combine(Path.GetDirectoryName(bda), "escenario001", "esquema.tpa"), AqtData.praTopologia.Replace("\", "/"))
+        Assert.True(File.Exists(bda & ".bak"))
+        Assert.Equal(1, Cuenta(bda, "SELECT COUNT(*) FROM ArchivosSimulacion WHERE CodEscenario=1"))
+        ' El mismo proyecto no se abre dos veces.
+        Assert.False(AqtData.AbrirProyecto(bda, -1))
+        Assert.Single(mMensajes)
+    End Sub
+
+    <Fact>
+    Public Sub CadaTipoDeElementoCreaSusFilas()
+        Dim bda As String = NuevoProyecto()
+        Dim cod As Integer = 0
+        Dim crea = Sub(dibujado As Integer, guardado As Integer, tabla As String)
+                       cod += 1
+                       NuevoElemento(dibujado, cod, 1, 2)
+                       Assert.Equal(1, Cuenta(bda, "SELECT COUNT(*) FROM TAuxEscElem WHERE CodEscenario=1 AND CodElemento=? AND CodTipoElem=?", cod, guardado))
+                       If tabla <> "" Then Assert.Equal(1, Cuenta(bda, "SELECT COUNT(*) FROM " & tabla & " WHERE CodEscenario=1 AND CodElemento=?", cod))
+                   End Sub
+        ' Los acuíferos van primero (la conducción tipo 3 pide uno); su tipo sale del diálogo de tipos, r1..r8.
+        Dim acuiferos() As Integer = {110, 112, 113, 111, 117, 114, 115, 116}
+        For r As Integer = 1 To 8
+            mRadioAcuifero = "r" & r
+            crea(110, acuiferos(r - 1), "Acuiferos")
+        Next
+        For Each t As Tuple(Of Integer, String) In {Tuple.Create(10, ""), Tuple.Create(12, "Embalses"), Tuple.Create(20, "Aportacion"),
+                Tuple.Create(30, "DemandaCons"), Tuple.Create(40, "TomaDemanda"), Tuple.Create(50, "Conducciones"), Tuple.Create(51, "Conducciones"),
+                Tuple.Create(52, "Conducciones"), Tuple.Create(60, "BombeosAdic"), Tuple.Create(70, "RecargaArtif"), Tuple.Create(80, "CentralHidro"),
+                Tuple.Create(90, "")}
+            crea(t.Item1, t.Item1, t.Item2)
+        Next
+        Assert.False(AqtData.SinCambios)
+    End Sub
+
+    <Fact>
+    Public Sub BorrarUnElementoQuitaSusFilasYCancelarSuEditorNoLoCrea()
+        Dim bda As String = NuevoProyecto()
+        NuevoElemento(10, 1)
+        NuevoElemento(12, 2)
+        Assert.True(Cuenta(bda, "SELECT COUNT(*) FROM TAuxMensualMedio WHERE CodElemento=2") > 0)
+
+        Llama("chVisor_PeticionBorrado", 2, 12)
+        For Each tabla As String In {"TAuxEscElem", "Embalses", "TAuxGeomEmb", "TAuxMensualMedio"}
+            Assert.Equal(0, Cuenta(bda, "SELECT COUNT(*) FROM " & tabla & " WHERE CodElemento=2"))
+        Next
+        Assert.Equal(1, Cuenta(bda, "SELECT COUNT(*) FROM TAuxEscElem WHERE CodElemento=1"))
+
+        mRespuestaEditor = DialogResult.Cancel
+        NuevoElemento(30, 3)
+        Assert.Equal(0, Cuenta(bda, "SELECT COUNT(*) FROM TAuxEscElem WHERE CodElemento=3"))
+        Assert.Equal(0, Cuenta(bda, "SELECT COUNT(*) FROM DemandaCons WHERE CodElemento=3"))
+    End Sub
+
+    <Fact>
+    Public Sub UnaReglaDeOperacionNuevaDevuelveSuCodigo()
+        Dim bda As String = NuevoProyecto()
+        Assert.Equal(1, Principal.MostrarIndicadores(True))
+        Assert.Equal(2, Principal.MostrarIndicadores(True))
+        mRespuestaEditor = DialogResult.Cancel
+        Assert.Equal(-1, Principal.MostrarIndicadores(True))
+        Assert.Equal(2, Cuenta(bda, "SELECT COUNT(*) FROM IndicAlarma WHERE CodEscenario=1"))
+    End Sub
+
+    <Fact>
+    Public Sub UnEscenarioSeCopiaConSusElementosYSeElimina()
+        Dim bda As String = NuevoProyecto()
+        NuevoElemento(10, 1)
+        NuevoElemento(12, 2)
+        ' La carpeta escenario2 ya existe: la copia toma la siguiente libre.
+        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(bda), "escenario2"))
+
+        Dim copia As AQTDataSet.EscenarioRow = AqtData.CrearDesdeEscenario(bda, AqtData.DameEscenarioActual())
+
+        Assert.Equal(2, copia.CodEscenario)
+        Assert.Equal("escenario002-1\", copia.PathEscenario)
+        Assert.Equal("2 - Escenario", copia.NomEscenario)
+        Assert.Equal(2, Cuenta(bda, "SELECT COUNT(*) FROM TAuxEscElem WHERE CodEscenario=2"))
+        Assert.Equal(1, Cuenta(bda, "SELECT COUNT(*) FROM Embalses WHERE CodEscenario=2 AND CodElemento=2"))
+
+        mEscenarioAEliminar = 2
+        AqtData.EliminarEscenario()
+
+        Assert.Equal(0, Cuenta(bda, "SELECT COUNT(*) FROM Escenario WHERE CodEscenario=2"))
+        For Each tabla As String In {"TAuxEscElem", "Embalses", "TAuxMensualMedio", "ArchivosSimulacion"}
+            Assert.Equal(0, Cuenta(bda, "SELECT COUNT(*) FROM " & tabla & " WHERE CodEscenario=2"))
+        Next
+        Assert.Equal(2, Cuenta(bda, "SELECT COUNT(*) FROM TAuxEscElem WHERE CodEscenario=1"))
+    End Sub
+
+    <Fact>
+    Public Sub CerrarGuardaODescartaLosCambiosDesdeLaUltimaCopia()
+        Dim bda As String = NuevoProyecto()
+        NuevoElemento(10, 1)
+        Llama("SaveToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+        Assert.True(AqtData.SinCambios)
+        NuevoElemento(10, 2)
+
+        ' Cancelar deja el proyecto abierto y sin tocar.
+        mRespuestaMensaje = DialogResult.Cancel
+        Assert.False(AqtData.CerrarProyecto(MsgBoxStyle.YesNoCancel))
+        Assert.Equal(bda, AqtData.praBaseDatos)
+
+        ' No: vuelve a la copia .bak del último guardado, que se borra.
+        mRespuestaMensaje = DialogResult.No
+        Assert.True(AqtData.CerrarProyecto(MsgBoxStyle.YesNo))
+        Assert.Equal({1, 0}, {Cuenta(bda, "SELECT COUNT(*) FROM TAuxEscElem WHERE CodElemento=1"), Cuenta(bda, "SELECT COUNT(*) FROM TAuxEscElem WHERE CodElemento=2")})
+        Assert.False(File.Exists(bda & ".bak"))
+        Assert.Equal("", AqtData.praBaseDatos)
+
+        ' Sí: se guarda el esquema y los cambios quedan.
+        Llama("InicializarForms")
+        Assert.True(AqtData.AbrirProyecto(bda, -1))
+        Llama("MostrarVentanas")
+        NuevoElemento(10, 2)
+        mRespuestaMensaje = DialogResult.Yes
+        Assert.True(AqtData.CerrarProyecto(MsgBoxStyle.YesNo))
+        Assert.Equal(1, Cuenta(bda, "SELECT COUNT(*) FROM TAuxEscElem WHERE CodElemento=2"))
+        Assert.False(File.Exists(bda & ".bak"))
+        Assert.Equal(3, mMensajes.Count)
+    End Sub
+
+End Class
