@@ -98,11 +98,11 @@ Namespace AQTDataSetTableAdapters
         End Function
 
         Public Function NudoOrigen(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As Integer?
-            Return Entero(Escalar("SELECT NudoOrigen FROM TAuxEscElem WHERE CodEscenario = ? AND CodElemento = ?", CodEscenario, CodElemento))
+            Return Entero(Escalar("SELECT COUNT(*) FROM TAuxEscElem WHERE CodEscenario = ? AND NudoOrigen = ?", CodEscenario, CodElemento))
         End Function
 
         Public Function NudoDestino(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As Integer?
-            Return Entero(Escalar("SELECT NudoDestino FROM TAuxEscElem WHERE CodEscenario = ? AND CodElemento = ?", CodEscenario, CodElemento))
+            Return Entero(Escalar("SELECT COUNT(*) FROM TAuxEscElem WHERE CodEscenario = ? AND NudoDestino = ?", CodEscenario, CodElemento))
         End Function
 
         Public Function TipoElemento(ByVal CodEscenario As Integer, ByVal CodElemento As Object) As Integer?

@@ -99,9 +99,10 @@ Namespace AxSolvaNix
                 Boton("Aportación", 20), _
                 Grupo("Conducción", Item("Tipo 1", 50), Item("Tipo 2", 51), Item("Tipo 3", 52), Item("Tipo 4", 53), Item("Tipo 5", 54)), _
                 Boton("Toma", 40), Boton("Retorno", 90), Boton("Bombeo", 60), Boton("Recarga", 70), Boton("Central", 80)})
+            Paleta.ShowItemToolTips = False
             Controls.Add(Paleta)
-            MenuContextual.Items.Add("Adjuntar archivo...", Nothing, Sub() RaiseEvent AdjuntarArchivo(Me, New __Esquema_AdjuntarArchivoEvent(CodigoElemento)))
-            MenuContextual.Items.Add("Ver archivo adjunto", Nothing, Sub() RaiseEvent AdjuntarVer(Me, New __Esquema_AdjuntarVerEvent(CodigoElemento)))
+            MenuContextual.Items.Add("Adjuntar archivo...", Nothing, Sub() Lanza(Sub() RaiseEvent AdjuntarArchivo(Me, New __Esquema_AdjuntarArchivoEvent(CodigoElemento))))
+            MenuContextual.Items.Add("Ver archivo adjunto", Nothing, Sub() Lanza(Sub() RaiseEvent AdjuntarVer(Me, New __Esquema_AdjuntarVerEvent(CodigoElemento))))
         End Sub
 
         Private Function Boton(ByVal texto As String, ByVal tipo As Integer) As ToolStripItem
@@ -448,8 +449,11 @@ Namespace AxSolvaNix
                     For Each cs As Integer In {el.ConecSec1, el.ConecSec2}
                         Dim d As Elemento = If(cs = -1, Nothing, Busca(cs))
                         If d IsNot Nothing Then
-                            g.DrawLine(Discontinua, APantalla(el.Pos), APantalla(d.Pos))
-                            Flecha(g, Color.DimGray, APantalla(el.Pos), APantalla(d.Pos))
+                            ' arqueada, para que no quede tapada por un enlace entre los mismos elementos
+                            Dim a As PointF = APantalla(el.Pos), b As PointF = APantalla(d.Pos)
+                            Dim c As New PointF((a.X + b.X) / 2 + (b.Y - a.Y) / 5, (a.Y + b.Y) / 2 - (b.X - a.X) / 5)
+                            g.DrawBezier(Discontinua, a, c, c, b)
+                            Flecha(g, Color.DimGray, c, b)
                         End If
                     Next
                 Next
@@ -541,7 +545,7 @@ Namespace AxSolvaNix
             Elementos.Add(el)
             Actual = el
             Invalidate()
-            RaiseEvent CreacionNuevoElemento(Me, New __Esquema_CreacionNuevoElementoEvent(CStr(tipo), ini, fin))
+            Lanza(Sub() RaiseEvent CreacionNuevoElemento(Me, New __Esquema_CreacionNuevoElementoEvent(CStr(tipo), ini, fin)))
         End Sub
 
         Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
@@ -574,20 +578,29 @@ Namespace AxSolvaNix
             If el IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso EnlPuntos Is Nothing Then
                 Actual = el
                 Invalidate()
-                RaiseEvent EditarElemento(Me, New __Esquema_EditarElementoEvent(el.Cod))
+                Lanza(Sub() RaiseEvent EditarElemento(Me, New __Esquema_EditarElementoEvent(el.Cod)))
             End If
         End Sub
 
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If e.KeyCode = Keys.Delete AndAlso Actual IsNot Nothing Then
-                RaiseEvent PeticionBorrado(Me, New __Esquema_PeticionBorradoEvent(Actual.Cod))
+                Lanza(Sub() RaiseEvent PeticionBorrado(Me, New __Esquema_PeticionBorradoEvent(Actual.Cod)))
             ElseIf e.KeyCode = Keys.Escape Then
                 EnlPuntos = Nothing
                 Invalidate()
             End If
         End Sub
 #End Region
+
+        ' Como en el control ActiveX, la excepción de quien atiende un evento no vuelve al control: se anota en la salida de errores
+        Private Sub Lanza(ByVal evento As Action)
+            Try
+                evento()
+            Catch ex As Exception
+                Console.Error.WriteLine(ex)
+            End Try
+        End Sub
 
         Private Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
