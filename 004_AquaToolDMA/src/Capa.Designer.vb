@@ -226,7 +226,6 @@ Partial Class Capa
         resources.ApplyResources(Me.cmbGrupo, "cmbGrupo")
         Me.cmbGrupo.BackgroundImage = Nothing
         Me.cmbGrupo.CausesValidation = False
-        Me.cmbGrupo.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.GisCapasBindingSource, "Grupo", True))
         Me.cmbGrupo.Font = Nothing
         Me.cmbGrupo.FormattingEnabled = True
         Me.cmbGrupo.Name = "cmbGrupo"

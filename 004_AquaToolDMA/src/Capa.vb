@@ -18,6 +18,10 @@ Public Class Capa
         m_GisCapa.CodEscenario = Main.AqtData.praCodEscenario
         m_GisCapa.Shapefile = m_Shapefile
         m_GisCapa.Grupo = m_Grupo
+        m_GisCapa.Capa = ""
+        m_GisCapa.CampoID = CampoID.Text
+        m_GisCapa.CampoEtiqueta = CampoEtiqueta.Text
+        m_GisCapa.CodTipoMasa = 0
         GisCapasBindingSource.DataSource = m_GisCapa
         cmbGrupo.DataSource = m_GisGrupos
         TAuxTiposMasasAguaBindingSource.DataSource = Main.AqtData.DameGisTiposMasasAguas

@@ -45,8 +45,6 @@ Public Class Gis2Simges
         ElemGis.DataSource = Nothing
 
         m_GistoSimges = Main.AqtData.DameGis2SimGes(m_Capa)
-        GistoSimGesBindingSource.DataSource = m_GistoSimges
-        dGrid.DataSource = GistoSimGesBindingSource
 
         'Combo de selección del elemento Gis
         'Pasamos los elementos del DBF, ordenamos por el campo etiqueta
@@ -90,12 +88,22 @@ Public Class Gis2Simges
                 End Try
             Next
         End If
+        GistoSimGesBindingSource.DataSource = m_GistoSimges
+        dGrid.DataSource = GistoSimGesBindingSource
 
     End Sub
 
     Private Sub dGrid_DataError(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) _
             Handles dGrid.DataError
+        ' Mono parses the element's display text instead of its code: the chosen code is set here
+        If dGrid.Columns(e.ColumnIndex) Is Elem AndAlso TypeOf dGrid.EditingControl Is ComboBox Then
+            If CType(dGrid.EditingControl, ComboBox).SelectedValue IsNot Nothing Then
+                dGrid.CurrentCell.Value = CType(dGrid.EditingControl, ComboBox).SelectedValue
+                dGrid.CancelEdit()
+                Exit Sub
+            End If
+        End If
         MsgBox(e.Exception.Message)
     End Sub
 

@@ -68,7 +68,7 @@ Partial Public Class Masas
         ' Reapplies the current layer's colors, which drops any per-shape highlight before a tool
         ' runs.
         AxMap1.set_ShapeLayerFillColor(m_Handle, RGB(AxMap1.get_ShapeLayerFillColor(m_Handle).R, AxMap1.get_ShapeLayerFillColor(m_Handle).G, AxMap1.get_ShapeLayerFillColor(m_Handle).B))
-        AxMap1.set_ShapeLayerLineColor(m_Handle, RGB(AxMap1.get_ShapeLayerLineColor(m_Handle).R, AxMap1.get_ShapeLayerLineColor(m_Handle).G, AxMap1.get_ShapeLayerFillColor(m_Handle).B))
+        AxMap1.set_ShapeLayerLineColor(m_Handle, RGB(AxMap1.get_ShapeLayerLineColor(m_Handle).R, AxMap1.get_ShapeLayerLineColor(m_Handle).G, AxMap1.get_ShapeLayerLineColor(m_Handle).B))
         Select Case Tool
             Case "Add"
                 AddLayer()
@@ -144,7 +144,7 @@ Partial Public Class Masas
 
         Dim Pos As Integer
         AxMap1.set_ShapeLayerFillColor(m_Handle, RGB(AxMap1.get_ShapeLayerFillColor(m_Handle).R, AxMap1.get_ShapeLayerFillColor(m_Handle).G, AxMap1.get_ShapeLayerFillColor(m_Handle).B))
-        AxMap1.set_ShapeLayerLineColor(m_Handle, RGB(AxMap1.get_ShapeLayerLineColor(m_Handle).R, AxMap1.get_ShapeLayerLineColor(m_Handle).G, AxMap1.get_ShapeLayerFillColor(m_Handle).B))
+        AxMap1.set_ShapeLayerLineColor(m_Handle, RGB(AxMap1.get_ShapeLayerLineColor(m_Handle).R, AxMap1.get_ShapeLayerLineColor(m_Handle).G, AxMap1.get_ShapeLayerLineColor(m_Handle).B))
         Select Case Tool
 
             Case "MoveGroupDown"
@@ -394,9 +394,7 @@ Partial Public Class Masas
 
             Try
                 iRetFields = m_shapefile.NumFields
-                ' ReDim takes an upper bound, so the array has NumFields + 1 slots and the last
-                ' one stays Nothing.
-                ReDim asNomCampos(iRetFields)
+                ReDim asNomCampos(iRetFields - 1)
                 For iField = 0 To iRetFields - 1
                     asNomCampos(iField) = m_shapefile.Field(iField).Name
                 Next iField
@@ -551,7 +549,7 @@ Partial Public Class Masas
             Else
 
                 AxMap1.set_ShapeLayerFillColor(lHandle, RGB(AxMap1.get_ShapeLayerFillColor(lHandle).R, AxMap1.get_ShapeLayerFillColor(lHandle).G, AxMap1.get_ShapeLayerFillColor(lHandle).B))
-                AxMap1.set_ShapeLayerLineColor(lHandle, RGB(AxMap1.get_ShapeLayerLineColor(lHandle).R, AxMap1.get_ShapeLayerLineColor(lHandle).G, AxMap1.get_ShapeLayerFillColor(lHandle).B))
+                AxMap1.set_ShapeLayerLineColor(lHandle, RGB(AxMap1.get_ShapeLayerLineColor(lHandle).R, AxMap1.get_ShapeLayerLineColor(lHandle).G, AxMap1.get_ShapeLayerLineColor(lHandle).B))
                 ToolTip1.RemoveAll()
                 ' Clearing GisElem means a following double-click on empty map finds no element.
                 GisElem = ""
@@ -843,7 +841,7 @@ ErrHandler:
 
     Friend Sub SelecElems(ByVal Capa As String, ByVal rows As System.Array)
         AxMap1.set_ShapeLayerFillColor(m_Handle, RGB(AxMap1.get_ShapeLayerFillColor(m_Handle).R, AxMap1.get_ShapeLayerFillColor(m_Handle).G, AxMap1.get_ShapeLayerFillColor(m_Handle).B))
-        AxMap1.set_ShapeLayerLineColor(m_Handle, RGB(AxMap1.get_ShapeLayerLineColor(m_Handle).R, AxMap1.get_ShapeLayerLineColor(m_Handle).G, AxMap1.get_ShapeLayerFillColor(m_Handle).B))
+        AxMap1.set_ShapeLayerLineColor(m_Handle, RGB(AxMap1.get_ShapeLayerLineColor(m_Handle).R, AxMap1.get_ShapeLayerLineColor(m_Handle).G, AxMap1.get_ShapeLayerLineColor(m_Handle).B))
 
         Dim lIndex As Integer
         Dim lHandle As Long

@@ -108,6 +108,7 @@ Namespace AxMapWinGIS
                 c.RellenoForma(i) = c.Relleno
             Next
             Invalidate()
+            If m_Map.Leyenda IsNot Nothing Then m_Map.Leyenda.Invalidate()
         End Sub
 
         Public Sub set_ShapeLayerLineColor(ByVal LayerHandle As Integer, ByVal newValue As UInteger)
@@ -118,6 +119,7 @@ Namespace AxMapWinGIS
                 c.LineaForma(i) = c.Linea
             Next
             Invalidate()
+            If m_Map.Leyenda IsNot Nothing Then m_Map.Leyenda.Invalidate()
         End Sub
 
         Public Function get_ShapeLayerFillColor(ByVal LayerHandle As Integer) As Color

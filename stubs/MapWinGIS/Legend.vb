@@ -235,7 +235,7 @@ Namespace LegendControl
         Private m_Layers As Layers
         Private m_SelectedLayer As Integer = -1
         Private Arrastrada As Integer = -1
-        Public Property Map As MapWinGIS.Map
+        Private m_Map As MapWinGIS.Map
         Public Property SelectedColor As Color = Color.FromArgb(240, 240, 240)
 
         Public Sub New()
@@ -243,6 +243,16 @@ Namespace LegendControl
             m_Groups = New Groups(Me)
             m_Layers = New Layers(Me)
         End Sub
+
+        Public Property Map As MapWinGIS.Map
+            Get
+                Return m_Map
+            End Get
+            Set(ByVal value As MapWinGIS.Map)
+                m_Map = value
+                If m_Map IsNot Nothing Then m_Map.Leyenda = Me
+            End Set
+        End Property
 
         Public ReadOnly Property Groups As Groups
             Get

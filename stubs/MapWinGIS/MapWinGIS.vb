@@ -197,6 +197,8 @@ Namespace MapWinGIS
 
         Friend Capas As New List(Of Capa)
         Private m_Control As AxMapWinGIS.AxMap
+        ' The legend bound to this map, repainted when a layer colour changes
+        Friend Leyenda As Control
 
         Friend Sub New(ByVal control As AxMapWinGIS.AxMap)
             m_Control = control
