@@ -7,6 +7,7 @@ Public Class DatosRestriccionSimRisk
     Public Property GruposIso() As AQTDataSet.RK_IsopDataTable
         Set(ByVal value As AQTDataSet.RK_IsopDataTable)
             mGruposIso = value
+            AddHandler mGruposIso.TableNewRow, AddressOf GruposIso_TableNewRow
             Me.dwGruposIso.DataSource = mGruposIso
 
         End Set
@@ -38,6 +39,21 @@ Public Class DatosRestriccionSimRisk
             End If
 
 
+    End Sub
+
+    ' La rejilla de Mono añade la fila nueva a la tabla antes de DefaultValuesNeeded: sin escenario ni grupo no se admite.
+    Private Sub GruposIso_TableNewRow(ByVal sender As Object, ByVal e As DataTableNewRowEventArgs)
+        e.Row("CodEscenario") = My.Forms.Main.AqtData.praCodEscenario
+        e.Row("NGrupo") = mGruposIso.Select().Select(Function(r) CInt(r("NGrupo"))).DefaultIfEmpty(0).Max + 1
+    End Sub
+
+    Private Sub btnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
+        dwGruposIso.EndEdit()
+        BindingContext(mGruposIso).EndCurrentEdit()
+        'una fila añadida sin coeficiente es la que deja la rejilla de Mono al pulsar la fila nueva
+        For Each Vacia As DataRow In mGruposIso.Select("CoefRestr is null", "", DataViewRowState.Added)
+            Vacia.Delete()
+        Next
     End Sub
 
 End Class

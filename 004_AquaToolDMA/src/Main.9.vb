@@ -404,8 +404,8 @@ Partial Public Class Main
                 Case "mnuVerEcoDeDatos"
                     StrNombreArchivo = StrNombreArchivo & RowArchivos.ArchEco
                 Case "mnuVerDatosAportaciones"
-                    ' Used as stored, without the database and scenario folder prefix.
-                    StrNombreArchivo = AqtData.praArchAport
+                    ' Stored as a bare name inside the scenario folder; a rooted path is kept as it is.
+                    StrNombreArchivo = Path.Combine(StrNombreArchivo, AqtData.praArchAport)
                 Case "mnuVerResumenDeResultados"
                     StrNombreArchivo = StrNombreArchivo & RowArchivos.ArchRes
                 Case "mnuVerResultadosAnuales"
@@ -434,8 +434,8 @@ Partial Public Class Main
 
             Select Case sender.name
                 Case "mnuVerCalidadDeAportaciones"
-                    ' Used as stored, without the folder prefix that the other cases add.
-                    StrNombreArchivo = AqtData.praArchAportGescal
+                    ' Stored as a bare name inside the scenario folder; a rooted path is kept as it is.
+                    StrNombreArchivo = Path.Combine(StrNombreArchivo, AqtData.praArchAportGescal)
                 Case "mnuVerResultadosParcialesDeConducciones"
                     StrNombreArchivo = AqtData.praPathBaseDatos & AqtData.praPathEscenario & RowArchivos.ArchCondParc
                 Case "mnuVerResultadosParcialesDeEmbalses"

@@ -122,6 +122,12 @@ Public Class OpcionesCalidad
         BindingContext(m_Contaminantes).EndCurrentEdit()
         BindingContext(m_DatosGeneralesToxicos).EndCurrentEdit()
         BindingContext(m_DatosGenerales).EndCurrentEdit()
+        'una fila añadida sin nombre no es un contaminante (la rejilla puede dejarla al pulsar la fila nueva)
+        For Each Tabla As DataTable In New DataTable() {m_Contaminantes, m_DatosGeneralesToxicos}
+            For Each Vacia As DataRow In Tabla.Select("isnull(NombreContaminante, '') = ''", "", DataViewRowState.Added)
+                Vacia.Delete()
+            Next
+        Next
         Dim Fila As AQTDataSet.MC_DatosGeneralesRow = m_DatosGenerales.Rows(0)
         'GesCal lee tantos contaminantes del usuario y tóxicos como dicen los datos generales
         Fila.ModContArbitrarios = m_Contaminantes.Select().Length

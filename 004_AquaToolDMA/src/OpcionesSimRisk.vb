@@ -169,6 +169,7 @@ Public Class OpcionesSimRisk
             ' After extracting a single series, the series count becomes 1. TextBox4 and
             ' RKNumeroSimulacionesTextBox are bound to this same column.
             CType(mArchivosSimulacion.Rows(0), AQTDataSet.ArchivosSimulacionRow).RKNumeroSimulaciones = 1
+            ArchivosSimulacionBindingSource.ResetCurrentItem()
         Else
             MsgBox(My.Resources.errSeleccionarModelo, MsgBoxStyle.Information)
         End If
@@ -200,6 +201,7 @@ Public Class OpcionesSimRisk
             ' Val takes the leading number of the file text, so text with no number gives 0.
             ' ReadAllText throws if punteo.num is missing.
             CType(mArchivosSimulacion.Rows(0), AQTDataSet.ArchivosSimulacionRow).RKNumeroSimulaciones = Val(conteniOrigen)
+            ArchivosSimulacionBindingSource.ResetCurrentItem()
         Else
             MsgBox(My.Resources.errSeleccionarModelo, MsgBoxStyle.Information)
         End If

@@ -134,4 +134,31 @@ Public Class ModelosTests
         Assert.Equal("1 1 6", Lee("simrisk.apo")(1))
     End Sub
 
+    <Fact>
+    Public Sub OpcionesCalidadDevuelveComoAnadidoElContaminanteConNombreYNoLaFilaVaciaDeLaRejilla()
+        ' Las filas que deja la rejilla de Mono al pulsar la fila nueva: una vacía y después la que se escribe.
+        Dim generales As New AquaToolDMA.AQTDataSet.MC_DatosGeneralesDataTable
+        Dim fila As DataRow = generales.NewRow
+        For Each c As DataColumn In generales.Columns
+            fila(c) = If(c.DataType Is GetType(Boolean), CObj(False), If(c.DataType Is GetType(String), CObj(""), CObj(0)))
+        Next
+        generales.Rows.Add(fila)
+        Dim contaminantes As New AquaToolDMA.AQTDataSet.MCDatosGeneralesContaminantesDataTable
+        Using dlg As New AquaToolDMA.OpcionesCalidad
+            dlg.DatosGenerales = generales
+            dlg.Contaminantes = contaminantes
+            dlg.DatosGeneralesToxicos = New AquaToolDMA.AQTDataSet.MCTX_DatosGeneralesDataTable
+            CType(dlg.Controls.Find("dgContaminantes", True)(0), DataGridView).DataSource = Nothing
+            contaminantes.Rows.Add(contaminantes.NewRow)
+            Dim nitratos As DataRow = contaminantes.NewRow
+            nitratos("NombreContaminante") = "Nitratos"
+            contaminantes.Rows.Add(nitratos)
+            GetType(AquaToolDMA.OpcionesCalidad).GetMethod("OK_Button_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dlg, {Nothing, EventArgs.Empty})
+        End Using
+        Dim anadidos As DataTable = contaminantes.GetChanges(DataRowState.Added)
+        Assert.Equal({"Nitratos"}, anadidos.Rows.Cast(Of DataRow).Select(Function(r) r("NombreContaminante").ToString))
+        Assert.Equal(11, CInt(anadidos.Rows(0)("IdCont")))
+        Assert.Equal(1, CInt(generales.Rows(0)("ModContArbitrarios")))
+    End Sub
+
 End Class
