@@ -147,6 +147,11 @@ Namespace AxSolvaNix
             Return "Elemento"
         End Function
 
+        ' Nodes and reservoirs share one screen-number series, and so do the aquifer kinds.
+        Private Shared Function Serie(ByVal t As Integer) As String
+            Return If(t >= 10 AndAlso t <= 12, "Nudo", NombreTipo(t))
+        End Function
+
         Private Shared Function Contenedor(ByVal t As Integer) As String
             Select Case t
                 Case 10, 11 : Return "Nudo"
@@ -536,7 +541,7 @@ Namespace AxSolvaNix
         Private Sub Crear(ByVal tipo As Integer, ByVal pos As PointF, ByVal ini As Integer, ByVal fin As Integer, ByVal trazado As List(Of PointF))
             Dim el As New Elemento With {.Tipo = tipo, .Origen = ini, .Destino = fin, .Trazado = trazado, .Pos = pos, _
                 .Cod = Elementos.Select(Function(x) x.Cod).DefaultIfEmpty(0).Max + 1, _
-                .NumUser = Elementos.Where(Function(x) NombreTipo(x.Tipo) = NombreTipo(tipo)).Select(Function(x) x.NumUser).DefaultIfEmpty(0).Max + 1}
+                .NumUser = Elementos.Where(Function(x) Serie(x.Tipo) = Serie(tipo)).Select(Function(x) x.NumUser).DefaultIfEmpty(0).Max + 1}
             el.Nombre = NombreTipo(tipo) & " nº " & el.NumUser
             If trazado.Count > 1 Then
                 Dim k As Integer = (trazado.Count - 2) \ 2
