@@ -75,6 +75,7 @@ Public Class Acuifero8
             'las filas nuevas de las tablas son de este acuífero
             For Each tabla As DataTable In New DataTable() {m_EstadoInicial, m_AEPozos, m_Acciones}
                 tabla.Columns("CodEscenario").DefaultValue = m_Elemento.CodEscenario
+                AddHandler tabla.TableNewRow, AddressOf FilaNueva
             Next
             m_EstadoInicial.Columns("CodElemento").DefaultValue = m_Elemento.CodElemento
             m_AEPozos.Columns("CodAcu").DefaultValue = m_Elemento.CodElemento
@@ -115,6 +116,19 @@ Public Class Acuifero8
         End Set
     End Property
 
+    ''' <summary>
+    ''' La fila nueva de una rejilla lleva en cada columna de la clave sin valor por defecto el
+    ''' código siguiente al mayor de la tabla, pues la rejilla la guarda antes de que se escriba.
+    ''' </summary>
+    Private Sub FilaNueva(ByVal sender As Object, ByVal e As DataTableNewRowEventArgs)
+        For Each Columna As DataColumn In e.Row.Table.PrimaryKey
+            If IsDBNull(e.Row(Columna)) Then
+                Dim Mayor As Object = e.Row.Table.Compute("max(" & Columna.ColumnName & ")", "")
+                e.Row(Columna) = If(IsDBNull(Mayor), 1, Mayor + 1)
+            End If
+        Next
+    End Sub
+
     Private Sub dwGrid_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dwEstadoInicial.DataError, dwAcciones.DataError, dwPozos.DataError, dwCondIniciales.DataError, dwToxicos.DataError
         If (e.Context And DataGridViewDataErrorContexts.Commit) <> 0 Then
             MsgBox(My.Resources.msgValorNoValido, MsgBoxStyle.Critical)
@@ -122,7 +136,8 @@ Public Class Acuifero8
     End Sub
 
     ''' <summary>
-    ''' Termina la edición de las rejillas; la fila nueva que no se ha rellenado se descarta.
+    ''' Termina la edición de las rejillas; la fila nueva que no se ha rellenado
+    ''' más que en su clave se descarta.
     ''' </summary>
     Private Function Confirmar(ByVal ParamArray Rejillas() As DataGridView) As Boolean
         Try
@@ -130,7 +145,7 @@ Public Class Acuifero8
                 Dim Origen As BindingSource = Rejilla.DataSource
                 Rejilla.EndEdit()
                 Dim Fila As DataRowView = TryCast(Origen.Current, DataRowView)
-                If Fila IsNot Nothing AndAlso Fila.IsNew AndAlso Rejilla.Columns.Cast(Of DataGridViewColumn).All(Function(c) IsDBNull(Fila(c.DataPropertyName))) Then
+                If Fila IsNot Nothing AndAlso Fila.IsNew AndAlso Rejilla.Columns.Cast(Of DataGridViewColumn).All(Function(c) IsDBNull(Fila(c.DataPropertyName)) OrElse Fila.Row.Table.PrimaryKey.Contains(Fila.Row.Table.Columns(c.DataPropertyName))) Then
                     Origen.CancelEdit()
                 Else
                     Origen.EndEdit()

@@ -272,6 +272,7 @@ Namespace GraphicsServer.GSNet.Charting
 
         Public Sub AddSeries(ByVal serie As GraphicsServer.GSNet.SeriesData.Series)
             SeriesDrawingList.Add(New SeriesDrawing With {.m_Series = serie})
+            If serie.Vista IsNot Nothing Then AddHandler serie.Vista.ListChanged, Sub() m_Control.Invalidate()
         End Sub
 
         Public Sub RemoveAllSeries()
@@ -320,6 +321,7 @@ Namespace GraphicsServer.GSNet.Charting
             g.SmoothingMode = SmoothingMode.AntiAlias
             Dim series As New List(Of GraphicsServer.GSNet.SeriesData.Series)
             For Each d As SeriesDrawing In Chart.SeriesDrawingList
+                d.GetSeries().Releer()
                 If d.GetSeries().Valores.Count > 0 Then series.Add(d.GetSeries())
             Next
             Dim arriba As Integer = 5
@@ -413,12 +415,22 @@ Namespace GraphicsServer.GSNet.SeriesData
         Friend ReadOnly Valores As New List(Of Double)
         Friend ReadOnly Etiquetas As New Dictionary(Of Integer, String)
 
-        ''' <summary>Takes the values of a column of the provider's rows; only the Value component is drawn.</summary>
+        Friend Vista As DataView
+        Private Columna As String
+
+        ''' <summary>Takes the values of a column of the provider's rows, again whenever the chart is drawn; only the Value component is drawn.</summary>
         Public Sub BindComponent(ByVal componente As SeriesComponent, ByVal proveedor As DataViewDataProvider, ByVal columna As String)
             If componente <> SeriesComponent.Value OrElse proveedor.Vista Is Nothing Then Return
+            Vista = proveedor.Vista
+            Me.Columna = columna
+            Releer()
+        End Sub
+
+        Friend Sub Releer()
+            If Vista Is Nothing Then Return
             Valores.Clear()
-            For Each fila As DataRowView In proveedor.Vista
-                Valores.Add(If(IsDBNull(fila(columna)), 0, CDbl(fila(columna))))
+            For Each fila As DataRowView In Vista
+                Valores.Add(If(IsDBNull(fila(Columna)), 0, CDbl(fila(Columna))))
             Next
         End Sub
 
