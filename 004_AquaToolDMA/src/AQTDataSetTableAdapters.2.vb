@@ -286,7 +286,8 @@ Namespace AQTDataSetTableAdapters
     End Class
 
     ''' <summary>
-    ''' Las acciones y parámetros generales (CodAcu = -1) valen para todos los escenarios y acuíferos.
+    ''' Las acciones y parámetros generales (CodAcu = -1) valen para todos los escenarios y acuíferos; las listas
+    ''' llevan además la fila general de "ninguno" (código -1), la que guardan los campos sin elección.
     ''' </summary>
     Public Class TAuxAccElemTableAdapter
         Inherits AdaptadorTabla(Of AQTDataSet.TAuxAccElemDataTable)
@@ -300,7 +301,7 @@ Namespace AQTDataSetTableAdapters
         End Function
 
         Public Function GetDataListaAcciones(ByVal CodEscenario As Integer) As AQTDataSet.TAuxAccElemDataTable
-            Return Seleccion("WHERE CodEscenario = ? OR CodAcu = -1 ORDER BY CodAcu, CODAcElem", CodEscenario)
+            Return ConNinguno("CodEscenario = ? OR CodAcu = -1", "CodEscenario, ?, ?, ?, NULL, NULL, NULL, NULL, NULL", "CodAcu, CODAcElem", CodEscenario, -1, -1, "(Ninguna)")
         End Function
 
         Public Function Insert(ByVal CodEscenario As Integer, ByVal CodAcu As Integer, ByVal CODAcElem As Integer, ByVal NOMBRE As String, _
@@ -317,7 +318,7 @@ Namespace AQTDataSetTableAdapters
         End Sub
 
         Public Function GetDataListaParamControl(ByVal CodEscenario As Integer) As AQTDataSet.TAuxParContDataTable
-            Return Seleccion("WHERE CodEscenario = ? OR CodAcu = -1 ORDER BY CodAcu, CodParCont", CodEscenario)
+            Return ConNinguno("CodEscenario = ? OR CodAcu = -1", "?, ?, ?, CodEscenario", "CodAcu, CodParCont", CodEscenario, -1, -1, "(Ninguno)")
         End Function
 
         Public Function GetDataByCodElem(ByVal CodElemento As Integer, ByVal CodEscenario As Integer) As AQTDataSet.TAuxParContDataTable

@@ -118,11 +118,11 @@ Namespace AQTDataSetTableAdapters
         End Function
 
         Public Function GetDataByListaAcuiferos(ByVal CodEscenario As Integer) As AQTDataSet.TAuxEscElemDataTable
-            Return Seleccion("WHERE CodEscenario = ? AND CodTipoElem BETWEEN 110 AND 117 ORDER BY NomElem", CodEscenario)
+            Return ListaConNinguno("CodTipoElem BETWEEN 110 AND 117", CodEscenario)
         End Function
 
         Public Function GetDataByListaEmbalses(ByVal CodEscenario As Integer) As AQTDataSet.TAuxEscElemDataTable
-            Return Seleccion("WHERE CodEscenario = ? AND CodTipoElem = 12 ORDER BY NomElem", CodEscenario)
+            Return ListaConNinguno("CodTipoElem = 12", CodEscenario)
         End Function
 
         Public Function GetDataByListaAportaciones(ByVal CodEscenario As Integer) As AQTDataSet.TAuxEscElemDataTable
@@ -134,11 +134,16 @@ Namespace AQTDataSetTableAdapters
         End Function
 
         Public Function GetDataByListaNudosEmbalses(ByVal CodEscenario As Integer) As AQTDataSet.TAuxEscElemDataTable
-            Return Seleccion("WHERE CodEscenario = ? AND CodTipoElem BETWEEN 10 AND 12 ORDER BY NomElem", CodEscenario)
+            Return ListaConNinguno("CodTipoElem BETWEEN 10 AND 12", CodEscenario)
         End Function
 
         Public Function GetDataByListaRetornos(ByVal CodEscenario As Integer) As AQTDataSet.TAuxEscElemDataTable
-            Return Seleccion("WHERE CodEscenario = ? AND CodTipoElem = 90 ORDER BY NomElem", CodEscenario)
+            Return ListaConNinguno("CodTipoElem = 90", CodEscenario)
+        End Function
+
+        ''' <summary>Las listas de los campos que guardan -1 cuando no hay elemento llevan la fila "(Ninguno)".</summary>
+        Private Function ListaConNinguno(ByVal filtro As String, ByVal CodEscenario As Integer) As AQTDataSet.TAuxEscElemDataTable
+            Return ConNinguno("CodEscenario = ? AND " & filtro, "CodEscenario, ?, NULL, ?, NULL, NULL, NULL", "NomElem", CodEscenario, -1, "(Ninguno)")
         End Function
 
         Public Function GetDataByElemContaPrimerOrden(ByVal CodEscenario As Integer) As AQTDataSet.TAuxEscElemDataTable
@@ -213,7 +218,8 @@ Namespace AQTDataSetTableAdapters
     End Class
 
     ''' <summary>
-    ''' Las series mensuales se devuelven en el orden del año hidrológico, de octubre a septiembre.
+    ''' Las series mensuales se devuelven en el orden del año hidrológico, de octubre a septiembre, con el nombre
+    ''' de cada mes (TAuxTipoDato de 1 a 12, como en la vista AportacionMedia) en NombreMes para las rejillas.
     ''' </summary>
     Public Class TAuxMensualMedioTableAdapter
         Inherits AdaptadorTabla(Of AQTDataSet.TAuxMensualMedioDataTable)
@@ -223,8 +229,16 @@ Namespace AQTDataSetTableAdapters
         End Sub
 
         Public Function GetDataByApoMedio(ByVal CodElemento As Integer, ByVal CodEscenario As Integer, ByVal TipoDato As Integer) As AQTDataSet.TAuxMensualMedioDataTable
-            Return Seleccion("WHERE CodElemento = ? AND CodEscenario = ? AND TipoDato = ? ORDER BY IIf(Mes >= 10, Mes - 12, Mes)", CodElemento, CodEscenario, TipoDato)
+            Return Datos(Consulta & " WHERE m.CodElemento = ? AND m.CodEscenario = ? AND m.TipoDato = ? ORDER BY IIf(m.Mes >= 10, m.Mes - 12, m.Mes)", _
+                         CodElemento, CodEscenario, TipoDato)
         End Function
+
+        Protected Overrides ReadOnly Property Consulta() As String
+            Get
+                Return "SELECT m.Mes, m.Valor, m.TipoDato, m.CodElemento, m.CodEscenario, t.TipoDato AS NombreMes " & _
+                       "FROM TAuxMensualMedio m LEFT JOIN TAuxTipoDato t ON m.Mes = t.CodTipoDato"
+            End Get
+        End Property
 
         Public Function GetDataByVolumenMaximoEmbalse(ByVal CodElemento As Integer, ByVal CodEscenario As Integer) As AQTDataSet.TAuxMensualMedioDataTable
             Return GetDataByApoMedio(CodElemento, CodEscenario, 101)
@@ -344,12 +358,13 @@ Namespace AQTDataSetTableAdapters
             Return Seleccion("WHERE CodEscenario = ? ORDER BY CodElemento", CodEscenario)
         End Function
 
+        ''' <summary>Las listas de elección llevan la fila "(Ninguno)" de gtIndAlarma = -1.</summary>
         Public Function GetDataByListaIndicadores(ByVal CodEscenario As Integer) As AQTDataSet.IndicAlarmaDataTable
-            Return GetDataByCodEscenario(CodEscenario)
+            Return ConNinguno("CodEscenario = ?", "?, ?, CodEscenario, NULL, NULL, NULL, NULL", "CodElemento", CodEscenario, "(Ninguno)", -1)
         End Function
 
         Public Function GetDataByListaIndicadoresDemanda(ByVal CodEscenario As Integer) As AQTDataSet.IndicAlarmaDataTable
-            Return GetDataByCodEscenario(CodEscenario)
+            Return GetDataByListaIndicadores(CodEscenario)
         End Function
     End Class
 

@@ -143,8 +143,15 @@ Namespace AQTDataSetTableAdapters
         End Sub
 
         Public Function GetDataBy(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As AQTDataSet.MC_DepuracionDataTable
-            Return Seleccion("WHERE CodEscenario = ? AND codOrigen = ?", CodEscenario, CodElemento)
+            Return Datos(Consulta & " WHERE m.CodEscenario = ? AND m.codOrigen = ?", CodEscenario, CodElemento)
         End Function
+
+        Protected Overrides ReadOnly Property Consulta() As String
+            Get
+                Return "SELECT m.codOrigen, m.TipoContam, m.concSalida, m.CodEscenario, c.NombreContaminante AS Contaminante " & _
+                       "FROM MC_Depuracion m LEFT JOIN MCDatosGeneralesContaminantes c ON (m.TipoContam = c.IdCont) AND (m.CodEscenario = c.CodEscenario)"
+            End Get
+        End Property
 
         Public Function Insert(ByVal codOrigen As Integer, ByVal TipoContam As Integer, ByVal concSalida As Double?, ByVal CodEscenario As Integer) As Integer
             Return Insertar(codOrigen, TipoContam, concSalida, CodEscenario)
@@ -159,8 +166,15 @@ Namespace AQTDataSetTableAdapters
         End Sub
 
         Public Function GetDataBy(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As AQTDataSet.MC_CondInicialDataTable
-            Return Seleccion("WHERE CodEscenario = ? AND codOrigen = ?", CodEscenario, CodElemento)
+            Return Datos(Consulta & " WHERE m.CodEscenario = ? AND m.codOrigen = ?", CodEscenario, CodElemento)
         End Function
+
+        Protected Overrides ReadOnly Property Consulta() As String
+            Get
+                Return "SELECT m.CodEscenario, m.codOrigen, m.TipoContam, m.carga1, m.cargaHipo, c.NombreContaminante AS Contaminante " & _
+                       "FROM MC_CondInicial m LEFT JOIN MCDatosGeneralesContaminantes c ON (m.TipoContam = c.IdCont) AND (m.CodEscenario = c.CodEscenario)"
+            End Get
+        End Property
 
         Public Function Insert(ByVal CodEscenario As Integer, ByVal codOrigen As Integer, ByVal TipoContam As Integer, ByVal carga1 As Double?, _
                                ByVal cargaHipo As Double?) As Integer
@@ -295,8 +309,15 @@ Namespace AQTDataSetTableAdapters
         End Sub
 
         Public Function GetDataBy(ByVal CodEscenario As Integer, ByVal CodElemento As Integer) As AQTDataSet.MCTX_ConcentracionesDataTable
-            Return Seleccion("WHERE CodEscenario = ? AND CodElemento = ?", CodEscenario, CodElemento)
+            Return Datos(Consulta & " WHERE m.CodEscenario = ? AND m.CodElemento = ?", CodEscenario, CodElemento)
         End Function
+
+        Protected Overrides ReadOnly Property Consulta() As String
+            Get
+                Return "SELECT m.CodEscenario, m.CodElemento, m.IdCont, m.Valor, d.NombreContaminante " & _
+                       "FROM MCTX_Concentraciones m LEFT JOIN MCTX_DatosGenerales d ON (m.IdCont = d.idCont) AND (m.CodEscenario = d.CodEscenario)"
+            End Get
+        End Property
 
         Public Function Insert(ByVal CodEscenario As Integer, ByVal CodElemento As Integer, ByVal IdCont As Integer, ByVal Valor As Double?) As Integer
             Return Insertar(CodEscenario, CodElemento, IdCont, Valor)

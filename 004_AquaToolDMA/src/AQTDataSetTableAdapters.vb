@@ -136,6 +136,19 @@ Namespace AQTDataSetTableAdapters
             Return Datos("SELECT " & Lista & " FROM " & mTabla & " " & filtro, valores)
         End Function
 
+        ''' <summary>
+        ''' Lista de elección: las filas del filtro (cuyo único parámetro es el escenario) y la fila constante de
+        ''' "ninguno" del escenario, con los valores dados, para los campos que guardan -1 cuando no hay elección.
+        ''' </summary>
+        Protected Function ConNinguno(ByVal filtro As String, ByVal ninguno As String, ByVal orden As String, ByVal CodEscenario As Integer, _
+                                      ByVal ParamArray valores() As Object) As T
+            Dim todos As New List(Of Object) From {CodEscenario}
+            todos.AddRange(valores)
+            todos.Add(CodEscenario)
+            Return Datos("SELECT " & Lista & " FROM " & mTabla & " WHERE " & filtro & " UNION ALL SELECT " & ninguno & _
+                         " FROM Escenario WHERE CodEscenario = ? ORDER BY " & orden, todos.ToArray)
+        End Function
+
         Protected Function Datos(ByVal sql As String, ByVal ParamArray valores() As Object) As T
             Dim tabla As New T
             Llenar(tabla, sql, valores)

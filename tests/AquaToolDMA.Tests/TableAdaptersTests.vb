@@ -69,6 +69,7 @@ Public Class TableAdaptersTests
         For Each serie As AquaToolDMA.AQTDataSet.TAuxMensualMedioDataTable In {medio.GetDataByDemandaTotal(5, 1), medio.GetDataByApoMedio(5, 1, 214)}
             Assert.Equal(mMesesHidrologicos, serie.Select(Function(f) CInt(f.Mes)))
             Assert.All(serie, Sub(f) Assert.Equal(CSng(f.Mes), f.Valor))
+            Assert.Equal({"10 - Octubre", "09 - Septiembre"}, {serie(0)("NombreMes"), serie(11)("NombreMes")})
         Next
         Dim vista As AquaToolDMA.AQTDataSet.AportacionMediaDataTable = Conecta(New AportacionMediaTableAdapter).GetDataBy(1, 5, 202)
         Assert.Equal(mMesesHidrologicos, vista.Select(Function(f) CInt(f.Mes)))
@@ -84,6 +85,33 @@ Public Class TableAdaptersTests
         escenarios.Update(escenario)
 
         Assert.Equal("Cambiado", escenarios.GetData()(0).NomEscenario)
+
+        ' Una tabla leída con la columna de la rejilla (el nombre del contaminante) se guarda igual.
+        Conecta(New MCDatosGeneralesContaminantesTableAdapter).NuevoEscenario(1, 0)
+        Dim depuracion As MC_DepuracionTableAdapter = Conecta(New MC_DepuracionTableAdapter)
+        depuracion.Insert(7, 2, -1, 1)
+        Dim tabla As AquaToolDMA.AQTDataSet.MC_DepuracionDataTable = depuracion.GetDataBy(1, 7)
+        Assert.Equal("OD", tabla(0)("Contaminante"))
+        tabla(0).concSalida = 5
+        depuracion.Update(tabla)
+        Assert.Equal(5.0, depuracion.GetDataBy(1, 7)(0).concSalida)
+    End Sub
+
+    ' Los campos que guardan -1 cuando no hay elección encuentran en su lista la fila "ninguno"; las de acciones y
+    ' parámetros, como fila general (CodAcu -1), la que dejan los filtros de los formularios.
+    <Fact>
+    Public Sub LasListasDeEleccionLlevanLaFilaNingunoDeCodigoMenosUno()
+        PrimerEscenario()
+        Conecta(New TAuxEscElemTableAdapter).Insert(1, 7, 112, "Acuífero", 0, 0, 1)
+        Conecta(New TAuxAccElemTableAdapter).Insert(1, 7, 1, "Recarga", 0, 0, 0, 0, 0)
+
+        Dim acuiferos As AquaToolDMA.AQTDataSet.TAuxEscElemDataTable = Conecta(New TAuxEscElemTableAdapter).GetDataByListaAcuiferos(1)
+        Assert.Equal({-1, 7}, acuiferos.Select(Function(f) f.CodElemento))
+        Assert.Equal("(Ninguno)", acuiferos(0).NomElem)
+        Dim acciones As AquaToolDMA.AQTDataSet.TAuxAccElemDataTable = Conecta(New TAuxAccElemTableAdapter).GetDataListaAcciones(1)
+        Assert.Equal({-1, 1}, acciones.Select("CodAcu=-1 or CodAcu=7").Select(Function(f) CInt(f("CODAcElem"))))
+        Assert.Equal({-1}, Conecta(New TAuxParContTableAdapter).GetDataListaParamControl(1).Select(Function(f) f.CodParCont))
+        Assert.Equal({-1}, Conecta(New IndicAlarmaTableAdapter).GetDataByListaIndicadores(1).Select(Function(f) f.CodElemento))
     End Sub
 
     ' Update escribe las filas nuevas, busca las editadas por su clave original (aquí Valor es parte de la clave) y borra las borradas.
