@@ -146,6 +146,9 @@ Public Class ReglasOperacionEditar
             ' grid.
             m_ElementosCalculo.DefaultView.RowFilter = "CodElemento=" & V.CodElemento
             Me.TAuxIAEmbalsesBindingSource.DataSource = m_ElementosCalculo.DefaultView
+            ' Mono's BindingSource puts its own filter on the view it is given, so the filter goes
+            ' through it as well.
+            Me.TAuxIAEmbalsesBindingSource.Filter = "CodElemento=" & V.CodElemento
 
             m_Curvas.DefaultView.RowFilter = "CodElemento=" & V.CodElemento
             ' Clears every month check first, so months from a previously shown indicator do not
@@ -185,9 +188,12 @@ Public Class ReglasOperacionEditar
             Else
                 Panel1.Enabled = False
             End If
-            ' The key column stays hidden. New rows get their value from
-            ' dgCurva_DefaultValuesNeeded.
+            ' The key column stays hidden. New rows get their value from FilaNueva.
             Me.CodElementoC.Visible = False
+            ' Under Mono the grids fail when their new row is used while they are empty, so rows
+            ' are added with the + buttons.
+            dgElementos.AllowUserToAddRows = False
+            dgCurva.AllowUserToAddRows = False
         End With
     End Sub
 
@@ -197,6 +203,7 @@ Public Class ReglasOperacionEditar
         End Get
         Set(ByVal value As AQTDataSet.TAuxIAEmbalsesDataTable)
             Me.m_ElementosCalculo = value
+            AddHandler m_ElementosCalculo.TableNewRow, AddressOf FilaNueva
         End Set
     End Property
 
@@ -206,6 +213,7 @@ Public Class ReglasOperacionEditar
         End Get
         Set(ByVal value As AQTDataSet.TAuxIAVolCoefDataTable)
             Me.m_Curvas = value
+            AddHandler m_Curvas.TableNewRow, AddressOf FilaNueva
         End Set
     End Property
 
@@ -275,6 +283,13 @@ Public Class ReglasOperacionEditar
     End Sub
 
     Private Sub dgElementos_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgElementos.DataError
+        ' Mono parses the element's display text instead of its code, so the chosen code is set
+        ' here.
+        If TypeOf dgElementos.EditingControl Is ComboBox AndAlso CType(dgElementos.EditingControl, ComboBox).SelectedValue IsNot Nothing Then
+            dgElementos.CurrentCell.Value = CType(dgElementos.EditingControl, ComboBox).SelectedValue
+            dgElementos.CancelEdit()
+            Exit Sub
+        End If
         MsgBox(My.Resources.msgValorNoValido, MsgBoxStyle.Information)
     End Sub
 
@@ -380,6 +395,36 @@ Public Class ReglasOperacionEditar
                 End If
             End If
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Rows added with the + buttons get this indicator's keys; a curve row also gets the month
+    ''' shown (1 when none is) and the highest order of that month plus one.
+    ''' </summary>
+    Private Sub FilaNueva(ByVal sender As Object, ByVal e As DataTableNewRowEventArgs)
+        e.Row("CodElemento") = m_Indicador.CodElemento
+        e.Row("CodEscenario") = m_Indicador.CodEscenario
+        If sender Is m_Curvas Then
+            e.Row("gtMes") = Math.Max(listMeses.SelectedIndex, 0) + 1
+            e.Row("orden") = m_Curvas.DefaultView.Cast(Of DataRowView).Select(Function(f) CInt(f("orden"))).DefaultIfEmpty(0).Max + 1
+        End If
+    End Sub
+
+    Private Sub btnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
+        ' The row last added is kept only if an element or a value was given to it.
+        For Each Origen As BindingSource In New BindingSource() {TAuxIAEmbalsesBindingSource, TAuxIAVolCoefBindingSource}
+            Dim Fila As DataRowView = TryCast(Origen.Current, DataRowView)
+            If Fila IsNot Nothing AndAlso Fila.IsNew AndAlso If(Origen Is TAuxIAEmbalsesBindingSource, IsDBNull(Fila("gtCodEmbalse")), IsDBNull(Fila("gtVolumen")) AndAlso IsDBNull(Fila("gtCoeficiente"))) Then
+                Origen.CancelEdit()
+            Else
+                Origen.EndEdit()
+            End If
+        Next
+    End Sub
+
+    Private Sub ReglasOperacionEditar_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        RemoveHandler m_ElementosCalculo.TableNewRow, AddressOf FilaNueva
+        RemoveHandler m_Curvas.TableNewRow, AddressOf FilaNueva
     End Sub
 
     Private Sub listMeses_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles listMeses.ItemCheck
