@@ -111,7 +111,7 @@ Public Class Acuifero7
             For Each tabla As DataTable In New DataTable() {m_EstadoInicial, m_Autovalores, m_MatrizPaso, m_MatrizPasoParam, m_Acciones, m_ParamControl}
                 If tabla IsNot Nothing Then
                     tabla.Columns("CodEscenario").DefaultValue = m_Elemento.CodEscenario
-                    AddHandler tabla.TableNewRow, AddressOf FilaNueva
+                    AddHandler tabla.TableNewRow, AddressOf ClaveFilaNueva
                     If tabla.Columns.Contains("CodAcu") Then
                         tabla.Columns("CodAcu").DefaultValue = m_Elemento.CodElemento
                     Else
@@ -210,51 +210,15 @@ Public Class Acuifero7
         Next
     End Sub
 
-    ''' <summary>
-    ''' La fila nueva de una rejilla lleva en cada columna de la clave sin valor por defecto el
-    ''' código siguiente al mayor de la tabla, pues la rejilla la guarda antes de que se escriba.
-    ''' </summary>
-    Private Sub FilaNueva(ByVal sender As Object, ByVal e As DataTableNewRowEventArgs)
-        For Each Columna As DataColumn In e.Row.Table.PrimaryKey
-            If IsDBNull(e.Row(Columna)) Then
-                Dim Mayor As Object = e.Row.Table.Compute("max(" & Columna.ColumnName & ")", "")
-                e.Row(Columna) = If(IsDBNull(Mayor), 1, Mayor + 1)
-            End If
-        Next
-    End Sub
-
     Private Sub dwGrid_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dwAutovalores.DataError, dwEstadoInicial.DataError, dwMatrizPaso.DataError, dwMatrizPasoParam.DataError, dwAcciones.DataError, dwParamControl.DataError, dwCondIniciales.DataError, dwToxicos.DataError
         If (e.Context And DataGridViewDataErrorContexts.Commit) <> 0 Then
             MsgBox(My.Resources.msgValorNoValido, MsgBoxStyle.Critical)
         End If
     End Sub
 
-    ''' <summary>
-    ''' Termina la edición de las rejillas; la fila nueva que no se ha rellenado
-    ''' más que en su clave se descarta.
-    ''' </summary>
-    Private Function Confirmar(ByVal ParamArray Rejillas() As DataGridView) As Boolean
-        Try
-            For Each Rejilla As DataGridView In Rejillas
-                Dim Origen As BindingSource = Rejilla.DataSource
-                Rejilla.EndEdit()
-                Dim Fila As DataRowView = TryCast(Origen.Current, DataRowView)
-                If Fila IsNot Nothing AndAlso Fila.IsNew AndAlso Rejilla.Columns.Cast(Of DataGridViewColumn).All(Function(c) IsDBNull(Fila(c.DataPropertyName)) OrElse Fila.Row.Table.PrimaryKey.Contains(Fila.Row.Table.Columns(c.DataPropertyName))) Then
-                    Origen.CancelEdit()
-                Else
-                    Origen.EndEdit()
-                End If
-            Next
-            Return True
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical)
-            Return False
-        End Try
-    End Function
-
     Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
         Me.Validate()
-        If Not Confirmar(dwAutovalores, dwEstadoInicial, dwMatrizPaso, dwMatrizPasoParam, dwAcciones, dwParamControl, dwCondIniciales, dwToxicos) Then Exit Sub
+        If Not ConfirmarRejillas(dwAutovalores, dwEstadoInicial, dwMatrizPaso, dwMatrizPasoParam, dwAcciones, dwParamControl, dwCondIniciales, dwToxicos) Then Exit Sub
         DialogResult = Windows.Forms.DialogResult.OK
         Close()
     End Sub

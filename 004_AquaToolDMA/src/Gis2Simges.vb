@@ -96,14 +96,7 @@ Public Class Gis2Simges
     Private Sub dGrid_DataError(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) _
             Handles dGrid.DataError
-        ' Mono parses the element's display text instead of its code: the chosen code is set here
-        If dGrid.Columns(e.ColumnIndex) Is Elem AndAlso TypeOf dGrid.EditingControl Is ComboBox Then
-            If CType(dGrid.EditingControl, ComboBox).SelectedValue IsNot Nothing Then
-                dGrid.CurrentCell.Value = CType(dGrid.EditingControl, ComboBox).SelectedValue
-                dGrid.CancelEdit()
-                Exit Sub
-            End If
-        End If
+        If dGrid.Columns(e.ColumnIndex) Is Elem AndAlso ValorComboRejilla(dGrid) Then Exit Sub
         MsgBox(e.Exception.Message)
     End Sub
 

@@ -283,13 +283,7 @@ Public Class ReglasOperacionEditar
     End Sub
 
     Private Sub dgElementos_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgElementos.DataError
-        ' Mono parses the element's display text instead of its code, so the chosen code is set
-        ' here.
-        If TypeOf dgElementos.EditingControl Is ComboBox AndAlso CType(dgElementos.EditingControl, ComboBox).SelectedValue IsNot Nothing Then
-            dgElementos.CurrentCell.Value = CType(dgElementos.EditingControl, ComboBox).SelectedValue
-            dgElementos.CancelEdit()
-            Exit Sub
-        End If
+        If ValorComboRejilla(dgElementos) Then Exit Sub
         MsgBox(My.Resources.msgValorNoValido, MsgBoxStyle.Information)
     End Sub
 

@@ -73,4 +73,52 @@ Public Module general
         Grafico.Chart.RecalcLayout()
     End Sub
 
+    ''' <summary>
+    ''' La fila nueva de una rejilla lleva en cada columna de la clave sin valor por defecto el
+    ''' código siguiente al mayor de la tabla, pues la rejilla la guarda antes de que se escriba.
+    ''' </summary>
+    Public Sub ClaveFilaNueva(ByVal sender As Object, ByVal e As DataTableNewRowEventArgs)
+        For Each Columna As DataColumn In e.Row.Table.PrimaryKey
+            If IsDBNull(e.Row(Columna)) Then
+                Dim Mayor As Object = e.Row.Table.Compute("max(" & Columna.ColumnName & ")", "")
+                e.Row(Columna) = If(IsDBNull(Mayor), 1, Mayor + 1)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Termina la edición de las rejillas; la fila nueva que no se ha rellenado
+    ''' más que en su clave se descarta.
+    ''' </summary>
+    Public Function ConfirmarRejillas(ByVal ParamArray Rejillas() As DataGridView) As Boolean
+        Try
+            For Each Rejilla As DataGridView In Rejillas
+                Dim Origen As BindingSource = Rejilla.DataSource
+                Rejilla.EndEdit()
+                Dim Fila As DataRowView = TryCast(Origen.Current, DataRowView)
+                If Fila IsNot Nothing AndAlso Fila.IsNew AndAlso Rejilla.Columns.Cast(Of DataGridViewColumn).All(Function(c) IsDBNull(Fila(c.DataPropertyName)) OrElse Fila.Row.Table.PrimaryKey.Contains(Fila.Row.Table.Columns(c.DataPropertyName))) Then
+                    Origen.CancelEdit()
+                Else
+                    Origen.EndEdit()
+                End If
+            Next
+            Return True
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Mono parses the display text of a grid's combo box instead of its value, so the value chosen
+    ''' is set in the current cell. False when the cell is not edited with a combo box.
+    ''' </summary>
+    Public Function ValorComboRejilla(ByVal Rejilla As DataGridView) As Boolean
+        Dim Combo As ComboBox = TryCast(Rejilla.EditingControl, ComboBox)
+        If Combo Is Nothing OrElse Combo.SelectedValue Is Nothing Then Return False
+        Rejilla.CurrentCell.Value = Combo.SelectedValue
+        Rejilla.CancelEdit()
+        Return True
+    End Function
+
 End Module

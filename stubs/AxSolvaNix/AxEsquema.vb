@@ -88,7 +88,6 @@ Namespace AxSolvaNix
         Private Escala As Single = 1
         Private Paleta As New ToolStrip
         Private MenuContextual As New ContextMenuStrip
-        Private m_OcxState As AxHost.State
 
         Public Sub New()
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
@@ -147,7 +146,7 @@ Namespace AxSolvaNix
             Return "Elemento"
         End Function
 
-        ' Nodes and reservoirs share one screen-number series, and so do the aquifer kinds.
+        ' Nudos y embalses comparten una serie de números de pantalla, y también los tipos de acuífero.
         Private Shared Function Serie(ByVal t As Integer) As String
             Return If(t >= 10 AndAlso t <= 12, "Nudo", NombreTipo(t))
         End Function
@@ -243,13 +242,6 @@ Namespace AxSolvaNix
         End Property
 
         Public Property OcxState() As AxHost.State
-            Get
-                Return m_OcxState
-            End Get
-            Set(ByVal value As AxHost.State)
-                m_OcxState = value
-            End Set
-        End Property
 
         Public ReadOnly Property Picture() As Image
             Get

@@ -403,7 +403,7 @@ Namespace GraphicsServer.GSNet.SeriesData
 
     ''' <summary>Hands the rows of a DataView to the series bound to one of its columns.</summary>
     Public Class DataViewDataProvider
-        Public ReadOnly Property Vista As DataView
+        Friend ReadOnly Vista As DataView
 
         Public Sub New(ByVal vista As DataView)
             Me.Vista = vista

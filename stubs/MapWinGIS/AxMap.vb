@@ -31,7 +31,6 @@ Namespace AxMapWinGIS
 
         Private m_Map As MapWinGIS.Map
         Private m_CursorMode As MapWinGIS.tkCursorMode = MapWinGIS.tkCursorMode.cmZoomIn
-        Private m_OcxState As AxHost.State
         ' Map point at the centre of the control and map units per pixel
         Private CentroX, CentroY As Double
         Private Escala As Double = 1
@@ -51,13 +50,6 @@ Namespace AxMapWinGIS
         End Sub
 
         Public Property OcxState As AxHost.State
-            Get
-                Return m_OcxState
-            End Get
-            Set(ByVal value As AxHost.State)
-                m_OcxState = value
-            End Set
-        End Property
 
         Public Function GetOcx() As Object
             Return m_Map

@@ -13,18 +13,12 @@ Namespace LegendControl
     Public Class Layer
         Private m_Legend As Legend
         Private m_Icon As Icon
-        Private m_Handle As Integer
+        Public ReadOnly Property Handle As Integer
 
         Friend Sub New(ByVal legend As Legend, ByVal handle As Integer)
             m_Legend = legend
-            m_Handle = handle
+            Me.Handle = handle
         End Sub
-
-        Public ReadOnly Property Handle As Integer
-            Get
-                Return m_Handle
-            End Get
-        End Property
 
         Public Property Icon As Icon
             Get
@@ -42,20 +36,14 @@ Namespace LegendControl
         Private m_Icon As Icon
         Private m_Text As String
         Private m_Expanded As Boolean = True
-        Private m_Handle As Integer
         Friend Capas As New List(Of Layer)
+        Public ReadOnly Property Handle As Integer
 
         Friend Sub New(ByVal legend As Legend, ByVal handle As Integer, ByVal text As String)
             m_Legend = legend
-            m_Handle = handle
+            Me.Handle = handle
             m_Text = text
         End Sub
-
-        Public ReadOnly Property Handle As Integer
-            Get
-                Return m_Handle
-            End Get
-        End Property
 
         Public Property Text As String
             Get
@@ -171,7 +159,7 @@ Namespace LegendControl
         End Sub
 
         ' All layers bottom to top, group by group
-        Private ReadOnly Property Todas As List(Of Layer)
+        Friend ReadOnly Property Todas As List(Of Layer)
             Get
                 Return m_Legend.Groups.Lista.SelectMany(Function(g) g.Capas).ToList()
             End Get
@@ -231,8 +219,6 @@ Namespace LegendControl
         Public Event GroupMouseDown As GroupMouseDownEventHandler
 
         Private Const Alto As Integer = 18
-        Private m_Groups As Groups
-        Private m_Layers As Layers
         Private m_SelectedLayer As Integer = -1
         Private Arrastrada As Integer = -1
         Private m_Map As MapWinGIS.Map
@@ -240,8 +226,8 @@ Namespace LegendControl
 
         Public Sub New()
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
-            m_Groups = New Groups(Me)
-            m_Layers = New Layers(Me)
+            Groups = New Groups(Me)
+            Layers = New Layers(Me)
         End Sub
 
         Public Property Map As MapWinGIS.Map
@@ -255,16 +241,7 @@ Namespace LegendControl
         End Property
 
         Public ReadOnly Property Groups As Groups
-            Get
-                Return m_Groups
-            End Get
-        End Property
-
         Public ReadOnly Property Layers As Layers
-            Get
-                Return m_Layers
-            End Get
-        End Property
 
         Public Property SelectedLayer As Integer
             Get
@@ -277,7 +254,7 @@ Namespace LegendControl
         End Property
 
         Friend Sub Reordenar()
-            Map.Ordenar(m_Groups.Lista.SelectMany(Function(g) g.Capas).Select(Function(l) l.Handle))
+            Map.Ordenar(Layers.Todas.Select(Function(l) l.Handle))
             Invalidate()
         End Sub
 
@@ -288,8 +265,8 @@ Namespace LegendControl
         ' Rows top to bottom: the group, or the layer with its group
         Private Function Filas() As List(Of KeyValuePair(Of Group, Layer))
             Dim f As New List(Of KeyValuePair(Of Group, Layer))
-            For i As Integer = m_Groups.Lista.Count - 1 To 0 Step -1
-                Dim g As Group = m_Groups.Lista(i)
+            For i As Integer = Groups.Lista.Count - 1 To 0 Step -1
+                Dim g As Group = Groups.Lista(i)
                 f.Add(New KeyValuePair(Of Group, Layer)(g, Nothing))
                 If g.Expanded Then
                     For j As Integer = g.Capas.Count - 1 To 0 Step -1
@@ -362,8 +339,8 @@ Namespace LegendControl
             Dim h As Integer = Arrastrada
             Arrastrada = -1
             If h < 0 OrElse Not f.HasValue OrElse (f.Value.Value IsNot Nothing AndAlso f.Value.Value.Handle = h) Then Return
-            Dim capa As Layer = m_Layers.ItemByHandle(h)
-            For Each g In m_Groups.Lista
+            Dim capa As Layer = Layers.ItemByHandle(h)
+            For Each g In Groups.Lista
                 g.Capas.Remove(capa)
             Next
             Dim destino As List(Of Layer) = f.Value.Key.Capas

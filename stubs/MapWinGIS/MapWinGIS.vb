@@ -49,19 +49,13 @@ Namespace MapWinGIS
     End Class
 
     Public Class Field
-        Private m_Type As FieldType
         Public Property Name As String
+        Public ReadOnly Property Type As FieldType
 
         Friend Sub New(ByVal nombre As String, ByVal tipo As FieldType)
             Name = nombre
-            m_Type = tipo
+            Type = tipo
         End Sub
-
-        Public ReadOnly Property Type As FieldType
-            Get
-                Return m_Type
-            End Get
-        End Property
     End Class
 
     Public Class Shapefile

@@ -4,8 +4,6 @@
 ' files, series files) and writes the result files, all from and into the current directory.
 Public Module Modelos
 
-    Public ReadOnly Invariante As CultureInfo = CultureInfo.InvariantCulture
-
     ''' <summary>Líneas del archivo, leído como UTF-8 o, si no lo es, como ISO-8859-1.</summary>
     Public Function Lineas(ByVal archivo As String) As String()
         Dim bytes() As Byte = File.ReadAllBytes(archivo)
@@ -47,12 +45,8 @@ Public Module Modelos
     End Function
 
     Public Function Txt(ByVal valor As Double) As String
-        Return valor.ToString("0.###", Invariante)
+        Return valor.ToString("0.###", CultureInfo.InvariantCulture)
     End Function
-
-    Public Sub Escribe(ByVal archivo As String, ByVal lineas As IEnumerable(Of String))
-        File.WriteAllLines(archivo, lineas)
-    End Sub
 
     ''' <summary>Año y mes que siguen en k meses al mes dado.</summary>
     Public Function Fecha(ByVal agnio As Integer, ByVal mes As Integer, ByVal k As Integer) As String
@@ -172,7 +166,7 @@ Public Module Modelos
             Next
         Next
         l.Add("FIN")
-        Escribe(archivo, l)
+        File.WriteAllLines(archivo, l)
     End Sub
 
     Public Function LeeSeries(ByVal archivo As String) As List(Of Double()())

@@ -9,27 +9,6 @@ Imports Mono.Data.Sqlite
 
 Namespace OleDb
 
-    Public Enum OleDbType
-        BigInt = 20
-        Binary = 128
-        [Boolean] = 11
-        Currency = 6
-        [Date] = 7
-        [Decimal] = 14
-        [Double] = 5
-        Guid = 72
-        [Integer] = 3
-        LongVarBinary = 205
-        LongVarWChar = 203
-        Numeric = 131
-        [Single] = 4
-        SmallInt = 2
-        UnsignedTinyInt = 17
-        VarBinary = 204
-        VarWChar = 202
-        WChar = 130
-    End Enum
-
     Public Class OleDbException
         Inherits DbException
 
@@ -65,11 +44,7 @@ Namespace OleDb
                 Dim csb As New DbConnectionStringBuilder()
                 csb.ConnectionString = _connectionString
                 If Not csb.ContainsKey("Data Source") Then Return ""
-                Dim ruta As String = CStr(csb("Data Source"))
-                If ruta.StartsWith("|DataDirectory|", StringComparison.OrdinalIgnoreCase) Then
-                    ruta = If(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), AppDomain.CurrentDomain.BaseDirectory) & "\" & ruta.Substring(15)
-                End If
-                Return ruta.Replace("\", "/")
+                Return CStr(csb("Data Source")).Replace("\", "/")
             End Get
         End Property
 
@@ -111,15 +86,12 @@ Namespace OleDb
                 _sqlite = Nothing
                 Throw New OleDbException(ex)
             End Try
-            OnStateChange(New StateChangeEventArgs(ConnectionState.Closed, ConnectionState.Open))
         End Sub
 
         Public Overrides Sub Close()
             If _sqlite Is Nothing Then Return
-            Dim anterior As ConnectionState = State
             _sqlite.Dispose()
             _sqlite = Nothing
-            If anterior <> ConnectionState.Closed Then OnStateChange(New StateChangeEventArgs(anterior, ConnectionState.Closed))
         End Sub
 
         ' The state is read from the SQLite connection each time, so there is nothing to refresh.
@@ -130,17 +102,8 @@ Namespace OleDb
             Throw New NotSupportedException()
         End Sub
 
-        Public Shadows Function BeginTransaction() As OleDbTransaction
-            Return CType(BeginDbTransaction(IsolationLevel.Unspecified), OleDbTransaction)
-        End Function
-
         Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As DbTransaction
-            If State <> ConnectionState.Open Then Throw New InvalidOperationException("La conexión no está abierta.")
-            Try
-                Return New OleDbTransaction(Me, _sqlite.BeginTransaction())
-            Catch ex As SqliteException
-                Throw New OleDbException(ex)
-            End Try
+            Throw New NotSupportedException()
         End Function
 
         Protected Overrides Function CreateDbCommand() As DbCommand
@@ -153,57 +116,8 @@ Namespace OleDb
         End Sub
     End Class
 
-    Public Class OleDbTransaction
-        Inherits DbTransaction
-
-        Private ReadOnly _connection As OleDbConnection
-        Friend ReadOnly Sqlite As SqliteTransaction
-
-        Friend Sub New(ByVal connection As OleDbConnection, ByVal transaction As SqliteTransaction)
-            _connection = connection
-            Sqlite = transaction
-        End Sub
-
-        Public Shadows ReadOnly Property Connection() As OleDbConnection
-            Get
-                Return _connection
-            End Get
-        End Property
-
-        Protected Overrides ReadOnly Property DbConnection() As DbConnection
-            Get
-                Return _connection
-            End Get
-        End Property
-
-        Public Overrides ReadOnly Property IsolationLevel() As IsolationLevel
-            Get
-                Return Sqlite.IsolationLevel
-            End Get
-        End Property
-
-        Public Overrides Sub Commit()
-            Try
-                Sqlite.Commit()
-            Catch ex As SqliteException
-                Throw New OleDbException(ex)
-            End Try
-        End Sub
-
-        Public Overrides Sub Rollback()
-            Try
-                Sqlite.Rollback()
-            Catch ex As SqliteException
-                Throw New OleDbException(ex)
-            End Try
-        End Sub
-    End Class
-
     Public Class OleDbParameter
         Inherits DbParameter
-
-        Private _oleDbType As OleDbType = OleDbType.VarWChar
-        Private _tipoFijado As Boolean
 
         Public Sub New()
         End Sub
@@ -213,93 +127,11 @@ Namespace OleDb
             Me.Value = value
         End Sub
 
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType)
-            ParameterName = name
-            OleDbType = dataType
-        End Sub
-
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer)
-            Me.New(name, dataType)
-            Me.Size = size
-        End Sub
-
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal srcColumn As String)
-            Me.New(name, dataType, size)
-            SourceColumn = srcColumn
-        End Sub
-
-        Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal srcColumn As String, ByVal srcVersion As DataRowVersion, ByVal value As Object)
-            Me.New(parameterName, dbType, size, srcColumn)
-            Me.Direction = direction
-            Me.IsNullable = isNullable
-            Me.Precision = precision
-            Me.Scale = scale
-            SourceVersion = srcVersion
-            Me.Value = value
-        End Sub
-
-        Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal sourceColumnNullMapping As Boolean, ByVal value As Object)
-            Me.New(parameterName, dbType, size, sourceColumn)
-            Me.Direction = direction
-            Me.Precision = precision
-            Me.Scale = scale
-            Me.SourceVersion = sourceVersion
-            Me.SourceColumnNullMapping = sourceColumnNullMapping
-            Me.Value = value
-        End Sub
-
-        Public Property OleDbType() As OleDbType
-            Get
-                Return _oleDbType
-            End Get
-            Set(ByVal value As OleDbType)
-                _oleDbType = value
-                _tipoFijado = True
-            End Set
-        End Property
-
-        Public Overrides Property DbType() As DbType
-            Get
-                Select Case _oleDbType
-                    Case OleDbType.BigInt : Return DbType.Int64
-                    Case OleDbType.Boolean : Return DbType.Boolean
-                    Case OleDbType.Currency : Return DbType.Currency
-                    Case OleDbType.Date : Return DbType.DateTime
-                    Case OleDbType.Decimal, OleDbType.Numeric : Return DbType.Decimal
-                    Case OleDbType.Double : Return DbType.Double
-                    Case OleDbType.Guid : Return DbType.Guid
-                    Case OleDbType.Integer : Return DbType.Int32
-                    Case OleDbType.Single : Return DbType.Single
-                    Case OleDbType.SmallInt : Return DbType.Int16
-                    Case OleDbType.UnsignedTinyInt : Return DbType.Byte
-                    Case OleDbType.Binary, OleDbType.VarBinary, OleDbType.LongVarBinary : Return DbType.Binary
-                    Case Else : Return DbType.String
-                End Select
-            End Get
-            Set(ByVal value As DbType)
-                Select Case value
-                    Case DbType.Int64 : OleDbType = OleDbType.BigInt
-                    Case DbType.Boolean : OleDbType = OleDbType.Boolean
-                    Case DbType.Currency : OleDbType = OleDbType.Currency
-                    Case DbType.Date, DbType.DateTime : OleDbType = OleDbType.Date
-                    Case DbType.Decimal : OleDbType = OleDbType.Decimal
-                    Case DbType.Double : OleDbType = OleDbType.Double
-                    Case DbType.Guid : OleDbType = OleDbType.Guid
-                    Case DbType.Int32 : OleDbType = OleDbType.Integer
-                    Case DbType.Single : OleDbType = OleDbType.Single
-                    Case DbType.Int16 : OleDbType = OleDbType.SmallInt
-                    Case DbType.Byte : OleDbType = OleDbType.UnsignedTinyInt
-                    Case DbType.Binary : OleDbType = OleDbType.VarBinary
-                    Case Else : OleDbType = OleDbType.VarWChar
-                End Select
-            End Set
-        End Property
-
         Public Overrides Sub ResetDbType()
-            _oleDbType = OleDbType.VarWChar
-            _tipoFijado = False
+            DbType = DbType.String
         End Sub
 
+        Public Overrides Property DbType() As DbType = DbType.String
         Public Overrides Property Direction() As ParameterDirection = ParameterDirection.Input
         Public Overrides Property IsNullable() As Boolean
         Public Overrides Property ParameterName() As String = ""
@@ -308,42 +140,17 @@ Namespace OleDb
         Public Overrides Property SourceColumnNullMapping() As Boolean
         Public Overrides Property SourceVersion() As DataRowVersion = DataRowVersion.Current
         Public Overrides Property Value() As Object
-        Public Overrides Property Precision() As Byte
-        Public Overrides Property Scale() As Byte
 
-        ' The value as SQLite takes it: Nothing and DBNull as NULL, and converted to the declared type
-        ' when the caller set one.
+        ' The value as SQLite takes it: Nothing and DBNull as NULL.
         Friend Function ValorSqlite() As Object
             If Value Is Nothing OrElse IsDBNull(Value) Then Return DBNull.Value
-            Dim v As Object = Value
-            If _tipoFijado AndAlso Not TypeOf v Is Byte() Then
-                Select Case DbType
-                    Case DbType.String, DbType.Guid, DbType.Binary
-                    Case DbType.Boolean : v = Convert.ToBoolean(v)
-                    Case Else : v = Convert.ChangeType(v, SqliteTipo(DbType), Globalization.CultureInfo.CurrentCulture)
-                End Select
-            End If
-            If TypeOf v Is Boolean Then Return If(CBool(v), 1, 0)
+            If TypeOf Value Is Boolean Then Return If(CBool(Value), 1, 0)
             ' SQLite would take a Decimal as text written in the current culture.
-            If TypeOf v Is Decimal Then Return CDbl(v)
+            If TypeOf Value Is Decimal Then Return CDbl(Value)
             ' A Single goes in as the Double of its shortest decimal form, the same Double a literal in
             ' the SQL text gives, so that a value read back from a single column compares equal.
-            If TypeOf v Is Single Then Return Double.Parse(CSng(v).ToString("R", Globalization.CultureInfo.InvariantCulture), Globalization.CultureInfo.InvariantCulture)
-            Return v
-        End Function
-
-        Private Shared Function SqliteTipo(ByVal tipo As DbType) As Type
-            Select Case tipo
-                Case DbType.Int64 : Return GetType(Long)
-                Case DbType.Int32 : Return GetType(Integer)
-                Case DbType.Int16 : Return GetType(Short)
-                Case DbType.Byte : Return GetType(Byte)
-                Case DbType.Single : Return GetType(Single)
-                Case DbType.Double : Return GetType(Double)
-                Case DbType.Decimal, DbType.Currency : Return GetType(Decimal)
-                Case DbType.DateTime : Return GetType(DateTime)
-                Case Else : Return GetType(String)
-            End Select
+            If TypeOf Value Is Single Then Return Double.Parse(CSng(Value).ToString("R", Globalization.CultureInfo.InvariantCulture), Globalization.CultureInfo.InvariantCulture)
+            Return Value
         End Function
     End Class
 
@@ -372,22 +179,10 @@ Namespace OleDb
             Next
         End Sub
 
-        Default Public Shadows Property Item(ByVal index As Integer) As OleDbParameter
+        Default Public Shadows ReadOnly Property Item(ByVal index As Integer) As OleDbParameter
             Get
                 Return _lista(index)
             End Get
-            Set(ByVal value As OleDbParameter)
-                _lista(index) = value
-            End Set
-        End Property
-
-        Default Public Shadows Property Item(ByVal parameterName As String) As OleDbParameter
-            Get
-                Return _lista(IndexOf(parameterName))
-            End Get
-            Set(ByVal value As OleDbParameter)
-                _lista(IndexOf(parameterName)) = value
-            End Set
         End Property
 
         Public Overrides ReadOnly Property Count() As Integer
@@ -467,7 +262,6 @@ Namespace OleDb
         Inherits DbCommand
 
         Private _connection As OleDbConnection
-        Private _transaction As OleDbTransaction
         Private ReadOnly _parameters As New OleDbParameterCollection()
         Private _sqlite As SqliteCommand
 
@@ -481,11 +275,6 @@ Namespace OleDb
         Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
             CommandText = cmdText
             _connection = connection
-        End Sub
-
-        Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection, ByVal transaction As OleDbTransaction)
-            Me.New(cmdText, connection)
-            _transaction = transaction
         End Sub
 
         Public Overrides Property CommandText() As String = ""
@@ -512,23 +301,7 @@ Namespace OleDb
             End Set
         End Property
 
-        Public Shadows Property Transaction() As OleDbTransaction
-            Get
-                Return _transaction
-            End Get
-            Set(ByVal value As OleDbTransaction)
-                _transaction = value
-            End Set
-        End Property
-
         Protected Overrides Property DbTransaction() As DbTransaction
-            Get
-                Return _transaction
-            End Get
-            Set(ByVal value As DbTransaction)
-                _transaction = CType(value, OleDbTransaction)
-            End Set
-        End Property
 
         Public Shadows ReadOnly Property Parameters() As OleDbParameterCollection
             Get
@@ -596,8 +369,6 @@ Namespace OleDb
                 Throw New OleDbException(New ArgumentException("No se han dado valores para uno o más parámetros requeridos."))
             End If
             Dim c As New SqliteCommand(sql, _connection.Sqlite)
-            c.CommandTimeout = CommandTimeout
-            If _transaction IsNot Nothing Then c.Transaction = _transaction.Sqlite
             For i As Integer = 0 To numParametros - 1
                 c.Parameters.Add(New SqliteParameter("@p" & (i + 1), _parameters(i).ValorSqlite()))
             Next
@@ -631,40 +402,13 @@ Namespace OleDb
                 MyBase.SelectCommand = value
             End Set
         End Property
-
-        Public Shadows Property InsertCommand() As OleDbCommand
-            Get
-                Return CType(MyBase.InsertCommand, OleDbCommand)
-            End Get
-            Set(ByVal value As OleDbCommand)
-                MyBase.InsertCommand = value
-            End Set
-        End Property
-
-        Public Shadows Property UpdateCommand() As OleDbCommand
-            Get
-                Return CType(MyBase.UpdateCommand, OleDbCommand)
-            End Get
-            Set(ByVal value As OleDbCommand)
-                MyBase.UpdateCommand = value
-            End Set
-        End Property
-
-        Public Shadows Property DeleteCommand() As OleDbCommand
-            Get
-                Return CType(MyBase.DeleteCommand, OleDbCommand)
-            End Get
-            Set(ByVal value As OleDbCommand)
-                MyBase.DeleteCommand = value
-            End Set
-        End Property
     End Class
 
     ' Turns the Jet SQL the program sends into SQLite SQL.
     Friend NotInheritable Class JetSql
 
         Private Shared ReadOnly TiposJet As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
-            {"long", "INT"}, {"integer", "INT"}, {"single", "REAL"}}
+            {"long", "INT"}, {"single", "REAL"}}
 
         Public Shared Function ASqlite(ByVal sql As String, ByRef numParametros As Integer) As String
             Dim sb As New StringBuilder(sql.Length + 16)
@@ -696,9 +440,7 @@ Namespace OleDb
                             Loop
                             Dim palabra As String = sql.Substring(i, fin - i)
                             Dim tipo As String = Nothing
-                            ' INTEGER PRIMARY KEY stays: it is SQLite's auto-numbered key.
-                            If esDDL AndAlso TiposJet.TryGetValue(palabra, tipo) AndAlso
-                                Not Regex.IsMatch(sql.Substring(fin), "^\s+primary\s+key\b", RegexOptions.IgnoreCase) Then
+                            If esDDL AndAlso TiposJet.TryGetValue(palabra, tipo) Then
                                 sb.Append(tipo)
                             ElseIf esDDL AndAlso palabra.Equals("default", StringComparison.OrdinalIgnoreCase) Then
                                 sb.Append(palabra).Append(" "c)

@@ -15,4 +15,29 @@ Public Module BaseDatosPrueba
         Return archivo
     End Function
 
+    ''' <summary>Ejecuta en la base de datos la orden SQL con los valores como parámetros.</summary>
+    Public Sub Ejecuta(ByVal bda As String, ByVal sql As String, ByVal ParamArray valores() As Object)
+        Using cn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & bda)
+            cn.Open()
+            Dim com As New OleDb.OleDbCommand(sql, cn)
+            For Each v As Object In valores
+                com.Parameters.AddWithValue("?", v)
+            Next
+            com.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>Filas de la consulta SQL en la base de datos, con los valores como parámetros.</summary>
+    Public Function Consulta(ByVal bda As String, ByVal sql As String, ByVal ParamArray valores() As Object) As DataTable
+        Dim dt As New DataTable
+        Using cn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & bda)
+            Dim da As New OleDb.OleDbDataAdapter(sql, cn)
+            For Each v As Object In valores
+                da.SelectCommand.Parameters.AddWithValue("?", v)
+            Next
+            da.Fill(dt)
+        End Using
+        Return dt
+    End Function
+
 End Module

@@ -15,31 +15,10 @@ Public Class EscrituraDatosTests
         Directory.CreateDirectory(mCarpeta)
     End Sub
 
-    Private Function Conexion() As OleDb.OleDbConnection
-        Dim cn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mBD)
-        cn.Open()
-        Return cn
-    End Function
-
     ' Inserta una fila en tabla ("Tabla" o "Tabla(columnas)") con los valores como parámetros.
     Friend Sub Inserta(ByVal tabla As String, ByVal ParamArray valores() As Object)
-        Using cn As OleDb.OleDbConnection = Conexion()
-            Dim cmd As New OleDb.OleDbCommand("insert into " & tabla & " values (" & String.Join(",", Enumerable.Repeat("?", valores.Length)) & ")", cn)
-            For Each v As Object In valores
-                cmd.Parameters.AddWithValue("@p", v)
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
+        Ejecuta(mBD, "insert into " & tabla & " values (" & String.Join(",", Enumerable.Repeat("?", valores.Length)) & ")", valores)
     End Sub
-
-    Private Function Consulta(ByVal sql As String) As DataTable
-        Dim dt As New DataTable
-        Using cn As OleDb.OleDbConnection = Conexion()
-            Dim da As New OleDb.OleDbDataAdapter(sql, cn)
-            da.Fill(dt)
-        End Using
-        Return dt
-    End Function
 
     ' Filas de un elemento como las escriben Data.NewEscElemRow y Data.NewTauxMensualMedio (un valor por mes, de octubre a septiembre).
     Private Sub Elemento(ByVal cod As Integer, ByVal tipo As Integer, ByVal nombre As String, ByVal origen As Integer, ByVal destino As Integer, ByVal numUser As Integer)
@@ -84,10 +63,8 @@ Public Class EscrituraDatosTests
         Inserta("MC_DatosGenerales(CodEscenario,Titulo1,Titulo2,ModTemper,ModContArbitrarios,ModOD,ModNitrogeno,ModFito,ArchAport,ArchResul)",
                 1, "Calidad", "Prueba", True, 0, False, False, False, "gescal.apo", "gescal.res")
         Inserta("MC_ArchivosSimulacion", 1, "gescal.dat", "coeftes.cal", "cond.res", "emb.res", "gescal.csv", 0, "cond.cal", 0, "emb.cal", "gescal.err")
-        Using cn As OleDb.OleDbConnection = Conexion()
-            Call New OleDb.OleDbCommand("insert into MCDatosGeneralesContaminantes select IdCont, NombreContaminante, ValorTectaContaminante, 1, filtroModTemp, " &
-                                        "filtroModOD, filtroModNitrogeno, filtroModFito from MCDatosGeneralesContaminantes where CodEscenario=0", cn).ExecuteNonQuery()
-        End Using
+        Ejecuta(mBD, "insert into MCDatosGeneralesContaminantes select IdCont, NombreContaminante, ValorTectaContaminante, 1, filtroModTemp, " &
+                "filtroModOD, filtroModNitrogeno, filtroModFito from MCDatosGeneralesContaminantes where CodEscenario=0")
         Elemento(1, 10, "Nudo 1", 0, 0, 1)
         Elemento(2, 10, "Nudo 2", 0, 0, 2)
         Embalse(3, 1)
@@ -128,7 +105,7 @@ Public Class EscrituraDatosTests
             Dim msg As String = ""
             Assert.True(New ClaseLectura(mBD, 1).CopiaApoArchivosaBD(msg, New Form, ClaseLectura.eModelos.SimGes))
             Assert.Equal("", msg)
-            Dim dt As DataTable = Consulta("select CodElemento, Annio, Mes, Valor from TAuxMensualHistor where TipoDato=202 and CodEscenario=1 order by CodElemento, Annio, Mes")
+            Dim dt As DataTable = Consulta(mBD, "select CodElemento, Annio, Mes, Valor from TAuxMensualHistor where TipoDato=202 and CodEscenario=1 order by CodElemento, Annio, Mes")
             Assert.Equal(48, dt.Rows.Count)
             Assert.Equal({4.0, 1980, 10, factor * 1}, {CDbl(dt.Rows(0)(0)), CDbl(dt.Rows(0)(1)), CDbl(dt.Rows(0)(2)), CDbl(dt.Rows(0)(3))})
             Assert.Equal({4.0, 1981, 1, factor * 4}, {CDbl(dt.Rows(3)(0)), CDbl(dt.Rows(3)(1)), CDbl(dt.Rows(3)(2)), CDbl(dt.Rows(3)(3))})

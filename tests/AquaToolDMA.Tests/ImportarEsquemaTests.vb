@@ -12,7 +12,7 @@ Public Class ImportarEsquemaTests
     ' desplazado (dx, dy) en el dibujo.
     Private Shared Sub CreaEscenario(ByVal bda As String, ByVal dir As String, ByVal dx As Single, ByVal dy As Single)
         Ejecuta(bda, "INSERT INTO Escenario (NomModelo, NomEscenario, TipoModelo, ArchTopo, PathEscenario) VALUES (?,?,?,?,?)", "Modelo", dir, 1, "esquema.tpa", dir)
-        Dim esc As Integer = CInt(Lee(bda, "SELECT MAX(CodEscenario) FROM Escenario").Rows(0)(0))
+        Dim esc As Integer = CInt(Consulta(bda, "SELECT MAX(CodEscenario) FROM Escenario").Rows(0)(0))
         Dim sql As String = "INSERT INTO TAuxEscElem (CodEscenario, CodElemento, CodTipoElem, NomElem, NudoOrigen, NudoDestino, NumUser) VALUES (?,?,?,?,?,?,?)"
         Ejecuta(bda, sql, esc, 1, 10, "Nudo nº 1", 0, 0, 1)
         Ejecuta(bda, sql, esc, 2, 12, "Embalse nº 1", 0, 0, 1)
@@ -33,30 +33,6 @@ Public Class ImportarEsquemaTests
         Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(bda), dir))
         Call New XDocument(New XElement("Esquema", elementos)).Save(Path.Combine(Path.GetDirectoryName(bda), dir, "esquema.tpa"))
     End Sub
-
-    Private Shared Function Conexion(ByVal bda As String) As OleDb.OleDbConnection
-        Dim cn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & bda)
-        cn.Open()
-        Return cn
-    End Function
-
-    Private Shared Sub Ejecuta(ByVal bda As String, ByVal sql As String, ByVal ParamArray valores() As Object)
-        Using cn As OleDb.OleDbConnection = Conexion(bda)
-            Dim com As New OleDb.OleDbCommand(sql, cn)
-            For Each v As Object In valores
-                com.Parameters.AddWithValue("?", v)
-            Next
-            com.ExecuteNonQuery()
-        End Using
-    End Sub
-
-    Private Shared Function Lee(ByVal bda As String, ByVal sql As String) As DataTable
-        Dim dt As New DataTable
-        Using cn As OleDb.OleDbConnection = Conexion(bda)
-            Call New OleDb.OleDbDataAdapter(sql, cn).Fill(dt)
-        End Using
-        Return dt
-    End Function
 
     ' Responde a los diálogos modales de la importación en cuanto aparecen: elige el escenario
     ' CodEscenarioElegido y lleva el esquema importado a (1000, 500) con escala 0,5.
@@ -100,14 +76,14 @@ Public Class ImportarEsquemaTests
 
         Dim esquema As XDocument = Importa(ini, imp)
 
-        Dim elem As DataTable = Lee(ini, "SELECT CodElemento, NudoOrigen, NudoDestino FROM TAuxEscElem WHERE CodEscenario=1 ORDER BY CodElemento")
+        Dim elem As DataTable = Consulta(ini, "SELECT CodElemento, NudoOrigen, NudoDestino FROM TAuxEscElem WHERE CodEscenario=1 ORDER BY CodElemento")
         Assert.Equal({1, 2, 3, 4, 5, 6}, elem.Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
         Assert.Equal({4, 5}, {CInt(elem.Rows(5)(1)), CInt(elem.Rows(5)(2))})
-        Assert.Equal({1, 2}, Lee(ini, "SELECT CodElemento FROM IndicAlarma ORDER BY CodElemento").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
-        Assert.Equal(2, CInt(Lee(ini, "SELECT gtIndAlarma FROM Conducciones WHERE CodElemento=6").Rows(0)(0)))
-        Assert.Equal(4, CInt(Lee(ini, "SELECT pNVertidos FROM Embalses WHERE CodElemento=5").Rows(0)(0)))
+        Assert.Equal({1, 2}, Consulta(ini, "SELECT CodElemento FROM IndicAlarma ORDER BY CodElemento").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
+        Assert.Equal(2, CInt(Consulta(ini, "SELECT gtIndAlarma FROM Conducciones WHERE CodElemento=6").Rows(0)(0)))
+        Assert.Equal(4, CInt(Consulta(ini, "SELECT pNVertidos FROM Embalses WHERE CodElemento=5").Rows(0)(0)))
         ' La geometría importada lleva un id nuevo: el 1 ya lo tenía el embalse inicial.
-        Assert.Equal({2, 5}, Lee(ini, "SELECT CodElemento FROM TAuxGeomEmb ORDER BY id").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
+        Assert.Equal({2, 5}, Consulta(ini, "SELECT CodElemento FROM TAuxGeomEmb ORDER BY id").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
 
         Assert.Equal(2, esquema.Root.Element("Elementos").Element("Nudo").Elements.Count)
         Dim embalse As XElement = Registro(esquema, 5), conduccion As XElement = Registro(esquema, 6)
@@ -130,7 +106,7 @@ Public Class ImportarEsquemaTests
 
         Importa(ini, imp)
 
-        Assert.Equal(5, CInt(Lee(ini, "SELECT COUNT(*) FROM TAuxEscElem").Rows(0)(0)))
+        Assert.Equal(5, CInt(Consulta(ini, "SELECT COUNT(*) FROM TAuxEscElem").Rows(0)(0)))
     End Sub
 
 End Class

@@ -17,14 +17,6 @@ Public Class ModelosTests
     Public Sub New()
         mDatos.Escenario(1)
     End Sub
-    Private Sub Actualiza(ByVal sql As String, ByVal ParamArray valores() As Object)
-        Using cn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mBD)
-            cn.Open()
-            Dim cmd As New OleDb.OleDbCommand(sql, cn)
-            For Each v As Object In valores : cmd.Parameters.AddWithValue("@p", v) : Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
 
     ' Como AquaToolDMA: el programa de la carpeta de la aplicación, en la carpeta del escenario, esperando como mucho 60 s.
     Private Sub Ejecuta(ByVal programa As String)
@@ -58,8 +50,8 @@ Public Class ModelosTests
     <Fact>
     Public Sub GescalEscribeLosArchivosDeGesArchConLasAportacionesDeCalidadYLosResultadosDeSimges()
         ' aportación de calidad (temperatura 1001) de la base de datos, escrita por EscrituraGescal en gescal.apo
-        Actualiza("update Escenario set DatosAportacionesGesCal=?", 1)
-        Actualiza("update Aportacion set FuenteDatosCalidad=?", 1)
+        BaseDatosPrueba.Ejecuta(mBD, "update Escenario set DatosAportacionesGesCal=?", 1)
+        BaseDatosPrueba.Ejecuta(mBD, "update Aportacion set FuenteDatosCalidad=?", 1)
         mDatos.Mensual(4, 1001, New Func(Of Integer, Double)(Function(i) 10 + i))
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Coeftes.cal"), Path.Combine(mCarpeta, "coeftes.cal"))
         Using sg As New simges
@@ -118,7 +110,7 @@ Public Class ModelosTests
         Dim series As Integer = CInt(Val(File.ReadAllText(Path.Combine(mCarpeta, "punteo.num"))))
         Assert.Equal(2, series)
         Assert.Equal({"SERIE 1", "1981 1 4", "1981 2 5"}, Lee("simrisk.apo").Skip(3).Take(3))
-        Actualiza("update ArchivosSimulacion set RKNumeroSimulaciones=?", series)
+        BaseDatosPrueba.Ejecuta(mBD, "update ArchivosSimulacion set RKNumeroSimulaciones=?", series)
         Using sr As New Simrisk
             Assert.Equal("", sr.EscribeSimrisk(mBD, 1))
         End Using

@@ -27,14 +27,7 @@ Public Class ProgramaTests
     End Function
 
     Private Shared Function Cuenta(ByVal bda As String, ByVal sql As String, ByVal ParamArray valores() As Object) As Integer
-        Using cn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & bda)
-            cn.Open()
-            Dim com As New OleDb.OleDbCommand(sql, cn)
-            For Each v As Object In valores
-                com.Parameters.AddWithValue("?", v)
-            Next
-            Return CInt(com.ExecuteScalar())
-        End Using
+        Return CInt(Consulta(bda, sql, valores).Rows(0)(0))
     End Function
 
     ' Respuestas a los diálogos modales en cuanto aparecen: la de los mensajes, la del editor de

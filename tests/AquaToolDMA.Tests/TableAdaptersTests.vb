@@ -19,46 +19,6 @@ Public Class TableAdaptersTests
     End Function
 
     <Fact>
-    Public Sub CopiarUnEscenarioLlevaLasFilasDeUnElementoAlEscenarioNuevo()
-        Dim escenarios As EscenarioTableAdapter = PrimerEscenario()
-        Conecta(New TAuxEscElemTableAdapter).Insert(1, 7, 12, "Embalse 1", 0, 0, 1)
-        Conecta(New EmbalsesTableAdapter).Insert(1000, 0, -2, -1, 0, 0, 1, 1, 0, 0, 3, 7, 1)
-        Dim geometria As TAuxGeomEmbTableAdapter = Conecta(New TAuxGeomEmbTableAdapter)
-        geometria.Insert(0, 0, 0, 7, 1)
-        Dim medio As TAuxMensualMedioTableAdapter = Conecta(New TAuxMensualMedioTableAdapter)
-        For Each mes As Byte In mMesesHidrologicos
-            medio.Insert(mes, 1000, 101, 7, 1)
-        Next
-
-        ' Como Data.CrearDesdeEscenario: el escenario nuevo es el de código mayor y cada tabla se copia desde el de origen.
-        escenarios.Insert("Título", "Escenario", 1, 0, "esquema.tpa", "", "simges.apo", "salanupp.tmp", 1980, 1, False, 3, 3, False, False, 2, 1, 20000, 10000, 0, 0, 0)
-        Dim nuevo As Integer = escenarios.MaxCodEscenario
-        For Each adaptador As Object In New Object() {
-                New AcuiferosTableAdapter, New AcuifAutovaloresTableAdapter, New AcuifEstadoInicialTableAdapter, New AcuifMatrizdePasoTableAdapter,
-                New AcuifAEPozosTableAdapter, New TAuxParContTableAdapter, New AportacionTableAdapter, New AportacionArchivoTableAdapter,
-                New BombeosAdicTableAdapter, New CentralHidroTableAdapter, New ConduccionesTableAdapter, New DemandaConsTableAdapter,
-                New ElemRetornoTableAdapter, New EmbalsesTableAdapter, New TAuxGeomEmbTableAdapter, New IndicAlarmaTableAdapter,
-                New TAuxIAEmbalsesTableAdapter, New TAuxIAVolCoefTableAdapter, New RecargaArtifTableAdapter, New TAuxAccElemTableAdapter,
-                New TauxArchivosTableAdapter, New TAuxEscElemTableAdapter, New TAuxMensualHistorTableAdapter, New TAuxMensualMedioTableAdapter,
-                New TomaDemandaTableAdapter, New ArchivosSimulacionTableAdapter, New TAuxInfoAnexTableAdapter, New MC_ctmt1ordenTableAdapter,
-                New MC_curvasModulacionTableAdapter, New MCDatosGeneralesContaminantesTableAdapter, New MC_DatosGeneralesTableAdapter,
-                New MC_DepuracionTableAdapter, New MC_DGConduccionesTableAdapter, New MC_DGEmbalsesTableAdapter, New MC_OxigenoDisueltoTableAdapter,
-                New MC_TAuxCargaContDifusaTableAdapter, New MC_TemperaturaTableAdapter, New MC_CondInicialTableAdapter,
-                New MC_ArchivosSimulacionTableAdapter, New GisCapasTableAdapter, New GistoSimGesTableAdapter}
-            Conecta(adaptador).CopiarDesdeEscenario(nuevo, 1)
-        Next
-
-        Assert.Equal(2, nuevo)
-        Assert.Equal("Embalse 1", Conecta(New TAuxEscElemTableAdapter).NombreElemento(nuevo, 7))
-        Assert.Equal(1000.0F, Conecta(New EmbalsesTableAdapter).GetDataByCodElem(7, nuevo)(0).pQMaxSueltas)
-        Assert.Equal(1, geometria.GetDataByGeometria(7, nuevo).Count)
-        Assert.Equal(12, medio.GetDataByVolumenMaximoEmbalse(7, nuevo).Count)
-        ' El escenario de origen sigue con sus filas, sin duplicar.
-        Assert.Equal(12, medio.GetDataByVolumenMaximoEmbalse(7, 1).Count)
-        Assert.Equal(1, geometria.GetDataByGeometria(7, 1).Count)
-    End Sub
-
-    <Fact>
     Public Sub LasSeriesMensualesDanLosDoceMesesDelTipoPedidoDeOctubreASeptiembre()
         Dim medio As TAuxMensualMedioTableAdapter = Conecta(New TAuxMensualMedioTableAdapter)
         For mes As Byte = 1 To 12

@@ -1,6 +1,5 @@
 Imports System.IO
 Imports AQTLibValidacionDatosDMA
-Imports OleDb
 Imports Xunit
 
 ''' <summary>
@@ -12,11 +11,9 @@ Public Class ValidacionTests
 
     Private ReadOnly mBD As String = BaseDatosPrueba.CopiaPlantilla()
     Private ReadOnly mEsc As String = Path.Combine(Path.GetDirectoryName(mBD), "Esc1")
-    Private ReadOnly mCon As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mBD)
 
     Public Sub New()
         Directory.CreateDirectory(mEsc)
-        mCon.Open()
         Fila("Escenario", "NomEscenario", "Prueba", "PathEscenario", "Esc1", "DatosAportacionesGesCal", 1)
         Elem(1, "E1", 12, 1, -1, -1) : Elem(2, "N0", 10, 0, -1, -1) : Elem(3, "A1", 20, 1, -1, 1) : Elem(4, "C1", 50, 1, 1, 2)
         Fila("Embalses", "CodElemento", 1, "aVInicial", 10, "pQMaxSueltas", 100, "pNVertidos", 2, "pInfCoefA", 0, "pInfCoefB", 0, "pInfCoefC", 0, "pCodAcuifInfilt", -1, "pAccElemInfilt", -1)
@@ -28,14 +25,7 @@ Public Class ValidacionTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        mCon.Close()
         Directory.Delete(Path.GetDirectoryName(mBD), True)
-    End Sub
-
-    Private Sub Ejecuta(ByVal sql As String, ByVal ParamArray valores() As Object)
-        Dim cmd As New OleDbCommand(sql, mCon)
-        For Each v As Object In valores : cmd.Parameters.AddWithValue("@p", v) : Next
-        cmd.ExecuteNonQuery()
     End Sub
 
     Private Sub Fila(ByVal tabla As String, ByVal ParamArray pares() As Object)
@@ -44,7 +34,7 @@ Public Class ValidacionTests
         For i As Integer = 0 To pares.Length - 1 Step 2
             campos &= "," & pares(i) : valores.Add(pares(i + 1))
         Next
-        Ejecuta("insert into " & tabla & " (" & campos & ") values (?" & String.Concat(Enumerable.Repeat(",?", valores.Count - 1)) & ")", valores.ToArray())
+        Ejecuta(mBD, "insert into " & tabla & " (" & campos & ") values (?" & String.Concat(Enumerable.Repeat(",?", valores.Count - 1)) & ")", valores.ToArray())
     End Sub
 
     Private Sub Elem(ByVal cod As Integer, ByVal nom As String, ByVal tipo As Integer, ByVal numUser As Integer, ByVal origen As Integer, ByVal destino As Integer)
@@ -59,7 +49,7 @@ Public Class ValidacionTests
     Public Sub SimGesEscenarioCorrectoYEmbalseConVolumenMaximoBajoElMinimo()
         Dim msg As String = Nothing
         Assert.Equal(TipoResultadoRevision.SinErrores, New clsValidador(mBD, 1).Escenario(msg, eModelos.SimGes))
-        Ejecuta("update TAuxMensualMedio set Valor=? where CodElemento=1 and TipoDato=101 and Mes=3", 50)
+        Ejecuta(mBD, "update TAuxMensualMedio set Valor=? where CodElemento=1 and TipoDato=101 and Mes=3", 50)
         Assert.Equal(TipoResultadoRevision.ErroresFatales, New clsValidador(mBD, 1).Escenario(msg))
         Assert.Contains("Error: E1: Volúmenes mensuales del embalse incorrectos", msg)
         Assert.Equal(msg, File.ReadAllText(Path.Combine(mEsc, "aqt1.err")))
@@ -86,7 +76,7 @@ Public Class ValidacionTests
     ' El error del primer elemento sigue en el resultado aunque los demás elementos y las aportaciones estén bien.
     <Fact>
     Public Sub GesCalRecuerdaElErrorDeUnElementoAnterior()
-        Ejecuta("update Escenario set SimulaGescal=? where CodEscenario=1", True)
+        Ejecuta(mBD, "update Escenario set SimulaGescal=? where CodEscenario=1", True)
         Fila("MC_DatosGenerales", "ModTemper", False, "ModContArbitrarios", 0, "ModOD", False, "ModNitrogeno", False, "ModFito", False)
         Fila("MC_DGEmbalses", "gtCodOrigen", 1, "intTpoCalculo", 5, "valTermoclina", 0)
         File.WriteAllText(Path.Combine(mEsc, "salanupp.tmp"), "<SIMGES><NANY>1</NANY><NANI>2000</NANI><NOMAPI>""A1""</NOMAPI><NAPINT>1</NAPINT></SIMGES>")
@@ -96,8 +86,8 @@ Public Class ValidacionTests
 
     <Fact>
     Public Sub OptiGesMarcaNivelesDeCaudalMinimoDesordenados()
-        Ejecuta("update Escenario set SimulaOptiges=? where CodEscenario=1", True)
-        Ejecuta("update Conducciones set OP_N1=? where CodElemento=4", 80)
+        Ejecuta(mBD, "update Escenario set SimulaOptiges=? where CodEscenario=1", True)
+        Ejecuta(mBD, "update Conducciones set OP_N1=? where CodElemento=4", 80)
         Dim msg As String = Nothing
         Assert.Equal(TipoResultadoRevision.ErroresFatales, New clsValidador(mBD, 1).Escenario(msg, eModelos.OPTIGES))
         Assert.Equal("Los niveles de caudal mínimo deben cumplir 0 <= N1 <= N2 <= N3 <= 100", msg)

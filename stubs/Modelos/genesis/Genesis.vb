@@ -35,7 +35,7 @@ Module Genesis
         gen.Add("Aportación total de cada serie:")
         gen.AddRange(series.Select(Function(s, i) "  Serie " & (i + 1) & ": " & Txt(s.Sum(Function(m) m.Sum))))
         gen.Add("Archivo de series: " & archivos(2))
-        Escribe(archivos(0), gen)
+        File.WriteAllLines(archivos(0), gen)
     End Sub
 
 End Module

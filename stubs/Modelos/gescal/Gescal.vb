@@ -49,11 +49,11 @@ Module Gescal
 
             Dim cabecera As String = "Elemento " & String.Join(" ", constituyentes.Select(Function(c) """" & c & """"))
             Dim tabla = Function(elementos As List(Of Elemento)) elementos.Select(Function(e) """" & e.Nombre & """ " & String.Join(" ", mezcla.Select(AddressOf Txt)))
-            Escribe(a(9), {"RESULTADOS PARCIALES DE CONDUCCIONES", cabecera}.Concat(tabla(conducciones)))
-            Escribe(a(10), {"RESULTADOS PARCIALES DE EMBALSES", cabecera}.Concat(tabla(embalses)))
-            Escribe(a(15), {"DATOS PARA CALIBRACION DE CONDUCCIONES (indicador " & a(14) & ")", cabecera}.Concat(tabla(conducciones)))
-            Escribe(a(17), {"DATOS PARA CALIBRACION DE EMBALSES (indicador " & a(16) & ")", cabecera}.Concat(tabla(embalses)))
-            Escribe(a(12), {"Elemento;Constituyente;Concentracion"}.Concat(
+            File.WriteAllLines(a(9), {"RESULTADOS PARCIALES DE CONDUCCIONES", cabecera}.Concat(tabla(conducciones)))
+            File.WriteAllLines(a(10), {"RESULTADOS PARCIALES DE EMBALSES", cabecera}.Concat(tabla(embalses)))
+            File.WriteAllLines(a(15), {"DATOS PARA CALIBRACION DE CONDUCCIONES (indicador " & a(14) & ")", cabecera}.Concat(tabla(conducciones)))
+            File.WriteAllLines(a(17), {"DATOS PARA CALIBRACION DE EMBALSES (indicador " & a(16) & ")", cabecera}.Concat(tabla(embalses)))
+            File.WriteAllLines(a(12), {"Elemento;Constituyente;Concentracion"}.Concat(
                 conducciones.Concat(embalses).SelectMany(Function(e) constituyentes.Select(Function(c, k) e.Nombre & ";" & c & ";" & Txt(mezcla(k))))))
 
             Dim res As New List(Of String) From {"RESULTADOS DE GESCAL", datos(0), datos(1), "Simulación de SIMGES: " & nany & " años desde " & nani,
@@ -61,11 +61,11 @@ Module Gescal
             For k As Integer = 0 To constituyentes.Count - 1
                 res.Add("  " & constituyentes(k) & ": media de las aportaciones " & Txt(mezcla(k)) & " (" & String.Join(" ", medias(k).Select(AddressOf Txt)) & ")")
             Next
-            Escribe(a(11), res)
+            File.WriteAllLines(a(11), res)
         Catch ex As Exception
             incidencias.Add(ex.Message)
         End Try
-        Escribe(a(19), {"INCIDENCIAS DE GESCAL: " & incidencias.Count}.Concat(incidencias))
+        File.WriteAllLines(a(19), {"INCIDENCIAS DE GESCAL: " & incidencias.Count}.Concat(incidencias))
     End Sub
 
 End Module

@@ -8,7 +8,7 @@ Module Optiges
         ' "V versión", "modelo", "escenario", OTTamOpti OTNumOpti Agnio1, indicadores, números de
         ' elementos, OTKConducciones OTKDemandas OTKByPass y las secciones de elementos
         Dim d() As String = Lineas("DATGEN.OPT")
-        Escribe("ecodatos.opt", {"ECO DE DATOS DE OPTIGES", ""}.Concat(d))
+        File.WriteAllLines("ecodatos.opt", {"ECO DE DATOS DE OPTIGES", ""}.Concat(d))
         Dim horizonte() As String = Campos(d(3)), k() As String = Campos(d(6))
         Dim secciones As List(Of Seccion) = Modelos.Secciones(d, 7)
         Dim res As New List(Of String) From {"RESUMEN DE RESULTADOS DE OPTIGES", "Versión: " & Campos(d(0))(0), "Modelo: " & Campos(d(1))(0), "Escenario: " & Campos(d(2))(0),
@@ -17,7 +17,7 @@ Module Optiges
         res.AddRange(Resumen(secciones))
         res.Add("")
         res.Add("Demanda anual: " & Txt(TotalAnual(ElementosDe(secciones, "DEMANDAS"), "214")))
-        Escribe("resumen.opt", res)
+        File.WriteAllLines("resumen.opt", res)
     End Sub
 
 End Module

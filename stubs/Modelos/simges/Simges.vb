@@ -15,7 +15,7 @@ Module Simges
             Dim agnio1 As Integer = CInt(Campos(ctl(3))(0)), nAgnios As Integer = CInt(Campos(ctl(3))(1))
             Dim fis() As String = Lineas(arch(0))
             Dim secciones As List(Of Seccion) = Modelos.Secciones(fis, 0)
-            Escribe(arch(3), {"ECO DE DATOS DE SIMGES", "", "simges.ctl:"}.Concat(ctl).Concat({"", arch(0) & ":"}).Concat(fis))
+            File.WriteAllLines(arch(3), {"ECO DE DATOS DE SIMGES", "", "simges.ctl:"}.Concat(ctl).Concat({"", arch(0) & ":"}).Concat(fis))
 
             ' la columna de cada aportación en el archivo de aportaciones es el último campo de su línea
             Dim apos As List(Of Elemento) = ElementosDe(secciones, "APORTACIONES")
@@ -49,7 +49,7 @@ Module Simges
             res.Add("Aportación media anual: " & Txt(totalApo / nAgnios))
             res.Add("Demanda anual: " & Txt(demanda))
             res.Add("Balance medio anual (aportación - demanda): " & Txt(totalApo / nAgnios - demanda))
-            Escribe(arch(4), res)
+            File.WriteAllLines(arch(4), res)
 
             Dim anu As New List(Of String) From {"RESULTADOS ANUALES DE SIMGES", "Año " & String.Join(" ", apos.Select(Function(e) """" & e.Nombre & """")) & " Total Demanda"}
             For k As Integer = 0 To nAgnios - 1
@@ -57,14 +57,14 @@ Module Simges
                 Dim valores() As Double = Enumerable.Range(0, apos.Count).Select(Function(j) anual(fila, j)).ToArray
                 anu.Add((agnio1 + k) & "/" & Right(CStr(agnio1 + k + 1), 2) & " " & String.Join(" ", valores.Select(AddressOf Txt)) & " " & Txt(valores.Sum) & " " & Txt(demanda))
             Next
-            Escribe(arch(5), anu)
+            File.WriteAllLines(arch(5), anu)
 
             Call New XDocument(New XElement("SIMGES", New XElement("NANY", nAgnios), New XElement("NANI", agnio1), New XElement("NAPINT", apos.Count),
                 New XElement("NOMAPI", String.Join(",", apos.Select(Function(e) """" & Left(e.Nombre, 10) & """"))))).Save(arch(2))
         Catch ex As Exception
             incidencias.Add(ex.Message)
         End Try
-        Escribe("simges.err", {"INCIDENCIAS DE LA SIMULACION: " & incidencias.Count}.Concat(incidencias))
+        File.WriteAllLines("simges.err", {"INCIDENCIAS DE LA SIMULACION: " & incidencias.Count}.Concat(incidencias))
     End Sub
 
 End Module

@@ -32,7 +32,7 @@ Module Simrisk
         res.Add("")
         res.Add("DATOS (simrisk.dat)")
         res.AddRange(dat)
-        Escribe("simrisk.res", res)
+        File.WriteAllLines("simrisk.res", res)
     End Sub
 
 End Module
