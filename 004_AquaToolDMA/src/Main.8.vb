@@ -634,6 +634,7 @@ Partial Public Class Main
         'Retorno
 
         AqtData.NewEscElemRow(CodElemento, TipoElemento, NombreElemento, NudoOrigen, NudoDestino, NumUser)
+        AqtData.NewRetornoRow(CodElemento, NudoDestino)
 
         'Masas de agua
         AqtData.NewMC_DepuracionRowsA(CodElemento, -1)

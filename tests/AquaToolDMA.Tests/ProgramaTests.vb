@@ -114,7 +114,7 @@ Public Class ProgramaTests
         For Each t As Tuple(Of Integer, String) In {Tuple.Create(10, ""), Tuple.Create(12, "Embalses"), Tuple.Create(20, "Aportacion"),
                 Tuple.Create(30, "DemandaCons"), Tuple.Create(40, "TomaDemanda"), Tuple.Create(50, "Conducciones"), Tuple.Create(51, "Conducciones"),
                 Tuple.Create(52, "Conducciones"), Tuple.Create(60, "BombeosAdic"), Tuple.Create(70, "RecargaArtif"), Tuple.Create(80, "CentralHidro"),
-                Tuple.Create(90, "")}
+                Tuple.Create(90, "ElemRetorno")}
             crea(t.Item1, t.Item1, t.Item2)
         Next
         Assert.False(AqtData.SinCambios)
