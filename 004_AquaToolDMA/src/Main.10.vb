@@ -182,6 +182,9 @@ Partial Public Class Main
             If BuscarElemento.ShowDialog = DialogResult.OK Then
                 ' The database is updated before the scheme, so the scheme receives the numbers
                 ' and names already stored.
+                For Each CR In BuscarElemento.Elementos.Rows
+                    If CR.RowState = DataRowState.Modified Then CR("NomElem") = RenumerarNombre(CR("NumUser"), CR("CodTipoElem"), CR("NomElem"), CR("NumUser", DataRowVersion.Original))
+                Next
                 AqtData.UpdateEscElem(BuscarElemento.Elementos)
 
                 Dim AuxTable As AQTDataSet.TAuxEscElemDataTable

@@ -47,6 +47,11 @@ Public Class ProgramaTests
             ElseIf TypeOf frm Is AcuiferosTipos Then
                 CType(frm.Controls.Find(mRadioAcuifero, True)(0), RadioButton).Checked = True
                 CType(frm.Controls.Find("Button1", True)(0), Button).PerformClick()
+            ElseIf TypeOf frm Is BuscarElemento Then
+                For Each r As DataRow In CType(frm, BuscarElemento).Elementos.Rows
+                    r("NumUser") = CInt(r("NumUser")) + 6
+                Next
+                frm.DialogResult = DialogResult.OK
             ElseIf TypeOf frm Is SeleccionarEscenario Then
                 Dim dg As DataGridView = CType(frm.Controls.Find("dgEscenario", True)(0), DataGridView)
                 dg.CurrentCell = dg.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.DataBoundItem("CodEscenario")) = mEscenarioAEliminar).Cells(0)
@@ -118,6 +123,18 @@ Public Class ProgramaTests
             crea(t.Item1, t.Item1, t.Item2)
         Next
         Assert.False(AqtData.SinCambios)
+    End Sub
+
+    <Fact>
+    Public Sub RenumerarCambiaLosNombresPorDefectoYDejaLosDelUsuario()
+        Dim bda As String = NuevoProyecto()
+        NuevoElemento(10, 1)
+        Llama("ch_NuevoElemento", 10, 2, "Nudo nº 2", 0, 0, 2)
+
+        Llama("RenumerarElementosToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+
+        Assert.Equal("Elemento 1", Consulta(bda, "SELECT NomElem FROM TAuxEscElem WHERE CodElemento=1").Rows(0)(0))
+        Assert.Equal("Nudo nº 8", Consulta(bda, "SELECT NomElem FROM TAuxEscElem WHERE CodElemento=2 AND NumUser=8").Rows(0)(0))
     End Sub
 
     <Fact>
