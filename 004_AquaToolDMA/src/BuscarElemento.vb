@@ -41,6 +41,8 @@ Public Class BuscarElemento
 
     Private Sub btnBuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscar.Click
 
+        ' Bound to the DefaultView before its filter is set, the grid shows the filter.
+        Me.TAuxEscElemBindingSource.DataSource = Me.m_Elem.DefaultView
 
         If Me.txtBuscar.Text <> "" Then
 
@@ -62,9 +64,6 @@ Public Class BuscarElemento
                 Me.m_Elem.DefaultView.RowFilter = ""
             End If
         End If
-
-        ' Rebinding to the DefaultView is what applies the filter to the grid.
-        Me.TAuxEscElemBindingSource.DataSource = Me.m_Elem.DefaultView
 
         Me.CodElementoDataGridViewTextBoxColumn.Visible = False
         Me.CodEscenario.Visible = False

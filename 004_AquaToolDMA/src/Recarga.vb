@@ -32,8 +32,8 @@ Public Class Recarga
             m_Acciones = value
             ' Needs Elemento set first. For destination aquifer 3 the filter is "CodAcu=3 or
             ' CodAcu=-1", so it also keeps actions with code -1.
-            m_Acciones.DefaultView.RowFilter = "CodAcu=" & m_Elemento.CodAcuifDestino & " or CodAcu=-1"
             TAuxAccElemBindingSource.DataSource = m_Acciones
+            m_Acciones.DefaultView.RowFilter = "CodAcu=" & m_Elemento.CodAcuifDestino & " or CodAcu=-1"
         End Set
     End Property
 

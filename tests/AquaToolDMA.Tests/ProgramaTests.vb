@@ -37,6 +37,7 @@ Public Class ProgramaTests
     Private mRadioAcuifero As String = "r1"
     Private mEscenarioAEliminar As Integer
     Private ReadOnly mMensajes As New List(Of String)
+    Private mAccionesRecarga As Integer
 
     Private Sub Responde(ByVal sender As Object, ByVal e As EventArgs)
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList
@@ -57,6 +58,7 @@ Public Class ProgramaTests
                 dg.CurrentCell = dg.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.DataBoundItem("CodEscenario")) = mEscenarioAEliminar).Cells(0)
                 CType(frm.Controls.Find("btnEliminar", True)(0), Button).PerformClick()
             Else
+                If TypeOf frm Is Recarga Then mAccionesRecarga = CType(frm.Controls.Find("cmbAccionElem", True)(0), ComboBox).Items.Count
                 frm.DialogResult = mRespuestaEditor
             End If
         Next
@@ -135,6 +137,16 @@ Public Class ProgramaTests
 
         Assert.Equal("Elemento 1", Consulta(bda, "SELECT NomElem FROM TAuxEscElem WHERE CodElemento=1").Rows(0)(0))
         Assert.Equal("Nudo nº 8", Consulta(bda, "SELECT NomElem FROM TAuxEscElem WHERE CodElemento=2 AND NumUser=8").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub LaRecargaSoloOfreceLasAccionesDeSuAcuiferoDestino()
+        Dim bda As String = NuevoProyecto()
+        For acuifero As Integer = 1 To 2
+            Ejecuta(bda, "INSERT INTO TAuxAccElem (CodEscenario, CodAcu, CODAcElem, NOMBRE) VALUES (1, ?, 1, ?)", acuifero, "Acción " & acuifero)
+        Next
+        NuevoElemento(70, 3, 4, 1)
+        Assert.Equal(2, mAccionesRecarga)
     End Sub
 
     <Fact>
