@@ -147,30 +147,33 @@ Public Class Aportacion
     End Function
 
     Private Sub Registrar(ByVal Series As Dictionary(Of Integer, DataTable), ByVal TipoDato As Integer, ByVal Tabla As DataTable)
-        'una serie nueva se presenta con sus meses vacíos: un año en año medio, los años del escenario en serie histórica
-        If Tabla.Rows.Count = 0 Then
-            If Series Is m_Medias Then
-                Completar(Tabla, TipoDato, 0, 1)
-            Else
-                With Main.AqtData.DameEscenarioActual
-                    Completar(Tabla, TipoDato, .Agnio1, .NumAgnios)
-                End With
-            End If
+        'los meses que faltan en la serie se presentan vacíos: un año en año medio, los años del escenario en serie histórica
+        If Series Is m_Medias Then
+            Completar(Tabla, TipoDato, 0, 1)
+        Else
+            With Main.AqtData.DameEscenarioActual
+                Completar(Tabla, TipoDato, .Agnio1, .NumAgnios)
+            End With
         End If
         Series(TipoDato) = Tabla
     End Sub
 
     Private Sub Completar(ByVal Tabla As DataTable, ByVal TipoDato As Integer, ByVal Agnio1 As Integer, ByVal NumAgnios As Integer)
+        Dim Posicion As Integer = 0
         For i As Integer = 0 To NumAgnios - 1
             For Each Mes As Integer In New Integer() {10, 11, 12, 1, 2, 3, 4, 5, 6, 7, 8, 9}
-                Dim Fila As DataRow = Tabla.NewRow
-                If Tabla.Columns.Contains("Annio") Then Fila("Annio") = Agnio1 + i + IIf(Mes < 10, 1, 0)
-                Fila("Mes") = Mes
-                Fila("NombreMes") = NombresMes(Mes)
-                Fila("TipoDato") = TipoDato
-                Fila("CodElemento") = m_Elemento.CodElemento
-                Fila("CodEscenario") = m_Elemento.CodEscenario
-                Tabla.Rows.Add(Fila)
+                Dim Annio As Integer = Agnio1 + i + IIf(Mes < 10, 1, 0)
+                If Tabla.Select("Mes=" & Mes & IIf(Tabla.Columns.Contains("Annio"), " and Annio=" & Annio, "")).Length = 0 Then
+                    Dim Fila As DataRow = Tabla.NewRow
+                    If Tabla.Columns.Contains("Annio") Then Fila("Annio") = Annio
+                    Fila("Mes") = Mes
+                    Fila("NombreMes") = NombresMes(Mes)
+                    Fila("TipoDato") = TipoDato
+                    Fila("CodElemento") = m_Elemento.CodElemento
+                    Fila("CodEscenario") = m_Elemento.CodEscenario
+                    Tabla.Rows.InsertAt(Fila, Posicion)
+                End If
+                Posicion += 1
             Next
         Next
     End Sub

@@ -437,7 +437,8 @@ Partial Public Class Data
 #Region "Aportaciones"
     Public Function LeerColumnasAportacion(ByVal FileName As String) As String()
         Try
-            Dim LecturaAp = My.Computer.FileSystem.OpenTextFileReader(FileName, System.Text.Encoding.UTF8)
+            ' Stored as a bare name inside the scenario folder; a rooted path is kept as it is.
+            Dim LecturaAp = My.Computer.FileSystem.OpenTextFileReader(Path.Combine(praPathBaseDatos & praPathEscenario, FileName), System.Text.Encoding.UTF8)
             Dim numApor As Integer
             Dim elementos() As String
             Dim textoAcum, textoLeido() As String

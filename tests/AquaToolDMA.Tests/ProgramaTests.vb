@@ -37,7 +37,9 @@ Public Class ProgramaTests
     Private mRadioAcuifero As String = "r1"
     Private mEscenarioAEliminar As Integer
     Private ReadOnly mMensajes As New List(Of String)
-    Private mAccionesRecarga As Integer
+    ' Elementos que ofrece la lista de ese nombre en el editor de elemento.
+    Private mListaEditor As String = ""
+    Private mElementosLista As Integer
 
     Private Sub Responde(ByVal sender As Object, ByVal e As EventArgs)
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList
@@ -58,7 +60,7 @@ Public Class ProgramaTests
                 dg.CurrentCell = dg.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.DataBoundItem("CodEscenario")) = mEscenarioAEliminar).Cells(0)
                 CType(frm.Controls.Find("btnEliminar", True)(0), Button).PerformClick()
             Else
-                If TypeOf frm Is Recarga Then mAccionesRecarga = CType(frm.Controls.Find("cmbAccionElem", True)(0), ComboBox).Items.Count
+                If mListaEditor <> "" Then mElementosLista = CType(frm.Controls.Find(mListaEditor, True)(0), ComboBox).Items.Count
                 frm.DialogResult = mRespuestaEditor
             End If
         Next
@@ -145,8 +147,20 @@ Public Class ProgramaTests
         For acuifero As Integer = 1 To 2
             Ejecuta(bda, "INSERT INTO TAuxAccElem (CodEscenario, CodAcu, CODAcElem, NOMBRE) VALUES (1, ?, 1, ?)", acuifero, "Acción " & acuifero)
         Next
+        mListaEditor = "cmbAccionElem"
         NuevoElemento(70, 3, 4, 1)
-        Assert.Equal(2, mAccionesRecarga)
+        Assert.Equal(2, mElementosLista)
+    End Sub
+
+    <Fact>
+    Public Sub ElEditorDeAportacionLeeLasColumnasDelArchivoDelEscenario()
+        Dim bda As String = NuevoProyecto()
+        File.WriteAllLines(Path.Combine(Path.GetDirectoryName(bda), "escenario001", "simges.apo"),
+                           {"# Aportaciones", "Unidad de volumen: hm3", "Proyecto", "2", """Año""" & vbTab & """Mes""" & vbTab & """Río A""" & vbTab & """Río B"""})
+        mListaEditor = "cmbColumna"
+        NuevoElemento(20, 1)
+        Assert.Equal(2, mElementosLista)
+        Assert.Empty(mMensajes)
     End Sub
 
     <Fact>
