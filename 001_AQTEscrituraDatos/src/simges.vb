@@ -320,7 +320,7 @@ Public Class simges
             sb.Append("  " & iTipoDato)
             For Each iMes As Integer In New Integer() {10, 11, 12, 1, 2, 3, 4, 5, 6, 7, 8, 9}
                 filas = dt.Select("TipoDato=" & iTipoDato & " AND Mes=" & iMes)
-                sb.Append(" " & IIf(filas.Length > 0, Numero(filas(0)("Valor")), "0"))
+                sb.Append(" " & If(filas.Length > 0, Numero(filas(0)("Valor")), "0"))
             Next
             sb.Append(vbCrLf)
             nLineas += 1

@@ -137,6 +137,8 @@ Public Class EscrituraDatosTests
     <Fact>
     Public Sub EscribeSimgesEscribeControlFisicoYAportaciones()
         Escenario()
+        ' un mes sin valor en la serie se escribe como 0
+        Ejecuta(mBD, "delete from TAuxMensualMedio where CodElemento=5 and TipoDato=208 and Mes=9")
         Using sg As New simges
             Assert.Equal("", sg.EscribeSimges(mBD, 1))
         End Using
@@ -149,7 +151,7 @@ Public Class EscrituraDatosTests
         ' la conducción va del embalse (nudo 3) al nudo 1
         i = Array.IndexOf(fis, "[CONDUCCIONES TIPO 1]")
         Assert.Equal("1 ""Conducción 1"" 3 1 2 0 0 0 0 1 0 1 0 0 0 0 0 0 -1 0 1", fis(i + 2))
-        Assert.Equal("  208" & String.Concat(Enumerable.Repeat(" 10000", 12)), fis(i + 3))
+        Assert.Equal("  208" & String.Concat(Enumerable.Repeat(" 10000", 11)) & " 0", fis(i + 3))
         ' la toma va del nudo 1 a la demanda 1 y retorna por el retorno 1
         i = Array.IndexOf(fis, "[TOMAS]")
         Assert.StartsWith("1 ""Toma 1"" 1 1 1 1 ", fis(i + 2))
