@@ -10,6 +10,7 @@ Public Class Print
     Private Imagen As Image
 
     Public Sub PrintProyect()
+        Documento.PrintController = New StandardPrintController
         Using dlgImprimir As New PrintDialog
             dlgImprimir.Document = Documento
             dlgImprimir.UseEXDialog = True
@@ -21,6 +22,7 @@ Public Class Print
     End Sub
 
     Public Sub PrintPreview()
+        Documento.PrintController = New StandardPrintController
         Imagen = Main.chVisor.DameImage()
         Using dlgVistaPrevia As New PrintPreviewDialog
             dlgVistaPrevia.Document = Documento

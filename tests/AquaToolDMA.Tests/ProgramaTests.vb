@@ -47,6 +47,15 @@ Public Class ProgramaTests
             ElseIf TypeOf frm Is AcuiferosTipos Then
                 CType(frm.Controls.Find(mRadioAcuifero, True)(0), RadioButton).Checked = True
                 CType(frm.Controls.Find("Button1", True)(0), Button).PerformClick()
+            ElseIf frm.Text = "Print" Then
+                ' El diálogo de imprimir de Mono: su botón OK.
+                frm.AcceptButton.PerformClick()
+            ElseIf TypeOf frm Is PrintPreviewDialog Then
+                ' La vista preliminar prepara sus páginas al pintarse.
+                Using bmp As New Bitmap(1, 1)
+                    CType(frm, PrintPreviewDialog).PrintPreviewControl.DrawToBitmap(bmp, New Rectangle(0, 0, 1, 1))
+                End Using
+                frm.DialogResult = DialogResult.Cancel
             ElseIf TypeOf frm Is SeleccionarEscenario Then
                 Dim dg As DataGridView = CType(frm.Controls.Find("dgEscenario", True)(0), DataGridView)
                 dg.CurrentCell = dg.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.DataBoundItem("CodEscenario")) = mEscenarioAEliminar).Cells(0)
@@ -173,6 +182,24 @@ Public Class ProgramaTests
             Assert.Equal(0, Cuenta(bda, "SELECT COUNT(*) FROM " & tabla & " WHERE CodEscenario=2"))
         Next
         Assert.Equal(2, Cuenta(bda, "SELECT COUNT(*) FROM TAuxEscElem WHERE CodEscenario=1"))
+    End Sub
+
+    <Fact>
+    Public Sub CadaVistaPreliminarEImpresionVaASuSitio()
+        NuevoProyecto()
+        ' Cada trabajo anota si el documento va a la vista preliminar y se cancela al empezar: no hace falta cola de impresión.
+        Dim documento As Printing.PrintDocument = CType(GetType(Print).GetProperty("Documento", Privado).GetValue(GetType(Main).GetField("clsPrint", Privado).GetValue(Principal)), Printing.PrintDocument)
+        Dim aVista As New List(Of Boolean)
+        Dim anota As Printing.PrintEventHandler = Sub(s, e)
+                                                      aVista.Add(documento.PrintController.IsPreview)
+                                                      e.Cancel = True
+                                                  End Sub
+        AddHandler documento.BeginPrint, anota
+        For Each trabajo As String In {"PrintPreviewToolStripMenuItem_Click", "PrintToolStripMenuItem_Click", "PrintPreviewToolStripMenuItem_Click", "PrintToolStripMenuItem_Click"}
+            Llama(trabajo, Nothing, EventArgs.Empty)
+        Next
+        RemoveHandler documento.BeginPrint, anota
+        Assert.Equal({True, False, True, False}, aVista)
     End Sub
 
     <Fact>
