@@ -83,6 +83,31 @@ Public Class ProgramaTests
     End Sub
 
     <Fact>
+    Public Sub UnProyecto443SeActualizaTrasGuardarseLaConfiguracion()
+        ' Leída la lista de herramientas externas, queda como la tiene un user.config que no la guarda: en su valor por defecto.
+        Dim ajustes As Configuration.ApplicationSettingsBase = GetType(Main).Assembly.GetType("AquaToolDMA.My.MySettings").GetProperty("Default").GetValue(Nothing)
+        Assert.NotNull(ajustes("HerramientasExternas"))
+        ajustes.PropertyValues("HerramientasExternas").SerializedValue = Nothing
+        ajustes.Save()
+        ajustes.Reload()
+
+        Dim bda As String = CopiaPlantilla()
+        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(bda), AqtData.PrimerEscenario(bda).PathEscenario))
+        ' La plantilla sin lo que añaden los pasos de 4.43 a 5.21.
+        For Each sql As String In {"UPDATE Version SET BaseDatos=4.43", "ALTER TABLE MC_DatosGenerales DROP COLUMN NumToxicos",
+                "DROP TABLE MCTX_DatosGenerales", "DROP TABLE MCTX_Concentraciones", "DROP TABLE MCTX_SolidosSusp", "DROP TABLE MCTX_Toxicos",
+                "ALTER TABLE Aportacion DROP COLUMN FuenteDatosCalidadToxicos", "ALTER TABLE BombeosAdic DROP COLUMN OP_NivDem",
+                "ALTER TABLE DemandaCons DROP COLUMN OP_NivDemBom", "ALTER TABLE DemandaCons DROP COLUMN OP_NpriBom"}
+            Ejecuta(bda, sql)
+        Next
+        Llama("InicializarForms")
+
+        Assert.True(AqtData.AbrirProyecto(bda, 0))
+        Assert.Empty(mMensajes)
+        Assert.Equal(5.21F, CSng(Consulta(bda, "SELECT BaseDatos FROM Version").Rows(0)(0)))
+    End Sub
+
+    <Fact>
     Public Sub UnProyectoNuevoAbreSuPrimerEscenario()
         Dim bda As String = NuevoProyecto()
 
