@@ -30,7 +30,6 @@ Partial Class HerramientasExternas
         Me.colNombreElemento = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.colTipoElemento = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.HerramientasDataSet1 = New AquaToolDMA.HerramientasDataSet()
-        Me.HerramientasBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.btnExaminar = New System.Windows.Forms.Button()
         Me.dlgComando = New System.Windows.Forms.OpenFileDialog()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
@@ -39,7 +38,6 @@ Partial Class HerramientasExternas
         Me.TableLayoutPanel1.SuspendLayout()
         CType(Me.dgHerramientas, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.HerramientasDataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.HerramientasBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'dgHerramientas
@@ -48,7 +46,6 @@ Partial Class HerramientasExternas
         Me.dgHerramientas.AutoGenerateColumns = False
         Me.dgHerramientas.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgHerramientas.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colTitulo, Me.colComando, Me.colProyecto, Me.colEscenario, Me.colTipoModelo, Me.colNumeroElemento, Me.colNombreElemento, Me.colTipoElemento})
-        Me.dgHerramientas.DataSource = Me.HerramientasBindingSource
         Me.dgHerramientas.Location = New System.Drawing.Point(12, 12)
         Me.dgHerramientas.Name = "dgHerramientas"
         Me.dgHerramientas.Size = New System.Drawing.Size(776, 250)
@@ -114,11 +111,6 @@ Partial Class HerramientasExternas
         '
         Me.HerramientasDataSet1.DataSetName = "HerramientasDataSet"
         Me.HerramientasDataSet1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'HerramientasBindingSource
-        '
-        Me.HerramientasBindingSource.DataMember = "Herramientas"
-        Me.HerramientasBindingSource.DataSource = Me.HerramientasDataSet1
         '
         'btnExaminar
         '
@@ -187,7 +179,6 @@ Partial Class HerramientasExternas
         Me.Text = "Herramientas externas"
         CType(Me.dgHerramientas, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HerramientasDataSet1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.HerramientasBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -203,7 +194,6 @@ Partial Class HerramientasExternas
     Friend WithEvents colNombreElemento As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents colTipoElemento As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents HerramientasDataSet1 As AquaToolDMA.HerramientasDataSet
-    Friend WithEvents HerramientasBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents btnExaminar As System.Windows.Forms.Button
     Friend WithEvents dlgComando As System.Windows.Forms.OpenFileDialog
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
