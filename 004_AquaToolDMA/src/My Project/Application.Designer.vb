@@ -16,6 +16,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
+            If My.Settings.Idioma <> "" Then Me.ChangeUICulture(My.Settings.Idioma)
             Me.MainForm = Global.AquaToolDMA.Main
         End Sub
     End Class
