@@ -100,20 +100,33 @@ Namespace AxSolvaNix
                 Boton("Toma", 40), Boton("Retorno", 90), Boton("Bombeo", 60), Boton("Recarga", 70), Boton("Central", 80)})
             Paleta.ShowItemToolTips = False
             Controls.Add(Paleta)
-            MenuContextual.Items.Add("Adjuntar archivo...", Nothing, Sub() Lanza(Sub() RaiseEvent AdjuntarArchivo(Me, New __Esquema_AdjuntarArchivoEvent(CodigoElemento))))
-            MenuContextual.Items.Add("Ver archivo adjunto", Nothing, Sub() Lanza(Sub() RaiseEvent AdjuntarVer(Me, New __Esquema_AdjuntarVerEvent(CodigoElemento))))
+            MenuContextual.Items.Add(Traduce("Adjuntar archivo..."), Nothing, Sub() Lanza(Sub() RaiseEvent AdjuntarArchivo(Me, New __Esquema_AdjuntarArchivoEvent(CodigoElemento))))
+            MenuContextual.Items.Add(Traduce("Ver archivo adjunto"), Nothing, Sub() Lanza(Sub() RaiseEvent AdjuntarVer(Me, New __Esquema_AdjuntarVerEvent(CodigoElemento))))
         End Sub
 
+        ' Textos de la paleta y del menú en inglés, cuando la interfaz está en inglés.
+        Private Shared ReadOnly Ingles As New Dictionary(Of String, String) From {{"Seleccionar", "Select"}, {"Nudo", "Node"}, {"Embalse", "Reservoir"}, _
+            {"Demanda", "Demand"}, {"Acuífero", "Aquifer"}, {"Depósito", "Tank"}, {"Manantial", "Spring"}, {"Unicelular", "Single-cell"}, _
+            {"Pluricelular", "Multicell"}, {"Rectangular homogéneo 1 río", "Homogeneous rectangular 1 river"}, {"Rectangular 2 ríos", "Rectangular 2 rivers"}, _
+            {"Autovalores", "Eigenvalues"}, {"Aportación", "Inflow"}, {"Conducción", "Conduit"}, {"Tipo 1", "Type 1"}, {"Tipo 2", "Type 2"}, _
+            {"Tipo 3", "Type 3"}, {"Tipo 4", "Type 4"}, {"Tipo 5", "Type 5"}, {"Toma", "Intake"}, {"Retorno", "Return"}, {"Bombeo", "Pumping"}, _
+            {"Recarga", "Recharge"}, {"Central", "Hydro plant"}, {"Adjuntar archivo...", "Attach file..."}, {"Ver archivo adjunto", "View attached file"}}
+
+        Private Shared Function Traduce(ByVal es As String) As String
+            If Threading.Thread.CurrentThread.CurrentUICulture.TwoLetterISOLanguageName = "en" AndAlso Ingles.ContainsKey(es) Then Return Ingles(es)
+            Return es
+        End Function
+
         Private Function Boton(ByVal texto As String, ByVal tipo As Integer) As ToolStripItem
-            Return New ToolStripButton(texto, Nothing, AddressOf Paleta_Click) With {.Tag = tipo}
+            Return New ToolStripButton(Traduce(texto), Nothing, AddressOf Paleta_Click) With {.Tag = tipo}
         End Function
 
         Private Function Item(ByVal texto As String, ByVal tipo As Integer) As ToolStripItem
-            Return New ToolStripMenuItem(texto, Nothing, AddressOf Paleta_Click) With {.Tag = tipo}
+            Return New ToolStripMenuItem(Traduce(texto), Nothing, AddressOf Paleta_Click) With {.Tag = tipo}
         End Function
 
         Private Function Grupo(ByVal texto As String, ByVal ParamArray items() As ToolStripItem) As ToolStripItem
-            Dim d As New ToolStripDropDownButton(texto)
+            Dim d As New ToolStripDropDownButton(Traduce(texto))
             d.DropDownItems.AddRange(items)
             Return d
         End Function
