@@ -70,6 +70,16 @@ Namespace AQTDataSetTableAdapters
         Public Function GetDataByContaminantes(ByVal CodEscenario As Integer) As AQTDataSet.MCDatosGeneralesContaminantesDataTable
             Return Seleccion("WHERE CodEscenario = ? ORDER BY IdCont", CodEscenario)
         End Function
+
+        ''' <summary>
+        ''' El nombre del contaminante como tipo de dato 1000 + IdCont de TAuxTipoDato, del que GesCal toma el nombre
+        ''' de sus series; del tipo de dato 1001 toma el tipo de elemento.
+        ''' </summary>
+        Public Function NombrarTipoDato(ByVal IdCont As Integer, ByVal NombreContaminante As String) As Integer
+            Ejecutar("DELETE FROM TAuxTipoDato WHERE CodTipoDato = ?", 1000 + IdCont)
+            Return Ejecutar("INSERT INTO TAuxTipoDato (CodTipoDato, TipoDato, CodElemTipo, NombreElemTipo) " & _
+                            "SELECT ?, ?, CodElemTipo, NombreElemTipo FROM TAuxTipoDato WHERE CodTipoDato = 1001", 1000 + IdCont, NombreContaminante)
+        End Function
     End Class
 
     Public Class MC_ctmt1ordenTableAdapter

@@ -69,6 +69,9 @@ Partial Public Class Data
     Public Function UpdateCalidadContaminantes(ByVal elem As AQTDataSet.MCDatosGeneralesContaminantesDataTable) As Boolean
         Try
             dtaMCDatosGeneralesContaminantes.Update(elem)
+            For Each rowCont As AQTDataSet.MCDatosGeneralesContaminantesRow In elem.Select("IdCont > 9")
+                dtaMCDatosGeneralesContaminantes.NombrarTipoDato(rowCont.IdCont, rowCont.NombreContaminante)
+            Next
             Return True
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -64,6 +64,13 @@ Public Class ProgramaTests
                     CType(frm, PrintPreviewDialog).PrintPreviewControl.DrawToBitmap(bmp, New Rectangle(0, 0, 1, 1))
                 End Using
                 frm.DialogResult = DialogResult.Cancel
+            ElseIf TypeOf frm Is OpcionesCalidad Then
+                For Each nombre As String In {"Cloruros", "Coliformes"}
+                    Dim fila As DataRow = CType(frm, OpcionesCalidad).Contaminantes.NewRow
+                    fila("NombreContaminante") = nombre
+                    fila.Table.Rows.Add(fila)
+                Next
+                CType(frm.Controls.Find("OK_Button", True)(0), Button).PerformClick()
             ElseIf TypeOf frm Is SeleccionarEscenario Then
                 Dim dg As DataGridView = CType(frm.Controls.Find("dgEscenario", True)(0), DataGridView)
                 dg.CurrentCell = dg.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.DataBoundItem("CodEscenario")) = mEscenarioAEliminar).Cells(0)
@@ -195,6 +202,15 @@ Public Class ProgramaTests
         NuevoElemento(20, 1)
         Assert.Equal(2, mElementosLista)
         Assert.Empty(mMensajes)
+    End Sub
+
+    <Fact>
+    Public Sub LasOpcionesDeCalidadDanNombreALasSeriesDeLosContaminantesDelUsuario()
+        Dim bda As String = NuevoProyecto()
+        Principal.ModelarGesCal(True)
+        ' El nombre que la escritura de GesCal lee para el bloque de cada contaminante en gescal.apo.
+        Assert.Equal({"Cloruros", "Coliformes"}, Consulta(bda, "SELECT TipoDato FROM TAuxTipoDato WHERE CodTipoDato IN " &
+                     "(SELECT 1000 + IdCont FROM MCDatosGeneralesContaminantes WHERE CodEscenario=1 AND IdCont > 9) ORDER BY CodTipoDato").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
     End Sub
 
     <Fact>
