@@ -65,6 +65,10 @@ Public Class ProgramaTests
                 End Using
                 frm.DialogResult = DialogResult.Cancel
             ElseIf TypeOf frm Is OpcionesCalidad Then
+                ' Una sola vez: el diálogo sigue visible hasta que termina su bucle modal.
+                If frm.DialogResult <> DialogResult.None Then Continue For
+                ' La fila nueva que la rejilla de Mono tiene empezada se descarta.
+                frm.BindingContext(CType(frm, OpcionesCalidad).Contaminantes).CancelCurrentEdit()
                 For Each nombre As String In {"Cloruros", "Coliformes"}
                     Dim fila As DataRow = CType(frm, OpcionesCalidad).Contaminantes.NewRow
                     fila("NombreContaminante") = nombre
