@@ -369,10 +369,30 @@ Partial Public Class Main
     Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
         Dim SaveFileDialog As New SaveFileDialog
         SaveFileDialog.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
-        SaveFileDialog.Filter = "Text Files (*.txt)|*.txt|All Files (*.*)|*.*"
-        If SaveFileDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+        SaveFileDialog.Filter = "AquaToolDMA (*.bda)|*.bda"
+        If AqtData.praBaseDatos <> "" AndAlso SaveFileDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             Dim FilePath As String = SaveFileDialog.FileName
+            Dim NombreDirectorio As String = Path.GetDirectoryName(FilePath)
+            Directory.CreateDirectory(NombreDirectorio)
+            If (Directory.GetFiles(NombreDirectorio, "*.bda").Length > 0) Then
+                MsgBox(My.Resources.msgYaExisteUnModelo, MsgBoxStyle.Critical, "AquaToolDMA")
+                Return
+            End If
+            ' The original keeps its edits, already in its database, and is left as Guardar leaves
+            ' it: its scheme written and its .bak copies taken from it. The copy then opens as
+            ' Abrir proyecto opens a file.
+            chVisor.GuardarArchivo()
+            SaveToolStripMenuItem_Click(sender, e)
+            File.Copy(AqtData.praBaseDatos, FilePath)
+            For Each rowEscenario As AQTDataSet.EscenarioRow In AqtData.DameListaEscenarios()
+                My.Computer.FileSystem.CopyDirectory(AqtData.praPathBaseDatos & rowEscenario.PathEscenario, NombreDirectorio & "\" & rowEscenario.PathEscenario)
+            Next
             m_FileName = FilePath
+            InicializarForms()
+            If AqtData.AbrirProyecto(m_FileName, -1) Then
+                MostrarVentanas()
+                RelSecundarias(-1)
+            End If
         End If
 
     End Sub

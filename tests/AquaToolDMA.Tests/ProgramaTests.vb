@@ -40,6 +40,8 @@ Public Class ProgramaTests
     ' Elementos que ofrece la lista de ese nombre en el editor de elemento.
     Private mListaEditor As String = ""
     Private mElementosLista As Integer
+    ' Archivo que se escribe en el diálogo de guardar de Mono.
+    Private mArchivoGuardar As String
 
     Private Sub Responde(ByVal sender As Object, ByVal e As EventArgs)
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList
@@ -75,6 +77,10 @@ Public Class ProgramaTests
                 Dim dg As DataGridView = CType(frm.Controls.Find("dgEscenario", True)(0), DataGridView)
                 dg.CurrentCell = dg.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.DataBoundItem("CodEscenario")) = mEscenarioAEliminar).Cells(0)
                 CType(frm.Controls.Find("btnEliminar", True)(0), Button).PerformClick()
+            ElseIf frm.GetType().Name = "DialogForm" Then
+                Dim dialogo As Object = frm.GetType().GetField("owner", Privado).GetValue(frm)
+                CType(GetType(FileDialog).GetField("fileNameComboBox", Privado).GetValue(dialogo), ComboBox).Text = mArchivoGuardar
+                frm.AcceptButton.PerformClick()
             Else
                 If mListaEditor <> "" Then mElementosLista = CType(frm.Controls.Find(mListaEditor, True)(0), ComboBox).Items.Count
                 frm.DialogResult = mRespuestaEditor
@@ -316,6 +322,25 @@ Public Class ProgramaTests
         Assert.Equal(1, Cuenta(bda, "SELECT COUNT(*) FROM TAuxEscElem WHERE CodElemento=2"))
         Assert.False(File.Exists(bda & ".bak"))
         Assert.Equal(3, mMensajes.Count)
+    End Sub
+
+    <Fact>
+    Public Sub GuardarComoAbreUnaCopiaEnOtraCarpetaYDejaElOriginal()
+        Dim bda As String = NuevoProyecto()
+        NuevoElemento(10, 1)
+        mArchivoGuardar = Path.Combine(Path.GetDirectoryName(bda), "copia", "copia.bda")
+        Llama("SaveAsToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+
+        Assert.Equal(mArchivoGuardar, AqtData.praBaseDatos)
+        Assert.Contains("AquaRed " & mArchivoGuardar, Principal.MdiChildren.Select(Function(f) f.Text))
+        Assert.True(File.Exists(Path.Combine(Path.GetDirectoryName(mArchivoGuardar), "escenario001", "esquema.tpa")))
+        NuevoElemento(10, 2)
+        Assert.Equal({2, 1}, {Cuenta(mArchivoGuardar, "SELECT COUNT(*) FROM TAuxEscElem"), Cuenta(bda, "SELECT COUNT(*) FROM TAuxEscElem")})
+        ' Una carpeta con proyecto se rechaza.
+        mArchivoGuardar = Path.Combine(Path.GetDirectoryName(mArchivoGuardar), "otra.bda")
+        Llama("SaveAsToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+        Assert.Equal({1, 1}, {mMensajes.Count, Directory.GetFiles(Path.GetDirectoryName(mArchivoGuardar), "*.bda").Length})
+        Assert.True(AqtData.AbrirProyecto(bda, -1))
     End Sub
 
 End Class
