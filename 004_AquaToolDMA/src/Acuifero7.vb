@@ -46,7 +46,7 @@ Public Class Acuifero7
         End Get
         Set(ByVal value As AQTDataSet.AcuifEstadoInicialDataTable)
             m_EstadoInicial = value
-            EstadoInicialBindingSource.DataSource = m_EstadoInicial
+            LlenarRejilla(dwEstadoInicial, m_EstadoInicial)
         End Set
     End Property
 
@@ -56,7 +56,7 @@ Public Class Acuifero7
         End Get
         Set(ByVal value As AQTDataSet.AcuifAutovaloresDataTable)
             m_Autovalores = value
-            AutovaloresBindingSource.DataSource = m_Autovalores
+            LlenarRejilla(dwAutovalores, m_Autovalores)
         End Set
     End Property
 
@@ -67,7 +67,7 @@ Public Class Acuifero7
         Set(ByVal value As AQTDataSet.AcuifMatrizdePasoDataTable)
             m_MatrizPaso = value
             m_MatrizPaso.Columns("Indice2").DefaultValue = 0
-            MatrizPasoBindingSource.DataSource = m_MatrizPaso
+            LlenarRejilla(dwMatrizPaso, m_MatrizPaso)
         End Set
     End Property
 
@@ -78,7 +78,7 @@ Public Class Acuifero7
         Set(ByVal value As AQTDataSet.AcuifMatrizdePasoDataTable)
             m_MatrizPasoParam = value
             m_MatrizPasoParam.Columns("Indice2").DefaultValue = 1
-            MatrizPasoParamBindingSource.DataSource = m_MatrizPasoParam
+            LlenarRejilla(dwMatrizPasoParam, m_MatrizPasoParam)
         End Set
     End Property
 
@@ -88,7 +88,7 @@ Public Class Acuifero7
         End Get
         Set(ByVal value As AQTDataSet.TAuxAccElemDataTable)
             m_Acciones = value
-            AccionesBindingSource.DataSource = m_Acciones
+            LlenarRejilla(dwAcciones, m_Acciones)
         End Set
     End Property
 
@@ -119,8 +119,7 @@ Public Class Acuifero7
                     End If
                 End If
             Next
-            ParamControlBindingSource.DataSource = m_ParamControl
-            ParamControlBindingSource.Filter = "CodAcu=-1 or CodAcu=" & m_Elemento.CodElemento
+            LlenarRejilla(dwParamControl, m_ParamControl, "CodAcu=-1 or CodAcu=" & m_Elemento.CodElemento)
             txtgtValUmbPC.DataBindings.Clear()
             txtgtValUmbPC.DataBindings.Add("text", m_Elemento, "gtValUmbPC")
             cmbParamControl.DataBindings.Clear()
@@ -159,11 +158,15 @@ Public Class Acuifero7
         Dim Dialogo As New OpenFileDialog
         Dialogo.Filter = "Archivos de texto (*.txt)|*.txt|Todos los archivos (*.*)|*.*"
         If Dialogo.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
+        If Not ConfirmarRejillas(dwAutovalores, dwEstadoInicial, dwMatrizPaso, dwMatrizPasoParam) Then Exit Sub
         Try
             LeerAutovalores(Dialogo.FileName)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
+        For Each Rejilla As DataGridView In New DataGridView() {dwAutovalores, dwEstadoInicial, dwMatrizPaso, dwMatrizPasoParam}
+            LlenarRejilla(Rejilla, CType(Rejilla.Tag, DataView).Table)
+        Next
     End Sub
 
     ''' <summary>

@@ -46,7 +46,7 @@ Public Class Acuifero8
         End Get
         Set(ByVal value As AQTDataSet.AcuifAEPozosDataTable)
             m_AEPozos = value
-            AEPozosBindingSource.DataSource = m_AEPozos
+            LlenarRejilla(dwPozos, m_AEPozos)
         End Set
     End Property
 
@@ -56,7 +56,7 @@ Public Class Acuifero8
         End Get
         Set(ByVal value As AQTDataSet.TAuxAccElemDataTable)
             m_Acciones = value
-            AccionesBindingSource.DataSource = m_Acciones
+            LlenarRejilla(dwAcciones, m_Acciones)
         End Set
     End Property
 

@@ -74,8 +74,8 @@ Public Module general
     End Sub
 
     ''' <summary>
-    ''' La fila nueva de una rejilla lleva en cada columna de la clave sin valor por defecto el
-    ''' código siguiente al mayor de la tabla, pues la rejilla la guarda antes de que se escriba.
+    ''' La fila nueva de una tabla lleva en cada columna de la clave sin valor por defecto el
+    ''' código siguiente al mayor de la tabla, por si en la rejilla se deja sin escribir.
     ''' </summary>
     Public Sub ClaveFilaNueva(ByVal sender As Object, ByVal e As DataTableNewRowEventArgs)
         For Each Columna As DataColumn In e.Row.Table.PrimaryKey
@@ -87,14 +87,52 @@ Public Module general
     End Sub
 
     ''' <summary>
+    ''' Llena la rejilla con las filas de la tabla que pasan el filtro sin enlazarla: la rejilla
+    ''' enlazada de Mono crea dos filas al entrar en la fila nueva y no añade las siguientes.
+    ''' ConfirmarRejillas pasa después sus filas a la tabla.
+    ''' </summary>
+    Public Sub LlenarRejilla(ByVal Rejilla As DataGridView, ByVal Tabla As DataTable, Optional ByVal Filtro As String = "")
+        Rejilla.DataSource = Nothing
+        Rejilla.Rows.Clear()
+        Rejilla.Tag = New DataView(Tabla, Filtro, "", DataViewRowState.CurrentRows)
+        For Each Columna As DataGridViewColumn In Rejilla.Columns
+            Columna.ValueType = Tabla.Columns(Columna.DataPropertyName).DataType
+        Next
+        For Each Vista As DataRowView In Rejilla.Tag
+            Dim FilaRejilla As DataGridViewRow = Rejilla.Rows(Rejilla.Rows.Add())
+            FilaRejilla.Tag = Vista.Row
+            For Each Celda As DataGridViewCell In FilaRejilla.Cells
+                Celda.Value = Vista(Celda.OwningColumn.DataPropertyName)
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Termina la edición de las rejillas; la fila nueva que no se ha rellenado
-    ''' más que en su clave se descarta.
+    ''' más que en su clave se descarta. De una rejilla llenada con LlenarRejilla se quitan de la
+    ''' tabla las filas borradas, se cambian las demás y se añaden las nuevas.
     ''' </summary>
     Public Function ConfirmarRejillas(ByVal ParamArray Rejillas() As DataGridView) As Boolean
         Try
             For Each Rejilla As DataGridView In Rejillas
                 Dim Origen As BindingSource = Rejilla.DataSource
                 Rejilla.EndEdit()
+                Dim Vistas As DataView = TryCast(Rejilla.Tag, DataView)
+                If Vistas IsNot Nothing Then
+                    Dim Filas As List(Of DataGridViewRow) = Rejilla.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList
+                    For Each Borrada As DataRow In Vistas.Cast(Of DataRowView).Select(Function(v) v.Row).Where(Function(f) Not Filas.Any(Function(r) r.Tag Is f)).ToList
+                        Borrada.Delete()
+                    Next
+                    For Each FilaRejilla As DataGridViewRow In Filas
+                        Dim FilaTabla As DataRow = If(FilaRejilla.Tag, Vistas.Table.NewRow)
+                        For Each Celda As DataGridViewCell In FilaRejilla.Cells
+                            If Celda.Value IsNot Nothing Then FilaTabla(Celda.OwningColumn.DataPropertyName) = Celda.Value
+                        Next
+                        If FilaTabla.RowState = DataRowState.Detached Then Vistas.Table.Rows.Add(FilaTabla)
+                        FilaRejilla.Tag = FilaTabla
+                    Next
+                    Continue For
+                End If
                 Dim Fila As DataRowView = TryCast(Origen.Current, DataRowView)
                 If Fila IsNot Nothing AndAlso Fila.IsNew AndAlso Rejilla.Columns.Cast(Of DataGridViewColumn).All(Function(c) IsDBNull(Fila(c.DataPropertyName)) OrElse Fila.Row.Table.PrimaryKey.Contains(Fila.Row.Table.Columns(c.DataPropertyName))) Then
                     Origen.CancelEdit()
