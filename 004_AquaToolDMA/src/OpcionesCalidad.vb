@@ -41,7 +41,7 @@ Public Class OpcionesCalidad
             If m_Contaminantes IsNot Nothing Then RemoveHandler m_Contaminantes.TableNewRow, AddressOf Contaminantes_TableNewRow
             m_Contaminantes = value
             AddHandler m_Contaminantes.TableNewRow, AddressOf Contaminantes_TableNewRow
-            dgContaminantes.DataSource = m_Contaminantes
+            LlenarRejilla(dgContaminantes, m_Contaminantes)
         End Set
     End Property
 
@@ -70,7 +70,7 @@ Public Class OpcionesCalidad
             If m_DatosGeneralesToxicos IsNot Nothing Then RemoveHandler m_DatosGeneralesToxicos.TableNewRow, AddressOf Toxicos_TableNewRow
             m_DatosGeneralesToxicos = value
             AddHandler m_DatosGeneralesToxicos.TableNewRow, AddressOf Toxicos_TableNewRow
-            dgToxicos.DataSource = m_DatosGeneralesToxicos
+            LlenarRejilla(dgToxicos, m_DatosGeneralesToxicos)
         End Set
     End Property
 
@@ -108,7 +108,7 @@ Public Class OpcionesCalidad
     End Sub
 
     Private Sub dgToxicos_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgToxicos.UserDeletingRow
-        If CType(e.Row.DataBoundItem, DataRowView)("IdCont") = 1 Then e.Cancel = True
+        If TypeOf e.Row.Tag Is DataRow AndAlso e.Row.Tag("IdCont") = 1 Then e.Cancel = True
     End Sub
 
     Private Sub chkModTemper_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkModTemper.CheckedChanged
@@ -117,12 +117,13 @@ Public Class OpcionesCalidad
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.Validate()
-        dgContaminantes.EndEdit()
-        dgToxicos.EndEdit()
-        BindingContext(m_Contaminantes).EndCurrentEdit()
-        BindingContext(m_DatosGeneralesToxicos).EndCurrentEdit()
+        If Not ConfirmarRejillas(dgContaminantes, dgToxicos) Then Exit Sub
+        'Mono borra la fila con la tecla Supr sin avisar a dgToxicos_UserDeletingRow
+        For Each Solidos As DataRow In m_DatosGeneralesToxicos.Select("IdCont = 1", "", DataViewRowState.Deleted)
+            Solidos.RejectChanges()
+        Next
         BindingContext(m_DatosGenerales).EndCurrentEdit()
-        'una fila añadida sin nombre no es un contaminante (la rejilla puede dejarla al pulsar la fila nueva)
+        'una fila añadida sin nombre no es un contaminante
         For Each Tabla As DataTable In New DataTable() {m_Contaminantes, m_DatosGeneralesToxicos}
             For Each Vacia As DataRow In Tabla.Select("isnull(NombreContaminante, '') = ''", "", DataViewRowState.Added)
                 Vacia.Delete()

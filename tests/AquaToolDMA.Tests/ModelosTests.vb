@@ -127,30 +127,45 @@ Public Class ModelosTests
     End Sub
 
     <Fact>
-    Public Sub OpcionesCalidadDevuelveComoAnadidoElContaminanteConNombreYNoLaFilaVaciaDeLaRejilla()
-        ' Las filas que deja la rejilla de Mono al pulsar la fila nueva: una vacía y después la que se escribe.
+    Public Sub OpcionesCalidadGuardaLosContaminantesYToxicosEscritosSeguidosEnLasRejillas()
         Dim generales As New AquaToolDMA.AQTDataSet.MC_DatosGeneralesDataTable
         Dim fila As DataRow = generales.NewRow
         For Each c As DataColumn In generales.Columns
             fila(c) = If(c.DataType Is GetType(Boolean), CObj(False), If(c.DataType Is GetType(String), CObj(""), CObj(0)))
         Next
+        fila("NumToxicos") = 1
         generales.Rows.Add(fila)
         Dim contaminantes As New AquaToolDMA.AQTDataSet.MCDatosGeneralesContaminantesDataTable
+        Dim toxicos As New AquaToolDMA.AQTDataSet.MCTX_DatosGeneralesDataTable
+        Dim solidos As DataRow = toxicos.NewRow
+        solidos("CodEscenario") = 1
+        solidos("IdCont") = 1
+        solidos("NombreContaminante") = "Sólidos en suspensión"
+        solidos("Valor") = 0
+        toxicos.Rows.Add(solidos)
+        toxicos.AcceptChanges()
         Using dlg As New AquaToolDMA.OpcionesCalidad
             dlg.DatosGenerales = generales
             dlg.Contaminantes = contaminantes
-            dlg.DatosGeneralesToxicos = New AquaToolDMA.AQTDataSet.MCTX_DatosGeneralesDataTable
-            CType(dlg.Controls.Find("dgContaminantes", True)(0), DataGridView).DataSource = Nothing
-            contaminantes.Rows.Add(contaminantes.NewRow)
-            Dim nitratos As DataRow = contaminantes.NewRow
-            nitratos("NombreContaminante") = "Nitratos"
-            contaminantes.Rows.Add(nitratos)
+            dlg.DatosGeneralesToxicos = toxicos
+            dlg.Show()
+            ' Como escribe el usuario: nombre, Tab, valor, y a la fila nueva siguiente.
+            For Each escrito As String() In {({"dgContaminantes", "Cloruros", "3"}), ({"dgContaminantes", "Coliformes", "5"}), ({"dgToxicos", "Plomo", "7"})}
+                Dim rejilla As DataGridView = CType(dlg.Controls.Find(escrito(0), True)(0), DataGridView)
+                For c As Integer = 0 To 1
+                    rejilla.CurrentCell = rejilla.Rows(If(c = 0, rejilla.NewRowIndex, rejilla.CurrentCell.RowIndex)).Cells(c)
+                    rejilla.BeginEdit(True)
+                    rejilla.EditingControl.Text = escrito(c + 1)
+                Next
+            Next
+            ' Supr sobre el tóxico 1: la rejilla de Mono lo quita sin preguntar.
+            CType(dlg.Controls.Find("dgToxicos", True)(0), DataGridView).Rows.RemoveAt(0)
             GetType(AquaToolDMA.OpcionesCalidad).GetMethod("OK_Button_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dlg, {Nothing, EventArgs.Empty})
         End Using
-        Dim anadidos As DataTable = contaminantes.GetChanges(DataRowState.Added)
-        Assert.Equal({"Nitratos"}, anadidos.Rows.Cast(Of DataRow).Select(Function(r) r("NombreContaminante").ToString))
-        Assert.Equal(11, CInt(anadidos.Rows(0)("IdCont")))
-        Assert.Equal(1, CInt(generales.Rows(0)("ModContArbitrarios")))
+        Assert.Equal({"10 Cloruros 3", "11 Coliformes 5"}, contaminantes.Select("", "IdCont").Select(Function(r) r("IdCont") & " " & r("NombreContaminante") & " " & r("ValorTectaContaminante")))
+        Assert.Equal({"1 Sólidos en suspensión 0", "2 Plomo 7"}, toxicos.Select("", "IdCont").Select(Function(r) r("IdCont") & " " & r("NombreContaminante") & " " & r("Valor")))
+        Assert.Equal(2, CInt(generales.Rows(0)("ModContArbitrarios")))
+        Assert.Equal(2, CInt(generales.Rows(0)("NumToxicos")))
     End Sub
 
 End Class

@@ -69,12 +69,8 @@ Public Class ProgramaTests
             ElseIf TypeOf frm Is OpcionesCalidad Then
                 ' Una sola vez: el diálogo sigue visible hasta que termina su bucle modal.
                 If frm.DialogResult <> DialogResult.None Then Continue For
-                ' La fila nueva que la rejilla de Mono tiene empezada se descarta.
-                frm.BindingContext(CType(frm, OpcionesCalidad).Contaminantes).CancelCurrentEdit()
                 For Each nombre As String In {"Cloruros", "Coliformes"}
-                    Dim fila As DataRow = CType(frm, OpcionesCalidad).Contaminantes.NewRow
-                    fila("NombreContaminante") = nombre
-                    fila.Table.Rows.Add(fila)
+                    CType(frm.Controls.Find("dgContaminantes", True)(0), DataGridView).Rows.Add(nombre, 0)
                 Next
                 CType(frm.Controls.Find("OK_Button", True)(0), Button).PerformClick()
             ElseIf TypeOf frm Is SeleccionarEscenario Then
