@@ -326,7 +326,7 @@ Public Class simges
             nLineas += 1
         Next
         If iTipo = 12 Then
-            For Each dr As DataRow In mCL.LeerTabla("TAuxGeomEmb", iCod, "pVolumen").Rows
+            For Each dr As DataRow In mCL.LeerTabla("TAuxGeomEmb", iCod, "pVolumen,pSuperficie,pCota").Rows
                 sb.Append("  GEOMETRIA " & Numero(dr("pCota")) & " " & Numero(dr("pSuperficie")) & " " & Numero(dr("pVolumen")) & vbCrLf)
                 nLineas += 1
             Next

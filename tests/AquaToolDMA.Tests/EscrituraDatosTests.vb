@@ -139,6 +139,10 @@ Public Class EscrituraDatosTests
         Escenario()
         ' un mes sin valor en la serie se escribe como 0
         Ejecuta(mBD, "delete from TAuxMensualMedio where CodElemento=5 and TipoDato=208 and Mes=9")
+        ' tres puntos de la curva del embalse en sus tres primeras filas; las otras siete quedan a 0
+        For Each punto As Integer() In {({0, 200, 0, 0}), ({1, 210, 3, 40}), ({2, 220, 5, 90})}
+            Ejecuta(mBD, "update TAuxGeomEmb set pCota=?, pSuperficie=?, pVolumen=? where id = (select min(id) from TAuxGeomEmb where CodElemento=3) + ?", punto(1), punto(2), punto(3), punto(0))
+        Next
         Using sg As New simges
             Assert.Equal("", sg.EscribeSimges(mBD, 1))
         End Using
@@ -148,6 +152,8 @@ Public Class EscrituraDatosTests
         ' el embalse es el nudo 3 y vierte al nudo 2; 4 series mensuales y 10 puntos de geometría
         Dim i As Integer = Array.IndexOf(fis, "[EMBALSES]")
         Assert.Equal({"1", "1 ""Embalse 1"" 0 0 14 3 0 1000 2 0 0 1 0 -1 1 0 3", "  101" & String.Concat(Enumerable.Repeat(" 1000", 12))}, fis.Skip(i + 1).Take(3))
+        ' la curva en orden de volumen, superficie y cota, como la revisa la validación
+        Assert.Equal(Enumerable.Repeat("  GEOMETRIA 0 0 0", 7).Concat({"  GEOMETRIA 200 0 0", "  GEOMETRIA 210 3 40", "  GEOMETRIA 220 5 90"}), fis.Where(Function(l) l.StartsWith("  GEOMETRIA")))
         ' la conducción va del embalse (nudo 3) al nudo 1
         i = Array.IndexOf(fis, "[CONDUCCIONES TIPO 1]")
         Assert.Equal("1 ""Conducción 1"" 3 1 2 0 0 0 0 1 0 1 0 0 0 0 0 0 -1 0 1", fis(i + 2))
