@@ -345,6 +345,11 @@ Namespace AQTDataSetTableAdapters
         Public Function GetDataBy(ByVal CodEscenario As Integer, ByVal CodElemento As Integer, ByVal TipoDato As Integer) As AQTDataSet.AportacionMediaDataTable
             Return Seleccion("WHERE CodEscenario = ? AND CodElemento = ? AND TipoDato = ? ORDER BY IIf(Mes >= 10, Mes - 12, Mes)", CodEscenario, CodElemento, TipoDato)
         End Function
+
+        ''' <summary>Los doce meses, sin serie, con el nombre de TAuxTipoDato (códigos 1 a 12) que les da la vista.</summary>
+        Public Function GetDataMeses() As AQTDataSet.AportacionMediaDataTable
+            Return Datos("SELECT CodTipoDato AS Mes, TipoDato AS NombreMes FROM TAuxTipoDato WHERE CodTipoDato BETWEEN ? AND ?", 1, 12)
+        End Function
     End Class
 
     Public Class IndicAlarmaTableAdapter

@@ -1,6 +1,4 @@
 Public Class Aportacion
-    Private Shared ReadOnly NombresMes() As String = {"", "01 - Enero", "02 - Febrero", "03 - Marzo", "04 - Abril", "05 - Mayo", "06 - Junio", _
-                                                      "07 - Julio", "08 - Agosto", "09 - Septiembre", "10 - Octubre", "11 - Noviembre", "12 - Diciembre"}
     Private m_Escenario As AQTDataSet.TAuxEscElemRow
     Private m_Elemento As AQTDataSet.AportacionRow
     Private m_ElementoArchivo As AQTDataSet.AportacionArchivoRow
@@ -160,6 +158,8 @@ Public Class Aportacion
 
     Private Sub Completar(ByVal Tabla As DataTable, ByVal TipoDato As Integer, ByVal Agnio1 As Integer, ByVal NumAgnios As Integer)
         Dim Posicion As Integer = 0
+        'los meses se nombran como en TAuxTipoDato, la plantilla del proyecto
+        Dim Meses As DataTable = Main.AqtData.DameMeses()
         For i As Integer = 0 To NumAgnios - 1
             For Each Mes As Integer In New Integer() {10, 11, 12, 1, 2, 3, 4, 5, 6, 7, 8, 9}
                 Dim Annio As Integer = Agnio1 + i + IIf(Mes < 10, 1, 0)
@@ -167,7 +167,7 @@ Public Class Aportacion
                     Dim Fila As DataRow = Tabla.NewRow
                     If Tabla.Columns.Contains("Annio") Then Fila("Annio") = Annio
                     Fila("Mes") = Mes
-                    Fila("NombreMes") = NombresMes(Mes)
+                    Fila("NombreMes") = Meses.Select("Mes=" & Mes)(0)("NombreMes")
                     Fila("TipoDato") = TipoDato
                     Fila("CodElemento") = m_Elemento.CodElemento
                     Fila("CodEscenario") = m_Elemento.CodEscenario

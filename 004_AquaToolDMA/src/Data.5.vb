@@ -33,6 +33,10 @@ Partial Public Class Data
 
     End Function
 
+    Public Function DameMeses() As AQTDataSet.AportacionMediaDataTable
+        Return dtaApoMediaPivot.GetDataMeses()
+    End Function
+
     Public Function DameAportacionMedio(ByVal CodElemento As Integer, ByVal TipoDato As Integer) As AQTDataSet.TAuxMensualMedioDataTable
 
         ' Argument order differs from the pivot query above (element before scenario). Both are

@@ -211,6 +211,24 @@ Public Class ProgramaTests
     End Sub
 
     <Fact>
+    Public Sub LosMesesSinValorDeUnaAportacionSeNombranComoEnElProyecto()
+        Dim bda As String = NuevoProyecto()
+        ' Un nombre de mes como el de la plantilla inglesa.
+        Ejecuta(bda, "UPDATE TAuxTipoDato SET TipoDato = ? WHERE CodTipoDato = ?", "11 - November", 11)
+        NuevoElemento(20, 1)
+        ' Año medio con valor solo en octubre.
+        Ejecuta(bda, "INSERT INTO TAuxMensualMedio (Mes, Valor, TipoDato, CodElemento, CodEscenario) VALUES (?, ?, ?, ?, ?)", 10, 5, 202, 1, 1)
+        Dim serie As AQTDataSet.AportacionMediaDataTable = AqtData.DameAportacionMedioPivot(1, 202)
+        Using frm As New Aportacion
+            frm.Elemento = AqtData.DameAportacionRow(1)
+            frm.ApoMediaPivot = serie
+        End Using
+        Assert.Equal(Consulta(bda, "SELECT TipoDato FROM TAuxTipoDato WHERE CodTipoDato BETWEEN 1 AND 12 ORDER BY (CodTipoDato + 2) % 12").Rows.Cast(Of DataRow).Select(Function(r) r(0)),
+                     serie.Select(Function(r) r.NombreMes))
+        Assert.Equal({5.0F, Nothing}, serie.Select(Function(r) If(r.IsValorNull, Nothing, CObj(r.Valor))).Take(2))
+    End Sub
+
+    <Fact>
     Public Sub LasOpcionesDeCalidadDanNombreALasSeriesDeLosContaminantesDelUsuario()
         Dim bda As String = NuevoProyecto()
         Principal.ModelarGesCal(True)
