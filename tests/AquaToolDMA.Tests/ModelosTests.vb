@@ -151,12 +151,7 @@ Public Class ModelosTests
             dlg.Show()
             ' Como escribe el usuario: nombre, Tab, valor, y a la fila nueva siguiente.
             For Each escrito As String() In {({"dgContaminantes", "Cloruros", "3"}), ({"dgContaminantes", "Coliformes", "5"}), ({"dgToxicos", "Plomo", "7"})}
-                Dim rejilla As DataGridView = CType(dlg.Controls.Find(escrito(0), True)(0), DataGridView)
-                For c As Integer = 0 To 1
-                    rejilla.CurrentCell = rejilla.Rows(If(c = 0, rejilla.NewRowIndex, rejilla.CurrentCell.RowIndex)).Cells(c)
-                    rejilla.BeginEdit(True)
-                    rejilla.EditingControl.Text = escrito(c + 1)
-                Next
+                RejillasTests.EscribeFila(CType(dlg.Controls.Find(escrito(0), True)(0), DataGridView), escrito(1), escrito(2))
             Next
             ' Supr sobre el tóxico 1: la rejilla de Mono lo quita sin preguntar.
             CType(dlg.Controls.Find("dgToxicos", True)(0), DataGridView).Rows.RemoveAt(0)

@@ -225,7 +225,7 @@ Public Class ProgramaTests
         End Using
         Assert.Equal(Consulta(bda, "SELECT TipoDato FROM TAuxTipoDato WHERE CodTipoDato BETWEEN 1 AND 12 ORDER BY (CodTipoDato + 2) % 12").Rows.Cast(Of DataRow).Select(Function(r) r(0)),
                      serie.Select(Function(r) r.NombreMes))
-        Assert.Equal({5.0F, Nothing}, serie.Select(Function(r) If(r.IsValorNull, Nothing, CObj(r.Valor))).Take(2))
+        Assert.Equal({"5", ""}, serie.Take(2).Select(Function(r) r("Valor").ToString))
     End Sub
 
     <Fact>

@@ -2,6 +2,15 @@ Imports Xunit
 
 Public Class RejillasTests
 
+    ' Escribe los valores en la fila nueva de la rejilla, una celda tras otra, como con Tab.
+    Friend Shared Sub EscribeFila(ByVal rejilla As DataGridView, ByVal ParamArray valores() As String)
+        For c As Integer = 0 To valores.Length - 1
+            rejilla.CurrentCell = rejilla.Rows(If(c = 0, rejilla.NewRowIndex, rejilla.CurrentCell.RowIndex)).Cells(c)
+            rejilla.BeginEdit(True)
+            rejilla.EditingControl.Text = valores(c)
+        Next
+    End Sub
+
     ' Como escribe un usuario en la rejilla de autovalores: entra en la fila nueva y escribe índice y
     ' valor, fila tras fila; al aceptar la tabla tiene esas filas y ninguna más.
     <Fact>
@@ -34,11 +43,7 @@ Public Class RejillasTests
             frm.Show()
             Dim rejilla As DataGridView = CType(frm.Controls.Find("dwAutovalores", True)(0), DataGridView)
             For Each fila As String() In {({"1", CStr(0.9)}), ({"2", CStr(0.5)}), ({"3", CStr(0.1)})}
-                For c As Integer = 0 To 1
-                    rejilla.CurrentCell = rejilla.Rows(If(c = 0, rejilla.NewRowIndex, rejilla.CurrentCell.RowIndex)).Cells(c)
-                    rejilla.BeginEdit(True)
-                    rejilla.EditingControl.Text = fila(c)
-                Next
+                EscribeFila(rejilla, fila)
             Next
             GetType(Acuifero7).GetMethod("btnAceptar_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, EventArgs.Empty})
         End Using
