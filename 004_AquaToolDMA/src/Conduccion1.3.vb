@@ -15,6 +15,11 @@ Partial Public Class Conduccion1
         cmbM2Nubosidad.DataSource = Main.AqtData.DameListaCurvasDeEscenario()
         cmbM2TempAire.DataSource = Main.AqtData.DameListaCurvasDeEscenario()
         cmbM2VelViento.DataSource = Main.AqtData.DameListaCurvasDeEscenario()
+        ' A curve that is no longer in the list (deleted in CurvasModulacion) is stored as -1, no
+        ' curve; the binding's default DBNull does not fit the row's integer property.
+        For Each Combo As ComboBox In {cmbVMFoto, cmbVMRadiacion, cmbTempEpi, cmbM2RadSolar, cmbM2HumRel, cmbM2Nubosidad, cmbM2TempAire, cmbM2VelViento}
+            Combo.DataBindings("SelectedValue").DataSourceNullValue = -1
+        Next
     End Sub
 
     Public WriteOnly Property ListaIndicadores() As AquaToolDMA.AQTDataSet.IndicAlarmaDataTable

@@ -16,7 +16,7 @@ Public Class CurvasModulacion
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         ' EndEdit pushes the cell being edited into mc before saving.
         Me.GridBindingSource.EndEdit()
-        Main.AqtData.UpdateCurvaModulacion(mc)
+        GuardarCurvas()
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 
@@ -25,7 +25,7 @@ Public Class CurvasModulacion
     End Sub
 
     Private Sub btnAsignarCurva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAsignarCurva.Click
-        Main.AqtData.UpdateCurvaModulacion(mc)
+        GuardarCurvas()
         m_NumCurva = CType(mc.Rows.Item(dwCurva.CurrentRow.Index).Item("id"), Integer)
         Me.DialogResult = System.Windows.Forms.DialogResult.Yes
         Me.Close()
@@ -64,7 +64,7 @@ Public Class CurvasModulacion
                 Exit Sub
             Else
                 Me.GridBindingSource.EndEdit()
-                Main.AqtData.UpdateCurvaModulacion(mc)
+                GuardarCurvas()
             End If
         End If
 
@@ -128,31 +128,50 @@ Public Class CurvasModulacion
 
     Private Sub dwCurva_UserDeletingRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dwCurva.UserDeletingRow
 
-        ' Curve id 1 is the unit curve and can never be deleted from the grid.
         Dim idCurva As Integer = (CType(sender, DataGridView)).CurrentRow.DataBoundItem("id")
 
-        If idCurva = 1 Then 'es la curva unitaria
-            MsgBox(My.Resources.msgCurvaUnidad, MsgBoxStyle.Critical)
+        If Not SePuedeBorrarCurva(idCurva) Then
             e.Cancel = True
             Exit Sub
-        End If
-
-        If Main.AqtData.CalidadEstaUsadaLaCurvaTemporal(idCurva) Then
-            If MsgBox(My.Resources.msgCurvaUsada, MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                m_CurvasBorradas.Add(idCurva)
-                ' Unassigning happens now, before OK or Cancel; CurvasBorradas lets the caller see
-                ' which ids were removed.
-                Main.AqtData.CalidadDesAsignarCurvaTemporal(idCurva)
-                e.Cancel = False
-            Else
-                e.Cancel = True
-                Exit Sub
-            End If
         End If
 
         ' UserDeletedRow runs after this and deletes the table row at this index.
         m_index = e.Row.Index
 
+    End Sub
+
+    ''' <summary>
+    ''' The rules for deleting a curve: id 1 is the unit curve and is never deleted; a curve in use is
+    ''' deleted only if the user confirms, and is then unassigned at once and listed in CurvasBorradas.
+    ''' </summary>
+    Private Function SePuedeBorrarCurva(ByVal idCurva As Integer) As Boolean
+
+        If idCurva = 1 Then 'es la curva unitaria
+            MsgBox(My.Resources.msgCurvaUnidad, MsgBoxStyle.Critical)
+            Return False
+        End If
+
+        If Main.AqtData.CalidadEstaUsadaLaCurvaTemporal(idCurva) Then
+            If MsgBox(My.Resources.msgCurvaUsada, MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                m_CurvasBorradas.Add(idCurva)
+                Main.AqtData.CalidadDesAsignarCurvaTemporal(idCurva)
+            Else
+                Return False
+            End If
+        End If
+        Return True
+
+    End Function
+
+    ''' <summary>
+    ''' Saves mc. Rows the grid removed without UserDeletingRow (Mono's Delete key) meet the delete
+    ''' rules here, and those that may not go are put back; the others are no longer in use.
+    ''' </summary>
+    Private Sub GuardarCurvas()
+        For Each Fila As DataRow In mc.Select("", "", DataViewRowState.Deleted)
+            If Not SePuedeBorrarCurva(Fila("id", DataRowVersion.Original)) Then Fila.RejectChanges()
+        Next
+        Main.AqtData.UpdateCurvaModulacion(mc)
     End Sub
 
     Private Sub GridSelectChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dwCurva.SelectionChanged

@@ -267,6 +267,21 @@ Public Class ProgramaTests
     End Sub
 
     <Fact>
+    Public Sub LaCurvaUnidadBorradaConLaTeclaSuprimirSigueTrasAceptar()
+        Dim bda As String = NuevoProyecto()
+        AqtData.NuevoEscenarioCalidad(1)
+        Using dlg As New CurvasModulacion
+            dlg.NumCurva = 1
+            dlg.Show()
+            ' Su fila queda seleccionada al abrir; Suprimir la quita de la rejilla como lo hace Mono.
+            GetType(DataGridView).GetMethod("ProcessDeleteKey", Privado).Invoke(dlg.Controls.Find("dwCurva", True)(0), {Keys.Delete})
+            GetType(CurvasModulacion).GetMethod("OK_Button_Click", Privado).Invoke(dlg, {Nothing, EventArgs.Empty})
+        End Using
+        Assert.Equal(1, Cuenta(bda, "SELECT COUNT(*) FROM MC_curvasModulacion WHERE CodEscenario=1 AND id=1"))
+        Assert.Single(mMensajes)
+    End Sub
+
+    <Fact>
     Public Sub UnEscenarioSeCopiaConSusElementosYSeElimina()
         Dim bda As String = NuevoProyecto()
         NuevoElemento(10, 1)
