@@ -137,12 +137,10 @@ Partial Class ReglasOperacionEditar
         '
         Me.BindingNavigator1.AccessibleDescription = Nothing
         Me.BindingNavigator1.AccessibleName = Nothing
-        Me.BindingNavigator1.AddNewItem = Me.BindingNavigatorAddNewItem
         resources.ApplyResources(Me.BindingNavigator1, "BindingNavigator1")
         Me.BindingNavigator1.BackgroundImage = Nothing
         Me.BindingNavigator1.BindingSource = Me.TAuxIAEmbalsesBindingSource
         Me.BindingNavigator1.CountItem = Me.BindingNavigatorCountItem
-        Me.BindingNavigator1.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.BindingNavigator1.Font = Nothing
         Me.BindingNavigator1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem})
         Me.BindingNavigator1.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
@@ -384,12 +382,10 @@ Partial Class ReglasOperacionEditar
         '
         Me.BindingNavigator2.AccessibleDescription = Nothing
         Me.BindingNavigator2.AccessibleName = Nothing
-        Me.BindingNavigator2.AddNewItem = Me.BindingNavigatorAddNewItem1
         resources.ApplyResources(Me.BindingNavigator2, "BindingNavigator2")
         Me.BindingNavigator2.BackgroundImage = Nothing
         Me.BindingNavigator2.BindingSource = Me.TAuxIAVolCoefBindingSource
         Me.BindingNavigator2.CountItem = Me.BindingNavigatorCountItem1
-        Me.BindingNavigator2.DeleteItem = Me.BindingNavigatorDeleteItem1
         Me.BindingNavigator2.Font = Nothing
         Me.BindingNavigator2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem1, Me.BindingNavigatorMovePreviousItem1, Me.BindingNavigatorSeparator3, Me.BindingNavigatorPositionItem1, Me.BindingNavigatorCountItem1, Me.BindingNavigatorSeparator4, Me.BindingNavigatorMoveNextItem1, Me.BindingNavigatorMoveLastItem1, Me.BindingNavigatorSeparator5, Me.BindingNavigatorAddNewItem1, Me.BindingNavigatorDeleteItem1})
         Me.BindingNavigator2.MoveFirstItem = Me.BindingNavigatorMoveFirstItem1
@@ -560,7 +556,6 @@ Partial Class ReglasOperacionEditar
         Me.btnAceptar.AccessibleName = Nothing
         resources.ApplyResources(Me.btnAceptar, "btnAceptar")
         Me.btnAceptar.BackgroundImage = Nothing
-        Me.btnAceptar.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnAceptar.Font = Nothing
         Me.btnAceptar.Name = "btnAceptar"
         Me.btnAceptar.UseVisualStyleBackColor = True

@@ -10,6 +10,7 @@ Public Class ReglasOperacionEditar
     Private m_ElementosCalculo As AQTDataSet.TAuxIAEmbalsesDataTable
     Private m_Curvas As AQTDataSet.TAuxIAVolCoefDataTable
     Private m_ListaElemento As AQTDataSet.TAuxEscElemDataTable
+    Private m_MesCurva As Integer
 
     ''' <summary>
     ''' Every read of this getter writes the current control state back into the row, so reading it
@@ -145,10 +146,7 @@ Public Class ReglasOperacionEditar
             ' Filtering on this indicator's CodElemento keeps rows of other indicators out of the
             ' grid.
             m_ElementosCalculo.DefaultView.RowFilter = "CodElemento=" & V.CodElemento
-            Me.TAuxIAEmbalsesBindingSource.DataSource = m_ElementosCalculo.DefaultView
-            ' Mono's BindingSource puts its own filter on the view it is given, so the filter goes
-            ' through it as well.
-            Me.TAuxIAEmbalsesBindingSource.Filter = "CodElemento=" & V.CodElemento
+            LlenarRejilla(dgElementos, m_ElementosCalculo, m_ElementosCalculo.DefaultView.RowFilter)
 
             m_Curvas.DefaultView.RowFilter = "CodElemento=" & V.CodElemento
             ' Clears every month check first, so months from a previously shown indicator do not
@@ -170,8 +168,6 @@ Public Class ReglasOperacionEditar
                     Case 1
                         ' Criteria 1 and 4 keep a single curve under month 1.
                         Me.listMeses.SelectedIndex = 0
-                        m_Curvas.DefaultView.RowFilter = "CodElemento=" & V.CodElemento & " and gtMes=1"
-                        Me.TAuxIAVolCoefBindingSource.DataSource = m_Curvas.DefaultView
                         Panel1.Enabled = True
                     Case 2
                         Panel1.Enabled = False
@@ -179,8 +175,6 @@ Public Class ReglasOperacionEditar
                         Panel1.Enabled = False
                     Case 4
                         Me.listMeses.SelectedIndex = 0
-                        m_Curvas.DefaultView.RowFilter = "CodElemento=" & V.CodElemento & " and gtMes=1"
-                        Me.TAuxIAVolCoefBindingSource.DataSource = m_Curvas.DefaultView
                         Panel1.Enabled = True
                     Case 5
                         Panel1.Enabled = False
@@ -190,10 +184,9 @@ Public Class ReglasOperacionEditar
             End If
             ' The key column stays hidden. New rows get their value from FilaNueva.
             Me.CodElementoC.Visible = False
-            ' Under Mono the grids fail when their new row is used while they are empty, so rows
-            ' are added with the + buttons.
+            ' Under Mono the element grid, edited on entering a cell, makes a blank row of its new row as
+            ' soon as the dialog opens, so element rows are added with the + button.
             dgElementos.AllowUserToAddRows = False
-            dgCurva.AllowUserToAddRows = False
         End With
     End Sub
 
@@ -287,6 +280,32 @@ Public Class ReglasOperacionEditar
         MsgBox(My.Resources.msgValorNoValido, MsgBoxStyle.Information)
     End Sub
 
+    ''' <summary>
+    ''' Mono's combo opens on the first element whatever the cell holds, so it is set to the cell's
+    ''' element (none in a new row).
+    ''' </summary>
+    Private Sub dgElementos_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgElementos.EditingControlShowing
+        CType(e.Control, ComboBox).SelectedIndex = CType(e.Control, ComboBox).FindStringExact(Convert.ToString(dgElementos.CurrentCell.Value))
+    End Sub
+
+    ''' <summary>
+    ''' The + buttons start a row in the grid (the curve grid's new row); the delete buttons remove the
+    ''' rows of the grid's selected cells.
+    ''' </summary>
+    Private Sub BindingNavigatorItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click, BindingNavigatorAddNewItem1.Click, BindingNavigatorDeleteItem.Click, BindingNavigatorDeleteItem1.Click
+        Dim Rejilla As DataGridView = If(CType(sender, ToolStripItem).Owner Is BindingNavigator1, dgElementos, dgCurva)
+        Rejilla.Focus()
+        If sender Is BindingNavigatorAddNewItem OrElse sender Is BindingNavigatorAddNewItem1 Then
+            Rejilla.CurrentCell = Rejilla.Rows(If(Rejilla.AllowUserToAddRows, Rejilla.NewRowIndex, Rejilla.Rows.Add())).Cells(0)
+            Rejilla.BeginEdit(True)
+        Else
+            Rejilla.CancelEdit()
+            For Each Fila As DataGridViewRow In Rejilla.SelectedCells.Cast(Of DataGridViewCell).Select(Function(c) c.OwningRow).Distinct.Where(Function(f) Not f.IsNewRow).ToList
+                Rejilla.Rows.Remove(Fila)
+            Next
+        End If
+    End Sub
+
     Private Sub dgElementos_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgElementos.DefaultValuesNeeded
         If e.Row.IsNewRow Then
             ' Giving new rows this indicator's keys keeps them inside the view's CodElemento
@@ -340,7 +359,7 @@ Public Class ReglasOperacionEditar
             GtCodEmbalse.DataSource = m_ListaElemento.DefaultView
         Else
             ' This runs only if the row still holds type 12 and elements are listed for it.
-            If m_ElementosCalculo.DefaultView.Count > 0 AndAlso m_Indicador.tipoElemento = 12 Then
+            If m_Indicador.tipoElemento = 12 AndAlso ConfirmarRejillas(dgElementos) AndAlso m_ElementosCalculo.DefaultView.Count > 0 Then
                 If MsgBox(My.Resources.msgIndicadorBorrarElementos, MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                     Try
                         ' Deleted rows leave the view, so the loop goes from the last index to the
@@ -348,6 +367,7 @@ Public Class ReglasOperacionEditar
                         For i As Integer = m_ElementosCalculo.DefaultView.Count - 1 To 0 Step -1
                             m_ElementosCalculo.DefaultView.Item(i).Row.Delete()
                         Next
+                        LlenarRejilla(dgElementos, m_ElementosCalculo, m_ElementosCalculo.DefaultView.RowFilter)
                     Catch ex As Exception
                         MsgBox(ex.Message)
                     End Try
@@ -371,7 +391,7 @@ Public Class ReglasOperacionEditar
             GtCodEmbalse.DataSource = m_ListaElemento.DefaultView
         Else
             ' This runs only if the row still holds type 20 and elements are listed for it.
-            If m_ElementosCalculo.DefaultView.Count > 0 AndAlso m_Indicador.tipoElemento = 20 Then
+            If m_Indicador.tipoElemento = 20 AndAlso ConfirmarRejillas(dgElementos) AndAlso m_ElementosCalculo.DefaultView.Count > 0 Then
                 If MsgBox(My.Resources.msgIndicadorBorrarElementos, MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                     Try
                         ' Deleted rows leave the view, so the loop goes from the last index to the
@@ -379,6 +399,7 @@ Public Class ReglasOperacionEditar
                         For i As Integer = m_ElementosCalculo.DefaultView.Count - 1 To 0 Step -1
                             m_ElementosCalculo.DefaultView.Item(i).Row.Delete()
                         Next
+                        LlenarRejilla(dgElementos, m_ElementosCalculo, m_ElementosCalculo.DefaultView.RowFilter)
                     Catch ex As Exception
                         MsgBox(ex.Message)
                     End Try
@@ -392,28 +413,20 @@ Public Class ReglasOperacionEditar
     End Sub
 
     ''' <summary>
-    ''' Rows added with the + buttons get this indicator's keys; a curve row also gets the month
-    ''' shown (1 when none is) and the highest order of that month plus one.
+    ''' Rows read back from the grids get this indicator's keys; a curve row also gets the month
+    ''' the grid shows (1 when none is) and the highest order of that month plus one.
     ''' </summary>
     Private Sub FilaNueva(ByVal sender As Object, ByVal e As DataTableNewRowEventArgs)
         e.Row("CodElemento") = m_Indicador.CodElemento
         e.Row("CodEscenario") = m_Indicador.CodEscenario
         If sender Is m_Curvas Then
-            e.Row("gtMes") = Math.Max(listMeses.SelectedIndex, 0) + 1
+            e.Row("gtMes") = Math.Max(m_MesCurva, 0) + 1
             e.Row("orden") = m_Curvas.DefaultView.Cast(Of DataRowView).Select(Function(f) CInt(f("orden"))).DefaultIfEmpty(0).Max + 1
         End If
     End Sub
 
     Private Sub btnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
-        ' The row last added is kept only if an element or a value was given to it.
-        For Each Origen As BindingSource In New BindingSource() {TAuxIAEmbalsesBindingSource, TAuxIAVolCoefBindingSource}
-            Dim Fila As DataRowView = TryCast(Origen.Current, DataRowView)
-            If Fila IsNot Nothing AndAlso Fila.IsNew AndAlso If(Origen Is TAuxIAEmbalsesBindingSource, IsDBNull(Fila("gtCodEmbalse")), IsDBNull(Fila("gtVolumen")) AndAlso IsDBNull(Fila("gtCoeficiente"))) Then
-                Origen.CancelEdit()
-            Else
-                Origen.EndEdit()
-            End If
-        Next
+        If ConfirmarRejillas(dgElementos, dgCurva) Then DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
     Private Sub ReglasOperacionEditar_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -433,8 +446,11 @@ Public Class ReglasOperacionEditar
     Private Sub listMeses_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles listMeses.SelectedIndexChanged
 
         ' Index 0 gives gtMes=1. An index of -1 gives gtMes=0, which matches no row.
+        ' The month shown so far is read back before the grid shows the new one.
+        ConfirmarRejillas(dgCurva)
+        m_MesCurva = listMeses.SelectedIndex
         m_Curvas.DefaultView.RowFilter = "gtMes=" & listMeses.SelectedIndex + 1 & " and CodElemento=" & m_Indicador.CodElemento
-        Me.TAuxIAVolCoefBindingSource.DataSource = m_Curvas.DefaultView
+        LlenarRejilla(dgCurva, m_Curvas, m_Curvas.DefaultView.RowFilter)
         If listMeses.SelectedIndex = -1 Then
 
             Panel1.Enabled = False

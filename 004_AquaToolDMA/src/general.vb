@@ -97,20 +97,39 @@ Public Module general
         Rejilla.Tag = New DataView(Tabla, Filtro, "", DataViewRowState.CurrentRows)
         For Each Columna As DataGridViewColumn In Rejilla.Columns
             Columna.ValueType = Tabla.Columns(Columna.DataPropertyName).DataType
+            ' Las celdas de Mono toman el tipo de la plantilla de la columna, y la fila nueva ya tiene las suyas.
+            Columna.CellTemplate.ValueType = Columna.ValueType
+            If Rejilla.NewRowIndex >= 0 Then Rejilla.Rows(Rejilla.NewRowIndex).Cells(Columna.Index).ValueType = Columna.ValueType
         Next
         For Each Vista As DataRowView In Rejilla.Tag
             Dim FilaRejilla As DataGridViewRow = Rejilla.Rows(Rejilla.Rows.Add())
             FilaRejilla.Tag = Vista.Row
             For Each Celda As DataGridViewCell In FilaRejilla.Cells
-                Celda.Value = Vista(Celda.OwningColumn.DataPropertyName)
+                Celda.Value = ValorCombo(Celda.OwningColumn, Vista(Celda.OwningColumn.DataPropertyName), True)
             Next
         Next
     End Sub
 
     ''' <summary>
+    ''' La celda de una columna desplegable de Mono guarda el texto que muestra y no su valor: LlenarRejilla
+    ''' pone en ella el texto de cada valor (AlTexto) y ConfirmarRejillas devuelve el valor de cada texto.
+    ''' Lo que no está en la lista de la columna queda como está.
+    ''' </summary>
+    Private Function ValorCombo(ByVal Columna As DataGridViewColumn, ByVal Valor As Object, ByVal AlTexto As Boolean) As Object
+        Dim Combo As DataGridViewComboBoxColumn = TryCast(Columna, DataGridViewComboBoxColumn)
+        If Combo Is Nothing OrElse Combo.DataSource Is Nothing Then Return Valor
+        For Each Item As Object In ListBindingHelper.GetList(Combo.DataSource)
+            Dim Propiedades As ComponentModel.PropertyDescriptorCollection = ComponentModel.TypeDescriptor.GetProperties(Item)
+            If Propiedades(If(AlTexto, Combo.ValueMember, Combo.DisplayMember)).GetValue(Item).Equals(Valor) Then Return Propiedades(If(AlTexto, Combo.DisplayMember, Combo.ValueMember)).GetValue(Item)
+        Next
+        Return Valor
+    End Function
+
+    ''' <summary>
     ''' Termina la edición de las rejillas; la fila nueva que no se ha rellenado
     ''' más que en su clave se descarta. De una rejilla llenada con LlenarRejilla se quitan de la
-    ''' tabla las filas borradas, se cambian las demás y se añaden las nuevas.
+    ''' tabla las filas borradas o vaciadas, se cambian las demás y se añaden las nuevas en que se ha
+    ''' escrito algo.
     ''' </summary>
     Public Function ConfirmarRejillas(ByVal ParamArray Rejillas() As DataGridView) As Boolean
         Try
@@ -119,14 +138,14 @@ Public Module general
                 Rejilla.EndEdit()
                 Dim Vistas As DataView = TryCast(Rejilla.Tag, DataView)
                 If Vistas IsNot Nothing Then
-                    Dim Filas As List(Of DataGridViewRow) = Rejilla.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList
+                    Dim Filas As List(Of DataGridViewRow) = Rejilla.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow AndAlso r.Cells.Cast(Of DataGridViewCell).Any(Function(c) c.Visible AndAlso Not IsDBNull(c.Value) AndAlso CStr(c.Value) <> "")).ToList
                     For Each Borrada As DataRow In Vistas.Cast(Of DataRowView).Select(Function(v) v.Row).Where(Function(f) Not Filas.Any(Function(r) r.Tag Is f)).ToList
                         Borrada.Delete()
                     Next
                     For Each FilaRejilla As DataGridViewRow In Filas
                         Dim FilaTabla As DataRow = If(FilaRejilla.Tag, Vistas.Table.NewRow)
                         For Each Celda As DataGridViewCell In FilaRejilla.Cells
-                            If Celda.Value IsNot Nothing Then FilaTabla(Celda.OwningColumn.DataPropertyName) = Celda.Value
+                            If Celda.Value IsNot Nothing Then FilaTabla(Celda.OwningColumn.DataPropertyName) = ValorCombo(Celda.OwningColumn, Celda.Value, False)
                         Next
                         If FilaTabla.RowState = DataRowState.Detached Then Vistas.Table.Rows.Add(FilaTabla)
                         FilaRejilla.Tag = FilaTabla

@@ -11,6 +11,16 @@ Public Class RejillasTests
         Next
     End Sub
 
+    ' Los mensajes que la rejilla o el editor muestren se cierran y se cuentan.
+    Private mMensajes As Integer
+
+    Private Sub CierraMensajes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each msg As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso f.GetType().Name = "MessageBoxForm").ToList
+            mMensajes += 1
+            msg.DialogResult = DialogResult.OK
+        Next
+    End Sub
+
     ' Como escribe un usuario en la rejilla de autovalores: entra en la fila nueva y escribe índice y
     ' valor, fila tras fila; al aceptar la tabla tiene esas filas y ninguna más.
     <Fact>
@@ -23,15 +33,7 @@ Public Class RejillasTests
         acuifero.gtValUmbPC = 0
         acuifero.gtContBombeos = 0
         acuiferos.AddAcuiferosRow(acuifero)
-        ' Los mensajes que la rejilla o el editor muestren se cierran y se cuentan.
-        Dim mensajes As Integer = 0
-        Dim cierra As EventHandler = Sub(s, e)
-                                         For Each msg As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso f.GetType().Name = "MessageBoxForm").ToList
-                                             mensajes += 1
-                                             msg.DialogResult = DialogResult.OK
-                                         Next
-                                     End Sub
-        AddHandler Application.Idle, cierra
+        AddHandler Application.Idle, AddressOf CierraMensajes
         Using frm As New Acuifero7
             frm.Tipo = Data.TipoElemento.teAcuiferoPluricelular
             frm.EstadoInicial = New AQTDataSet.AcuifEstadoInicialDataTable
@@ -47,9 +49,43 @@ Public Class RejillasTests
             Next
             GetType(Acuifero7).GetMethod("btnAceptar_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, EventArgs.Empty})
         End Using
-        RemoveHandler Application.Idle, cierra
-        Assert.Equal(0, mensajes)
+        RemoveHandler Application.Idle, AddressOf CierraMensajes
+        Assert.Equal(0, mMensajes)
         Assert.Equal({"1 0.9", "2 0.5", "3 0.1"}, autovalores.Select("", "IndiceAutovalor").Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1}", r("IndiceAutovalor"), r("Valor"))))
+    End Sub
+
+    ' Como escribe un usuario la curva mensual de una regla: dos puntos en enero y después otro mes en
+    ' la lista; al aceptar la tabla tiene los dos puntos de enero con la clave de la regla y su orden.
+    <Fact>
+    Public Sub LosPuntosDeCurvaEscritosEnLaReglaDeOperacionLleganALaTablaConSuMes()
+        Dim indicadores As New AQTDataSet.IndicAlarmaDataTable
+        Dim regla As AQTDataSet.IndicAlarmaRow = indicadores.NewIndicAlarmaRow
+        regla.CodElemento = 3
+        regla.CodEscenario = 1
+        regla.gtNombre = "Regla"
+        regla.tipoCurva = 3
+        regla.tipoElemento = 12
+        regla.tipoAccion = 1
+        indicadores.AddIndicAlarmaRow(regla)
+        Dim curvas As New AQTDataSet.TAuxIAVolCoefDataTable
+        AddHandler Application.Idle, AddressOf CierraMensajes
+        Using frm As New ReglasOperacionEditar
+            frm.ListaElementos = New AQTDataSet.TAuxEscElemDataTable
+            frm.ElementosCalculo = New AQTDataSet.TAuxIAEmbalsesDataTable
+            frm.Curvas = curvas
+            frm.Indicador = regla
+            frm.Show()
+            Dim meses As CheckedListBox = CType(frm.Controls.Find("listMeses", True)(0), CheckedListBox)
+            meses.SelectedIndex = 0
+            For Each punto As String() In {({"10", CStr(0.5)}), ({"20", CStr(0.8)})}
+                EscribeFila(CType(frm.Controls.Find("dgCurva", True)(0), DataGridView), punto)
+            Next
+            meses.SelectedIndex = 1
+            CType(frm.Controls.Find("btnAceptar", True)(0), Button).PerformClick()
+        End Using
+        RemoveHandler Application.Idle, AddressOf CierraMensajes
+        Assert.Equal(0, mMensajes)
+        Assert.Equal({"1 3 1 1 10 0.5", "1 3 1 2 20 0.8"}, curvas.Select("", "orden").Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1} {2} {3} {4} {5}", r("gtMes"), r("CodElemento"), r("CodEscenario"), r("orden"), r("gtVolumen"), r("gtCoeficiente"))))
     End Sub
 
 End Class
