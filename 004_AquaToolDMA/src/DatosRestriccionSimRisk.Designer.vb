@@ -47,7 +47,6 @@ Partial Class DatosRestriccionSimRisk
         Me.btnAceptar.AccessibleName = Nothing
         resources.ApplyResources(Me.btnAceptar, "btnAceptar")
         Me.btnAceptar.BackgroundImage = Nothing
-        Me.btnAceptar.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnAceptar.Font = Nothing
         Me.btnAceptar.Name = "btnAceptar"
         Me.btnAceptar.UseVisualStyleBackColor = True

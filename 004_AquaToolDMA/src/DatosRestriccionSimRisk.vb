@@ -8,7 +8,7 @@ Public Class DatosRestriccionSimRisk
         Set(ByVal value As AQTDataSet.RK_IsopDataTable)
             mGruposIso = value
             AddHandler mGruposIso.TableNewRow, AddressOf GruposIso_TableNewRow
-            Me.dwGruposIso.DataSource = mGruposIso
+            LlenarRejilla(dwGruposIso, mGruposIso)
 
         End Set
         Get
@@ -41,19 +41,19 @@ Public Class DatosRestriccionSimRisk
 
     End Sub
 
-    ' La rejilla de Mono añade la fila nueva a la tabla antes de DefaultValuesNeeded: sin escenario ni grupo no se admite.
+    ' Un grupo nuevo es del escenario abierto y se numera a partir del mayor.
     Private Sub GruposIso_TableNewRow(ByVal sender As Object, ByVal e As DataTableNewRowEventArgs)
         e.Row("CodEscenario") = My.Forms.Main.AqtData.praCodEscenario
         e.Row("NGrupo") = mGruposIso.Select().Select(Function(r) CInt(r("NGrupo"))).DefaultIfEmpty(0).Max + 1
     End Sub
 
     Private Sub btnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
-        dwGruposIso.EndEdit()
-        BindingContext(mGruposIso).EndCurrentEdit()
-        'una fila añadida sin coeficiente es la que deja la rejilla de Mono al pulsar la fila nueva
+        If Not ConfirmarRejillas(dwGruposIso) Then Exit Sub
+        'una fila añadida sin coeficiente no es un grupo
         For Each Vacia As DataRow In mGruposIso.Select("CoefRestr is null", "", DataViewRowState.Added)
             Vacia.Delete()
         Next
+        DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
 End Class

@@ -163,4 +163,19 @@ Public Class ModelosTests
         Assert.Equal(2, CInt(generales.Rows(0)("NumToxicos")))
     End Sub
 
+    <Fact>
+    Public Sub LasRestriccionesDeSimRiskGuardanLosGruposEscritosSeguidosEnLaRejilla()
+        Dim grupos As New AquaToolDMA.AQTDataSet.RK_IsopDataTable
+        Using dlg As New AquaToolDMA.DatosRestriccionSimRisk
+            dlg.GruposIso = grupos
+            dlg.Show()
+            ' Como escribe el usuario: grupo, Tab, coeficiente, y a la fila nueva siguiente.
+            For Each escrito As String() In {({"1", CStr(0.5)}), ({"2", CStr(0.7)})}
+                RejillasTests.EscribeFila(CType(dlg.Controls.Find("dwGruposIso", True)(0), DataGridView), escrito)
+            Next
+            GetType(AquaToolDMA.DatosRestriccionSimRisk).GetMethod("btnAceptar_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dlg, {Nothing, EventArgs.Empty})
+        End Using
+        Assert.Equal({"1 0.5", "2 0.7"}, grupos.Select("", "NGrupo").Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1}", r("NGrupo"), r("CoefRestr"))))
+    End Sub
+
 End Class

@@ -2,10 +2,11 @@ Imports Xunit
 
 Public Class RejillasTests
 
-    ' Escribe los valores en la fila nueva de la rejilla, una celda tras otra, como con Tab.
+    ' Escribe los valores en la fila nueva de la rejilla, una celda visible tras otra, como con Tab.
     Friend Shared Sub EscribeFila(ByVal rejilla As DataGridView, ByVal ParamArray valores() As String)
+        Dim columnas As List(Of DataGridViewColumn) = rejilla.Columns.Cast(Of DataGridViewColumn).Where(Function(col) col.Visible).ToList
         For c As Integer = 0 To valores.Length - 1
-            rejilla.CurrentCell = rejilla.Rows(If(c = 0, rejilla.NewRowIndex, rejilla.CurrentCell.RowIndex)).Cells(c)
+            rejilla.CurrentCell = rejilla.Rows(If(c = 0, rejilla.NewRowIndex, rejilla.CurrentCell.RowIndex)).Cells(columnas(c).Index)
             rejilla.BeginEdit(True)
             rejilla.EditingControl.Text = valores(c)
         Next
