@@ -1111,7 +1111,6 @@ Partial Class Demanda
         '
         'btnAceptar
         '
-        Me.btnAceptar.DialogResult = System.Windows.Forms.DialogResult.OK
         resources.ApplyResources(Me.btnAceptar, "btnAceptar")
         Me.btnAceptar.Name = "btnAceptar"
         Me.btnAceptar.UseVisualStyleBackColor = True

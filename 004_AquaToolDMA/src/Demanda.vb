@@ -227,6 +227,7 @@ Public Class Demanda
     End Sub
 
     Private Sub btnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
+        If Not ConfirmarRejillas(dwRiesgoDemanda, dwCalcProb) Then Exit Sub
         'aceptamos y cerramos
         Me.DialogResult = DialogResult.OK
         Me.Close()
@@ -240,7 +241,8 @@ Public Class Demanda
         End Get
         Set(ByVal value As AQTDataSet.RK_EstadisticasDataTable)
             mRiesgoDemanda = value
-            dwRiesgoDemanda.DataSource = mRiesgoDemanda
+            ClaveEstadisticasRiesgo(mRiesgoDemanda, m_Elemento, tTipoDato.SimRisk_RiesgoDemanda)
+            LlenarRejilla(dwRiesgoDemanda, mRiesgoDemanda)
         End Set
     End Property
 
@@ -251,7 +253,8 @@ Public Class Demanda
         End Get
         Set(ByVal value As AQTDataSet.RK_EstadisticasDataTable)
             mCalcProb = value
-            dwCalcProb.DataSource = mCalcProb
+            ClaveEstadisticasRiesgo(mCalcProb, m_Elemento, tTipoDato.SimRisk_CalcProb)
+            LlenarRejilla(dwCalcProb, mCalcProb)
         End Set
     End Property
 

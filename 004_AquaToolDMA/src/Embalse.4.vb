@@ -36,6 +36,7 @@ Partial Public Class Embalse
     ''' Callers read DialogResult after ShowDialog to decide whether to keep the edits.
     ''' </summary>
     Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
+        If Not ConfirmarRejillas(dwRiesgoEmbalse, dwCalcProb) Then Exit Sub
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
@@ -84,7 +85,8 @@ Partial Public Class Embalse
         End Get
         Set(ByVal value As AQTDataSet.RK_EstadisticasDataTable)
             mRiesgoEmbalse = value
-            dwRiesgoEmbalse.DataSource = mRiesgoEmbalse
+            ClaveEstadisticasRiesgo(mRiesgoEmbalse, m_Elemento, 701)
+            LlenarRejilla(dwRiesgoEmbalse, mRiesgoEmbalse)
         End Set
     End Property
     Public Property SimRiskCalcProb() As AQTDataSet.RK_EstadisticasDataTable
@@ -93,7 +95,8 @@ Partial Public Class Embalse
         End Get
         Set(ByVal value As AQTDataSet.RK_EstadisticasDataTable)
             mCalcProb = value
-            dwCalcProb.DataSource = mCalcProb
+            ClaveEstadisticasRiesgo(mCalcProb, m_Elemento, 702)
+            LlenarRejilla(dwCalcProb, mCalcProb)
         End Set
     End Property
 

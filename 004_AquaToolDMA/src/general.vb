@@ -87,6 +87,16 @@ Public Module general
     End Sub
 
     ''' <summary>
+    ''' Las filas nuevas de una tabla de estadísticas de SimRisk son del elemento, de su escenario y
+    ''' del tipo de dato dado: la rejilla de Mono no pide sus valores por defecto.
+    ''' </summary>
+    Public Sub ClaveEstadisticasRiesgo(ByVal Tabla As DataTable, ByVal Elemento As DataRow, ByVal TipoDato As Integer)
+        Tabla.Columns("CodElemento").DefaultValue = Elemento("CodElemento")
+        Tabla.Columns("CodEscenario").DefaultValue = Elemento("CodEscenario")
+        Tabla.Columns("TipoDato").DefaultValue = TipoDato
+    End Sub
+
+    ''' <summary>
     ''' Llena la rejilla con las filas de la tabla que pasan el filtro sin enlazarla: la rejilla
     ''' enlazada de Mono crea dos filas al entrar en la fila nueva y no añade las siguientes.
     ''' ConfirmarRejillas pasa después sus filas a la tabla.

@@ -2,7 +2,7 @@ Imports Xunit
 
 Public Class RejillasTests
 
-    ' Escribe los valores en la fila nueva de la rejilla, una celda visible tras otra, como con Tab.
+    ' Escribe los valores en la fila nueva de la rejilla, una celda visible tras otra, y deja la fila, como con Tab.
     Friend Shared Sub EscribeFila(ByVal rejilla As DataGridView, ByVal ParamArray valores() As String)
         Dim columnas As List(Of DataGridViewColumn) = rejilla.Columns.Cast(Of DataGridViewColumn).Where(Function(col) col.Visible).ToList
         For c As Integer = 0 To valores.Length - 1
@@ -10,6 +10,7 @@ Public Class RejillasTests
             rejilla.BeginEdit(True)
             rejilla.EditingControl.Text = valores(c)
         Next
+        rejilla.EndEdit()
     End Sub
 
     ' Los mensajes que la rejilla o el editor muestren se cierran y se cuentan.
@@ -87,6 +88,32 @@ Public Class RejillasTests
         RemoveHandler Application.Idle, AddressOf CierraMensajes
         Assert.Equal(0, mMensajes)
         Assert.Equal({"1 3 1 1 10 0.5", "1 3 1 2 20 0.8"}, curvas.Select("", "orden").Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1} {2} {3} {4} {5}", r("gtMes"), r("CodElemento"), r("CodEscenario"), r("orden"), r("gtVolumen"), r("gtCoeficiente"))))
+    End Sub
+
+    ' Los umbrales de riesgo de una demanda escritos uno tras otro son de la demanda, de su escenario
+    ' y del tipo de dato del riesgo de demanda.
+    <Fact>
+    Public Sub LasFilasEscritasEnLaRejillaDeRiesgoDeLaDemandaLleganALaTabla()
+        Dim demandas As New AQTDataSet.DemandaConsDataTable
+        Dim demanda As AQTDataSet.DemandaConsRow = demandas.NewDemandaConsRow
+        For Each c As DataColumn In demandas.Columns
+            demanda(c) = If(c.DataType Is GetType(Boolean), CObj(False), If(c.DataType Is GetType(String), CObj(""), CObj(0)))
+        Next
+        demanda.CodEscenario = 1
+        demanda.CodElemento = 30
+        demandas.AddDemandaConsRow(demanda)
+        Dim riesgo As New AQTDataSet.RK_EstadisticasDataTable
+        Using frm As New Demanda
+            frm.Elemento = demanda
+            frm.SimRiskRiesgoDemanda = riesgo
+            frm.SimRiskCalcProb = New AQTDataSet.RK_EstadisticasDataTable
+            frm.Show()
+            For Each umbral As String In {CStr(0.2), CStr(0.4)}
+                EscribeFila(CType(frm.Controls.Find("dwRiesgoDemanda", True)(0), DataGridView), umbral)
+            Next
+            GetType(Demanda).GetMethod("btnAceptar_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, EventArgs.Empty})
+        End Using
+        Assert.Equal({"1 30 703 0.2", "1 30 703 0.4"}, riesgo.Select("", "Valor").Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1} {2} {3}", r("CodEscenario"), r("CodElemento"), r("TipoDato"), r("Valor"))))
     End Sub
 
 End Class
