@@ -104,6 +104,7 @@ Partial Class Gis2Simges
         '
         Me.dGrid.AccessibleDescription = Nothing
         Me.dGrid.AccessibleName = Nothing
+        Me.dGrid.AllowUserToAddRows = False
         Me.dGrid.AllowUserToOrderColumns = True
         resources.ApplyResources(Me.dGrid, "dGrid")
         Me.dGrid.AutoGenerateColumns = False

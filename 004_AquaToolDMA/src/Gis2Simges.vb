@@ -100,6 +100,11 @@ Public Class Gis2Simges
         MsgBox(e.Exception.Message)
     End Sub
 
+    'el elemento Gis elegido entra con su código, así uno ya enlazado lo rechaza dGrid_DataError
+    Private Sub dGrid_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles dGrid.CellValidating
+        If dGrid.Columns(e.ColumnIndex) Is ElemGis Then e.Cancel = ValorComboRejilla(dGrid)
+    End Sub
+
     Private Sub GistoSimGesBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GistoSimGesBindingSource.CurrentChanged
         Dim elemRowView As DataRowView
         Dim bs As BindingSource
