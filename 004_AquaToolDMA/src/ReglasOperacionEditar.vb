@@ -184,8 +184,8 @@ Public Class ReglasOperacionEditar
             End If
             ' The key column stays hidden. New rows get their value from FilaNueva.
             Me.CodElementoC.Visible = False
-            ' Under Mono the element grid, edited on entering a cell, makes a blank row of its new row as
-            ' soon as the dialog opens, so element rows are added with the + button.
+            ' Under Mono the element grid, edited on entering a cell, makes a blank row of its new
+            ' row as soon as the dialog opens, so element rows are added with the + button.
             dgElementos.AllowUserToAddRows = False
         End With
     End Sub

@@ -107,7 +107,8 @@ Public Module general
         Rejilla.Tag = New DataView(Tabla, Filtro, "", DataViewRowState.CurrentRows)
         For Each Columna As DataGridViewColumn In Rejilla.Columns
             Columna.ValueType = Tabla.Columns(Columna.DataPropertyName).DataType
-            ' Las celdas de Mono toman el tipo de la plantilla de la columna, y la fila nueva ya tiene las suyas.
+            ' Las celdas de Mono toman el tipo de la plantilla de la columna, y la fila nueva ya
+            ' tiene las suyas.
             Columna.CellTemplate.ValueType = Columna.ValueType
             If Rejilla.NewRowIndex >= 0 Then Rejilla.Rows(Rejilla.NewRowIndex).Cells(Columna.Index).ValueType = Columna.ValueType
         Next
@@ -121,9 +122,9 @@ Public Module general
     End Sub
 
     ''' <summary>
-    ''' La celda de una columna desplegable de Mono guarda el texto que muestra y no su valor: LlenarRejilla
-    ''' pone en ella el texto de cada valor (AlTexto) y ConfirmarRejillas devuelve el valor de cada texto.
-    ''' Lo que no está en la lista de la columna queda como está.
+    ''' La celda de una columna desplegable de Mono guarda el texto que muestra y no su valor:
+    ''' LlenarRejilla pone en ella el texto de cada valor (AlTexto) y ConfirmarRejillas devuelve el
+    ''' valor de cada texto. Lo que no está en la lista de la columna queda como está.
     ''' </summary>
     Private Function ValorCombo(ByVal Columna As DataGridViewColumn, ByVal Valor As Object, ByVal AlTexto As Boolean) As Object
         Dim Combo As DataGridViewComboBoxColumn = TryCast(Columna, DataGridViewComboBoxColumn)

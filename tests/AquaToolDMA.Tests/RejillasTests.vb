@@ -2,7 +2,8 @@ Imports Xunit
 
 Public Class RejillasTests
 
-    ' Escribe los valores en la fila nueva de la rejilla, una celda visible tras otra, y deja la fila, como con Tab.
+    ' Escribe los valores en la fila nueva de la rejilla, una celda visible tras otra, y deja la
+    ' fila, como con Tab.
     Friend Shared Sub EscribeFila(ByVal rejilla As DataGridView, ByVal ParamArray valores() As String)
         Dim columnas As List(Of DataGridViewColumn) = rejilla.Columns.Cast(Of DataGridViewColumn).Where(Function(col) col.Visible).ToList
         For c As Integer = 0 To valores.Length - 1
