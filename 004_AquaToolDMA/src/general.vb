@@ -102,6 +102,10 @@ Public Module general
     ''' ConfirmarRejillas pasa después sus filas a la tabla.
     ''' </summary>
     Public Sub LlenarRejilla(ByVal Rejilla As DataGridView, ByVal Tabla As DataTable, Optional ByVal Filtro As String = "")
+        ' Un diálogo reutilizado puede guardar una celda que se quedó editando con un valor que no se
+        ' lee: Mono la volvería a buscar, ya vaciada la rejilla, al crearse la rejilla otra vez.
+        Rejilla.CancelEdit()
+        Rejilla.CurrentCell = Nothing
         Rejilla.DataSource = Nothing
         Rejilla.Rows.Clear()
         Rejilla.Tag = New DataView(Tabla, Filtro, "", DataViewRowState.CurrentRows)

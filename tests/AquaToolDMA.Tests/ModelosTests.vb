@@ -126,15 +126,20 @@ Public Class ModelosTests
         Assert.Equal("1 1 6", Lee("simrisk.apo")(1))
     End Sub
 
-    <Fact>
-    Public Sub OpcionesCalidadGuardaLosContaminantesYToxicosEscritosSeguidosEnLasRejillas()
+    Private Shared Function DatosGeneralesCalidad() As AquaToolDMA.AQTDataSet.MC_DatosGeneralesDataTable
         Dim generales As New AquaToolDMA.AQTDataSet.MC_DatosGeneralesDataTable
         Dim fila As DataRow = generales.NewRow
         For Each c As DataColumn In generales.Columns
             fila(c) = If(c.DataType Is GetType(Boolean), CObj(False), If(c.DataType Is GetType(String), CObj(""), CObj(0)))
         Next
-        fila("NumToxicos") = 1
         generales.Rows.Add(fila)
+        Return generales
+    End Function
+
+    <Fact>
+    Public Sub OpcionesCalidadGuardaLosContaminantesYToxicosEscritosSeguidosEnLasRejillas()
+        Dim generales As AquaToolDMA.AQTDataSet.MC_DatosGeneralesDataTable = DatosGeneralesCalidad()
+        generales.Rows(0)("NumToxicos") = 1
         Dim contaminantes As New AquaToolDMA.AQTDataSet.MCDatosGeneralesContaminantesDataTable
         Dim toxicos As New AquaToolDMA.AQTDataSet.MCTX_DatosGeneralesDataTable
         Dim solidos As DataRow = toxicos.NewRow
@@ -161,6 +166,33 @@ Public Class ModelosTests
         Assert.Equal({"1 Sólidos en suspensión 0", "2 Plomo 7"}, toxicos.Select("", "IdCont").Select(Function(r) r("IdCont") & " " & r("NombreContaminante") & " " & r("Valor")))
         Assert.Equal(2, CInt(generales.Rows(0)("ModContArbitrarios")))
         Assert.Equal(2, CInt(generales.Rows(0)("NumToxicos")))
+    End Sub
+
+    ' Un valor que no se lee se queda editándose en su celda al aceptar; el diálogo, reutilizado como
+    ' Main.ModelarGesCal, vuelve a abrirse con la rejilla rellenada de nuevo y guarda lo que se escribe.
+    <Fact>
+    Public Sub OpcionesCalidadSeVuelveAAbrirTrasUnValorQueNoSeLee()
+        Dim contaminantes As New AquaToolDMA.AQTDataSet.MCDatosGeneralesContaminantesDataTable
+        Dim veces, mostrado As Integer
+        Dim responde As EventHandler = Sub(s, e)
+                                           Dim dlg As Form = Application.OpenForms.OfType(Of AquaToolDMA.OpcionesCalidad).FirstOrDefault
+                                           If dlg Is Nothing OrElse Not dlg.Visible OrElse veces = mostrado Then Exit Sub
+                                           veces += 1
+                                           CType(dlg.Controls.Find("TabControl1", True)(0), TabControl).SelectedIndex = 1
+                                           RejillasTests.EscribeFila(CType(dlg.Controls.Find("dgContaminantes", True)(0), DataGridView), If(veces = 1, {"Cloruros", "abc"}, {"Coliformes", "4"}))
+                                           CType(dlg.Controls.Find("OK_Button", True)(0), Button).PerformClick()
+                                       End Sub
+        AddHandler Application.Idle, responde
+        Using dlg As New AquaToolDMA.OpcionesCalidad
+            For mostrado = 1 To 2
+                dlg.DatosGenerales = DatosGeneralesCalidad()
+                dlg.Contaminantes = contaminantes
+                dlg.DatosGeneralesToxicos = New AquaToolDMA.AQTDataSet.MCTX_DatosGeneralesDataTable
+                Assert.Equal(DialogResult.OK, dlg.ShowDialog())
+            Next
+        End Using
+        RemoveHandler Application.Idle, responde
+        Assert.Equal({"Cloruros 0", "Coliformes 4"}, contaminantes.Select("", "IdCont").Select(Function(r) r("NombreContaminante") & " " & r("ValorTectaContaminante")))
     End Sub
 
     <Fact>
