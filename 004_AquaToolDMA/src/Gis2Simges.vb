@@ -100,9 +100,17 @@ Public Class Gis2Simges
         MsgBox(e.Exception.Message)
     End Sub
 
-    'el elemento Gis elegido entra con su código, así uno ya enlazado lo rechaza dGrid_DataError
+    'el elemento Gis elegido entra con su código, así uno ya enlazado lo rechaza dGrid_DataError;
+    'la fila que el enlace tenga en edición se confirma antes, para que el código no quede solo propuesto
     Private Sub dGrid_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles dGrid.CellValidating
-        If dGrid.Columns(e.ColumnIndex) Is ElemGis Then e.Cancel = ValorComboRejilla(dGrid)
+        If dGrid.Columns(e.ColumnIndex) IsNot ElemGis Then Exit Sub
+        GistoSimGesBindingSource.EndEdit()
+        e.Cancel = ValorComboRejilla(dGrid)
+    End Sub
+
+    'el desplegable del elemento Gis se abre en el de la fila
+    Private Sub dGrid_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dGrid.EditingControlShowing
+        If dGrid.CurrentCell.OwningColumn Is ElemGis Then CType(e.Control, ComboBox).SelectedValue = dGrid.CurrentCell.Value
     End Sub
 
     Private Sub GistoSimGesBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GistoSimGesBindingSource.CurrentChanged
@@ -137,9 +145,10 @@ Public Class Gis2Simges
         ' so there is nothing to save.
         If GistoSimGesBindingSource.DataSource.GetType Is GetType(AQTDataSet) Then Exit Sub
 
-        ' Validate commits the cell being edited, then EndEdit commits the row, before the table
-        ' is written.
+        ' Validate commits the cell being edited (Mono's does not: the grid's EndEdit does it), then
+        ' EndEdit commits the row, before the table is written.
         Me.Validate()
+        dGrid.EndEdit()
         GistoSimGesBindingSource.EndEdit()
         Main.AqtData.UpdateGis2SimGes(m_GistoSimges)
     End Sub

@@ -237,6 +237,38 @@ Public Class ProgramaTests
                      "(SELECT 1000 + IdCont FROM MCDatosGeneralesContaminantes WHERE CodEscenario=1 AND IdCont > 9) ORDER BY CodTipoDato").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
     End Sub
 
+    ' Tres zonas enlazadas; en la fila actual al abrir el diálogo, la de Z1, se abre la lista sin elegir y se pasa a
+    ' otra celda; en otros dos, se elige la zona de Z2 y se pasa a otra celda (y Esc) o se cierra el diálogo: solo
+    ' esto se rechaza, y la fila sigue en Z1.
+    <Fact>
+    Public Sub UnaZonaYaEnlazadaSeRechazaEnLaPrimeraFilaDelEnlaceGisSimGes()
+        Dim bda As String = NuevoProyecto()
+        Ejecuta(bda, "INSERT INTO GisCapas (CodEscenario, Capa, Grupo, Orden, CodTipoMasa) VALUES (1, 'Zonas', 'Zonas', 1, 1)")
+        Dim zonas As New DataTable
+        zonas.Columns.Add("CampoID")
+        zonas.Columns.Add("CampoEtiqueta")
+        For Each zona As String() In {({"Z1", "Zona Norte"}), ({"Z2", "Zona Sur"}), ({"Z3", "Zona Este"})}
+            Ejecuta(bda, "INSERT INTO GistoSimGes (CodEscenario, Capa, Coef1, Coef2, CampoEtiqueta, IdGis) VALUES (1, 'Zonas', 1, 1, ?, ?)", zona(1), zona(0))
+            zonas.Rows.Add(zona(0), zona(1))
+        Next
+        AqtData.htDBFCapas("Zonas") = zonas
+        For vez As Integer = 1 To 3
+            Dim dlg As New Gis2Simges
+            dlg.Show()
+            Dim dg As DataGridView = CType(dlg.Controls.Find("dGrid", True)(0), DataGridView)
+            dg.CurrentCell = dg.Rows(0).Cells("ElemGis")
+            dg.BeginEdit(True)
+            If vez > 1 Then CType(dg.EditingControl, ComboBox).SelectedValue = "Z2"
+            If vez < 3 Then
+                dg.CurrentCell = dg.Rows(0).Cells("Coef1DataGridViewTextBoxColumn")
+                dg.CancelEdit()
+            End If
+            dlg.Close()
+        Next
+        Assert.Equal(2, mMensajes.Count)
+        Assert.Equal({"Z1", "Z2", "Z3"}, Consulta(bda, "SELECT IdGis FROM GistoSimGes ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+    End Sub
+
     <Fact>
     Public Sub BorrarUnElementoQuitaSusFilasYCancelarSuEditorNoLoCrea()
         Dim bda As String = NuevoProyecto()
