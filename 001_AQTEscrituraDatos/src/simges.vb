@@ -29,12 +29,18 @@ Imports System.Text
 ''' Tras cada elemento (salvo en [NUDOS]) van nLineas líneas, con dos espacios delante y una etiqueta:
 '''   TipoDato y 12 valores de octubre a septiembre (TAuxMensualMedio, TipoDato menor de 1000),
 '''   GEOMETRIA cota superficie volumen (embalses, por volumen creciente),
-'''   ELEMENTOS y los números de los elementos del indicador (TAuxIAEmbalses).
+'''   ELEMENTOS y los números de los elementos del indicador (TAuxIAEmbalses),
+'''   CURVA mes volumen coeficiente (puntos de la curva del indicador, TAuxIAVolCoef, por mes desde
+'''   octubre y por orden),
+'''   y en [ACUIFEROS] las filas del acuífero en cada tabla de mTablasAcuif, por el orden de sus campos:
+'''   AUTOVALOR índice valor (AcuifAutovalores), ESTADO índice valor (AcuifEstadoInicial), MATRIZ Indice2
+'''   acción índice valor (AcuifMatrizdePaso; Indice2 0 acciones, 1 parámetros), ACCION código tipo XG
+'''   YG Lx Ly (TAuxAccElem), PARAMETRO código (TAuxParCont), POZO acción x y valor (AcuifAEPozos).
 '''
-''' Archivo de aportaciones (Escenario.ArchAport), escrito cuando DatosAportacionesSimGes es 1 o 2 (con
-''' 3 es el del usuario): "APORTACIONES", unidad, "NomModelo", número de series, nombres entre
-''' comillas separados por tabuladores ("Año", "Mes" y las aportaciones en orden NumUser) y una línea
-''' por mes desde octubre de Agnio1 (año mes y un valor por serie); la última línea es FIN.
+''' Archivo de aportaciones (Escenario.ArchAport), ISO-8859-1, escrito cuando DatosAportacionesSimGes
+''' es 1 o 2 (con 3 es el del usuario): "APORTACIONES", unidad, "NomModelo", número de series, nombres
+''' entre comillas separados por tabuladores ("Año", "Mes" y las aportaciones en orden NumUser) y una
+''' línea por mes desde octubre de Agnio1 (año mes y un valor por serie); la última línea es FIN.
 ''' </summary>
 Public Class simges
     Implements IDisposable
@@ -76,6 +82,15 @@ Public Class simges
         New String() {"80", "CENTRALES", "CentralHidro", "#pCodEmbalsePie,pQMax,pQMinTurb,pCoefEnergia,pCMinTurb,PSBCBC,gtNPrioridad,@gtIndAlarma", ""}, _
         New String() {"110", "ACUIFEROS", "Acuiferos", "CodTipoElem,pAlfa,aVInicial,gtValUmbPC,gtContBombeos,VolA_3n,VolB_3n,Tx_rect,Ty_rect,cS_rect,Lx_rect,Ly_rect,AlfaRio", ""}, _
         New String() {"100", "INDICADORES ALARMA", "", "tipoCurva,tipoElemento,tipoAccion,mesesAportacion", ""}}
+    ' etiqueta, tabla y campos de las filas de cada acuífero (CodAcu o CodElemento)
+    Private ReadOnly mTablasAcuif()() As String = { _
+        New String() {"AUTOVALOR", "AcuifAutovalores", "IndiceAutovalor,Valor"}, _
+        New String() {"ESTADO", "AcuifEstadoInicial", "IndiceAutovalor,Valor"}, _
+        New String() {"MATRIZ", "AcuifMatrizdePaso", "Indice2,CODAcElem,IndiceAutoValor,Valor"}, _
+        New String() {"ACCION", "TAuxAccElem", "CODAcElem,TipoAE,XG,YG,Lx,Ly"}, _
+        New String() {"PARAMETRO", "TAuxParCont", "CodParCont"}, _
+        New String() {"POZO", "AcuifAEPozos", "CODAcElem,x,y,valor"}}
+    Private ReadOnly mMeses() As Integer = {10, 11, 12, 1, 2, 3, 4, 5, 6, 7, 8, 9}
 
     Public Function EscribeSimges(ByVal asBD As String, ByVal aiEscenario As Integer) As String
         Dim sRes As String = IniciaDatos(asBD, aiEscenario)
@@ -188,7 +203,7 @@ Public Class simges
                         vSeries(i) = mCL.leeArchAp(ArchivoAportaciones, iNumAgnios, 202, ColAport(iCod, 202), iAgnio1)
                 End Select
             Next
-            Using sw As New StreamWriter(msPathEsc & ArchivoAportaciones)
+            Using sw As New StreamWriter(msPathEsc & ArchivoAportaciones, False, Encoding.GetEncoding(28591))
                 sw.WriteLine("""APORTACIONES""")
                 sw.WriteLine("Unidad de volumen: hm3")
                 sw.WriteLine(cCom(mdrEscenario("NomModelo").ToString))
@@ -310,15 +325,23 @@ Public Class simges
             For Each dr As DataRow In mCL.LeerTabla("TAuxIAEmbalses", iCod).Rows
                 sb.Append(" " & NumeroDe(mNumero, dr("gtCodEmbalse")))
             Next
+            sb.Append(vbCrLf)
             nLineas = 1
-            Return sb.ToString & vbCrLf
+            dt = mCL.LeerTabla("TAuxIAVolCoef", iCod)
+            For Each iMes As Integer In mMeses
+                For Each dr As DataRow In dt.Select("gtMes=" & iMes, "orden")
+                    sb.Append("  CURVA " & iMes & " " & Numero(dr("gtVolumen")) & " " & Numero(dr("gtCoeficiente")) & vbCrLf)
+                    nLineas += 1
+                Next
+            Next
+            Return sb.ToString
         End If
         dt = mCL.LeerTabla("TAuxMensualMedio", iCod)
         For Each dr As DataRow In dt.Select("TipoDato<1000", "TipoDato")
             If CInt(dr("TipoDato")) = iTipoDato Then Continue For
             iTipoDato = CInt(dr("TipoDato"))
             sb.Append("  " & iTipoDato)
-            For Each iMes As Integer In New Integer() {10, 11, 12, 1, 2, 3, 4, 5, 6, 7, 8, 9}
+            For Each iMes As Integer In mMeses
                 filas = dt.Select("TipoDato=" & iTipoDato & " AND Mes=" & iMes)
                 sb.Append(" " & If(filas.Length > 0, Numero(filas(0)("Valor")), "0"))
             Next
@@ -329,6 +352,19 @@ Public Class simges
             For Each dr As DataRow In mCL.LeerTabla("TAuxGeomEmb", iCod, "pVolumen,pSuperficie,pCota").Rows
                 sb.Append("  GEOMETRIA " & Numero(dr("pCota")) & " " & Numero(dr("pSuperficie")) & " " & Numero(dr("pVolumen")) & vbCrLf)
                 nLineas += 1
+            Next
+        End If
+        If iTipo = 110 Then
+            For Each asTabla As String() In mTablasAcuif
+                dt = mCL.LeerTabla(asTabla(1))
+                For Each dr As DataRow In dt.Select(IIf(dt.Columns.Contains("CodAcu"), "CodAcu", "CodElemento") & "=" & iCod, asTabla(2))
+                    sb.Append("  " & asTabla(0))
+                    For Each sCampo As String In asTabla(2).Split(","c)
+                        sb.Append(" " & Numero(dr(sCampo)))
+                    Next
+                    sb.Append(vbCrLf)
+                    nLineas += 1
+                Next
             Next
         End If
         Return sb.ToString

@@ -143,6 +143,16 @@ Public Class EscrituraDatosTests
         For Each punto As Integer() In {({0, 200, 0, 0}), ({1, 210, 3, 40}), ({2, 220, 5, 90})}
             Ejecuta(mBD, "update TAuxGeomEmb set pCota=?, pSuperficie=?, pVolumen=? where id = (select min(id) from TAuxGeomEmb where CodElemento=3) + ?", punto(1), punto(2), punto(3), punto(0))
         Next
+        ' una regla del embalse con dos puntos en marzo y uno en octubre, y un acuífero por autovalores con dos
+        Inserta("IndicAlarma", "Regla", 13, 1, 3, 12, 1, 12)
+        Inserta("TAuxIAEmbalses", 3, 13, 1)
+        For Each punto As Double() In {({3, 60, 0.5, 2}), ({3, 15, 0.2, 1}), ({10, 20, 0.3, 1})}
+            Inserta("TAuxIAVolCoef", punto(0), punto(1), punto(2), "13", 1, punto(3))
+        Next
+        Elemento(12, 117, "Acuífero 1", 0, 0, 1)
+        Inserta("Acuiferos(CodElemento,CodEscenario)", 12, 1)
+        Inserta("AcuifAutovalores", 1, 12, 2, 0.25)
+        Inserta("AcuifAutovalores", 1, 12, 1, 0.5)
         Using sg As New simges
             Assert.Equal("", sg.EscribeSimges(mBD, 1))
         End Using
@@ -161,8 +171,13 @@ Public Class EscrituraDatosTests
         ' la toma va del nudo 1 a la demanda 1 y retorna por el retorno 1
         i = Array.IndexOf(fis, "[TOMAS]")
         Assert.StartsWith("1 ""Toma 1"" 1 1 1 1 ", fis(i + 2))
+        ' tras sus elementos, la curva de la regla por mes desde octubre y por orden; tras el acuífero, sus autovalores
+        i = Array.IndexOf(fis, "[INDICADORES ALARMA]")
+        Assert.Equal({"1 ""Regla"" 0 0 4 3 12 1 12", "  ELEMENTOS 3", "  CURVA 10 20 0.3", "  CURVA 3 15 0.2", "  CURVA 3 60 0.5"}, fis.Skip(i + 2).Take(5))
+        i = Array.IndexOf(fis, "[ACUIFEROS]")
+        Assert.Equal({"  AUTOVALOR 1 0.5", "  AUTOVALOR 2 0.25"}, fis.Skip(i + 3).Take(2))
         Assert.Equal("FIN", fis.Last)
-        Dim apo() As String = Lee("simges.apo")
+        Dim apo() As String = Lee("simges.apo", mLatin1)
         Assert.Equal({"1", """Año""" & vbTab & """Mes""" & vbTab & """Aportación 1""", "1980 10 1", "1980 11 2", "1980 12 3", "1981 1 4"}, apo.Skip(3).Take(6))
         Assert.Equal({"1982 9 12", "FIN"}, apo.Skip(28))
     End Sub
