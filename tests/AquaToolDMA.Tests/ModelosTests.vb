@@ -183,15 +183,18 @@ Public Class ModelosTests
                                            CType(dlg.Controls.Find("OK_Button", True)(0), Button).PerformClick()
                                        End Sub
         AddHandler Application.Idle, responde
-        Using dlg As New AquaToolDMA.OpcionesCalidad
-            For mostrado = 1 To 2
-                dlg.DatosGenerales = DatosGeneralesCalidad()
-                dlg.Contaminantes = contaminantes
-                dlg.DatosGeneralesToxicos = New AquaToolDMA.AQTDataSet.MCTX_DatosGeneralesDataTable
-                Assert.Equal(DialogResult.OK, dlg.ShowDialog())
-            Next
-        End Using
-        RemoveHandler Application.Idle, responde
+        Try
+            Using dlg As New AquaToolDMA.OpcionesCalidad
+                For mostrado = 1 To 2
+                    dlg.DatosGenerales = DatosGeneralesCalidad()
+                    dlg.Contaminantes = contaminantes
+                    dlg.DatosGeneralesToxicos = New AquaToolDMA.AQTDataSet.MCTX_DatosGeneralesDataTable
+                    Assert.Equal(DialogResult.OK, dlg.ShowDialog())
+                Next
+            End Using
+        Finally
+            RemoveHandler Application.Idle, responde
+        End Try
         Assert.Equal({"Cloruros 0", "Coliformes 4"}, contaminantes.Select("", "IdCont").Select(Function(r) r("NombreContaminante") & " " & r("ValorTectaContaminante")))
     End Sub
 
