@@ -110,7 +110,7 @@ Public Class Gis2Simges
 
     'el desplegable del elemento Gis se abre en el de la fila
     Private Sub dGrid_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dGrid.EditingControlShowing
-        If dGrid.CurrentCell.OwningColumn Is ElemGis Then CType(e.Control, ComboBox).SelectedValue = dGrid.CurrentCell.Value
+        If dGrid.CurrentCell.OwningColumn Is ElemGis Then ComboEnSuCelda(dGrid, e.Control)
     End Sub
 
     Private Sub GistoSimGesBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GistoSimGesBindingSource.CurrentChanged

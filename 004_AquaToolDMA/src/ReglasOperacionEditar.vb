@@ -281,11 +281,10 @@ Public Class ReglasOperacionEditar
     End Sub
 
     ''' <summary>
-    ''' Mono's combo opens on the first element whatever the cell holds, so it is set to the cell's
-    ''' element (none in a new row).
+    ''' The element combo opens on the cell's element (none in a new row).
     ''' </summary>
     Private Sub dgElementos_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgElementos.EditingControlShowing
-        CType(e.Control, ComboBox).SelectedIndex = CType(e.Control, ComboBox).FindStringExact(Convert.ToString(dgElementos.CurrentCell.Value))
+        ComboEnSuCelda(dgElementos, e.Control)
     End Sub
 
     ''' <summary>

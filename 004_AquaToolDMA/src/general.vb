@@ -193,4 +193,13 @@ Public Module general
         Return True
     End Function
 
+    ''' <summary>
+    ''' Mono's combo in a grid opens on its first item whatever the cell holds, so it is set to the
+    ''' cell's item, whether the cell holds its value (a bound grid) or its text (LlenarRejilla); to
+    ''' none in a new row.
+    ''' </summary>
+    Public Sub ComboEnSuCelda(ByVal Rejilla As DataGridView, ByVal Combo As ComboBox)
+        Combo.SelectedIndex = Combo.FindStringExact(Convert.ToString(ValorCombo(Rejilla.CurrentCell.OwningColumn, Rejilla.CurrentCell.Value, True)))
+    End Sub
+
 End Module
