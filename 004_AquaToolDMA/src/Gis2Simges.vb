@@ -108,9 +108,9 @@ Public Class Gis2Simges
         e.Cancel = ValorComboRejilla(dGrid)
     End Sub
 
-    'el desplegable del elemento Gis se abre en el de la fila
+    'los desplegables se abren en el elemento de su fila
     Private Sub dGrid_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dGrid.EditingControlShowing
-        If dGrid.CurrentCell.OwningColumn Is ElemGis Then ComboEnSuCelda(dGrid, e.Control)
+        ComboEnSuCelda(dGrid, e.Control)
     End Sub
 
     Private Sub GistoSimGesBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GistoSimGesBindingSource.CurrentChanged

@@ -183,23 +183,26 @@ Public Module general
 
     ''' <summary>
     ''' Mono parses the display text of a grid's combo box instead of its value, so the value chosen
-    ''' is set in the current cell. False when the cell is not edited with a combo box.
+    ''' is set in the current cell; with none chosen the cell keeps its value. False when the cell is
+    ''' not edited with a combo box.
     ''' </summary>
     Public Function ValorComboRejilla(ByVal Rejilla As DataGridView) As Boolean
         Dim Combo As ComboBox = TryCast(Rejilla.EditingControl, ComboBox)
-        If Combo Is Nothing OrElse Combo.SelectedValue Is Nothing Then Return False
-        Rejilla.CurrentCell.Value = Combo.SelectedValue
+        If Combo Is Nothing Then Return False
+        If Combo.SelectedValue IsNot Nothing Then Rejilla.CurrentCell.Value = Combo.SelectedValue
         Rejilla.CancelEdit()
         Return True
     End Function
 
     ''' <summary>
-    ''' Mono's combo in a grid opens on its first item whatever the cell holds, so it is set to the
-    ''' cell's item, whether the cell holds its value (a bound grid) or its text (LlenarRejilla); to
-    ''' none in a new row.
+    ''' Mono's combo in a grid opens on the item it last showed whatever the cell holds, so it is set
+    ''' to the cell's item, whether the cell holds its value (a bound grid) or its text (LlenarRejilla);
+    ''' to none in a new or empty cell, which a bound Mono combo takes only when it is set twice.
     ''' </summary>
     Public Sub ComboEnSuCelda(ByVal Rejilla As DataGridView, ByVal Combo As ComboBox)
-        Combo.SelectedIndex = Combo.FindStringExact(Convert.ToString(ValorCombo(Rejilla.CurrentCell.OwningColumn, Rejilla.CurrentCell.Value, True)))
+        Dim Indice As Integer = Combo.FindStringExact(Convert.ToString(ValorCombo(Rejilla.CurrentCell.OwningColumn, Rejilla.CurrentCell.Value, True)))
+        Combo.SelectedIndex = Indice
+        Combo.SelectedIndex = Indice
     End Sub
 
 End Module

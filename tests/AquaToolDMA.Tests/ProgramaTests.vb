@@ -267,6 +267,25 @@ Public Class ProgramaTests
         Next
         Assert.Equal(2, mMensajes.Count)
         Assert.Equal({"Z1", "Z2", "Z3"}, Consulta(bda, "SELECT IdGis FROM GistoSimGes ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+
+        ' El elemento del modelo que no se elige (F2, Tab) queda como estaba, vacío o no, también tras
+        ' elegir otro en otra fila.
+        NuevoElemento(10, 1)
+        NuevoElemento(12, 2)
+        Ejecuta(bda, "UPDATE GistoSimGes SET CodElem=2 WHERE IdGis='Z1'")
+        mMensajes.Clear()
+        Dim dialogo As New Gis2Simges
+        dialogo.Show()
+        Dim rejilla As DataGridView = CType(dialogo.Controls.Find("dGrid", True)(0), DataGridView)
+        For Each fila As Integer In {0, 1, 0, 2}
+            rejilla.CurrentCell = rejilla.Rows(fila).Cells("Elem")
+            rejilla.BeginEdit(True)
+            If fila = 1 Then CType(rejilla.EditingControl, ComboBox).SelectedValue = 1
+            GetType(DataGridView).GetMethod("ProcessTabKey", Privado).Invoke(rejilla, {Keys.Tab})
+        Next
+        dialogo.Close()
+        Assert.Empty(mMensajes)
+        Assert.Equal({2, 1, DBNull.Value}, Consulta(bda, "SELECT CodElem FROM GistoSimGes ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
     End Sub
 
     <Fact>
