@@ -241,7 +241,7 @@ Public Class ProgramaTests
     ' otra celda; en otros dos, se elige la zona de Z2 y se pasa a otra celda (y Esc) o se cierra el diálogo: solo
     ' esto se rechaza, y la fila sigue en Z1.
     <Fact>
-    Public Sub UnaZonaYaEnlazadaSeRechazaEnLaPrimeraFilaDelEnlaceGisSimGes()
+    Public Sub ElEnlaceGisSimGesRechazaUnaZonaYaEnlazadaYGuardaSoloElElementoElegido()
         Dim bda As String = NuevoProyecto()
         Ejecuta(bda, "INSERT INTO GisCapas (CodEscenario, Capa, Grupo, Orden, CodTipoMasa) VALUES (1, 'Zonas', 'Zonas', 1, 1)")
         Dim zonas As New DataTable
