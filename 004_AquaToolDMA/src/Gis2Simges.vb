@@ -110,7 +110,7 @@ Public Class Gis2Simges
 
     'los desplegables se abren en el elemento de su fila
     Private Sub dGrid_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dGrid.EditingControlShowing
-        ComboEnSuCelda(dGrid, e.Control)
+        If TypeOf e.Control Is ComboBox Then ComboEnSuCelda(dGrid, e.Control)
     End Sub
 
     Private Sub GistoSimGesBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GistoSimGesBindingSource.CurrentChanged

@@ -283,9 +283,15 @@ Public Class ProgramaTests
             If fila = 1 Then CType(rejilla.EditingControl, ComboBox).SelectedValue = 1
             GetType(DataGridView).GetMethod("ProcessTabKey", Privado).Invoke(rejilla, {Keys.Tab})
         Next
+        ' Un coeficiente se escribe en su celda de texto, que no se edita con un desplegable.
+        rejilla.CurrentCell = rejilla.Rows(1).Cells("Coef1DataGridViewTextBoxColumn")
+        rejilla.BeginEdit(True)
+        rejilla.EditingControl.Text = "2.5"
+        GetType(DataGridView).GetMethod("ProcessTabKey", Privado).Invoke(rejilla, {Keys.Tab})
         dialogo.Close()
         Assert.Empty(mMensajes)
         Assert.Equal({2, 1, DBNull.Value}, Consulta(bda, "SELECT CodElem FROM GistoSimGes ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Equal(2.5, Convert.ToDouble(Consulta(bda, "SELECT Coef1 FROM GistoSimGes WHERE IdGis='Z2'").Rows(0)(0)))
     End Sub
 
     <Fact>
