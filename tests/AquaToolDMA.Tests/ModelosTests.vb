@@ -129,9 +129,7 @@ Public Class ModelosTests
     Private Shared Function DatosGeneralesCalidad() As AquaToolDMA.AQTDataSet.MC_DatosGeneralesDataTable
         Dim generales As New AquaToolDMA.AQTDataSet.MC_DatosGeneralesDataTable
         Dim fila As DataRow = generales.NewRow
-        For Each c As DataColumn In generales.Columns
-            fila(c) = If(c.DataType Is GetType(Boolean), CObj(False), If(c.DataType Is GetType(String), CObj(""), CObj(0)))
-        Next
+        RejillasTests.RellenaFila(fila)
         generales.Rows.Add(fila)
         Return generales
     End Function

@@ -14,6 +14,13 @@ Public Class RejillasTests
         rejilla.EndEdit()
     End Sub
 
+    ' Da a cada columna de la fila un valor vacío de su tipo: False, "" o 0.
+    Friend Shared Sub RellenaFila(ByVal fila As DataRow)
+        For Each c As DataColumn In fila.Table.Columns
+            fila(c) = If(c.DataType Is GetType(Boolean), CObj(False), If(c.DataType Is GetType(String), CObj(""), CObj(0)))
+        Next
+    End Sub
+
     ' Los mensajes que la rejilla o el editor muestren se cierran y se cuentan.
     Private mMensajes As Integer
 
@@ -97,9 +104,7 @@ Public Class RejillasTests
     Public Sub LasFilasEscritasEnLaRejillaDeRiesgoDeLaDemandaLleganALaTabla()
         Dim demandas As New AQTDataSet.DemandaConsDataTable
         Dim demanda As AQTDataSet.DemandaConsRow = demandas.NewDemandaConsRow
-        For Each c As DataColumn In demandas.Columns
-            demanda(c) = If(c.DataType Is GetType(Boolean), CObj(False), If(c.DataType Is GetType(String), CObj(""), CObj(0)))
-        Next
+        RellenaFila(demanda)
         demanda.CodEscenario = 1
         demanda.CodElemento = 30
         demandas.AddDemandaConsRow(demanda)
