@@ -211,7 +211,10 @@ Partial Friend Class ClaseEscrituraGesCal
             ' constants and one line of settling velocities across types 1 to 5, then the same two
             ' lines for reservoirs when there are any.
             For i = 0 To numContArbi - 1
-                wr.WriteLine(cCom(ContArbi(i).cad))
+                For i2 = 0 To ContArbi.Count - 1
+                    If ContArbi(i2).cod = ordenado(i) Then _
+                        wr.WriteLine(cCom(ContArbi(i2).cad))
+                Next
                 wr.WriteLine(msNombresConducciones)
 
                 'VOY A RECORRER LOS ELEMENTOS Y RECUPERAR LOS VALORES
@@ -224,7 +227,12 @@ Partial Friend Class ClaseEscrituraGesCal
                 ' still Nothing and this write throws into the Catch, leaving the file partly
                 ' written.
                 For i2 = 0 To contConduccT1 - 1
-                    wr.Write(" " & CondT1(i2).vecCont1(i).ctDegr1Ord)
+                    If seHaHecho = 1 Then
+                        wr.Write(CondT1(i2).vecCont1(i).ctDegr1Ord)
+                        seHaHecho = 0
+                    Else
+                        wr.Write(" " & CondT1(i2).vecCont1(i).ctDegr1Ord)
+                    End If
                 Next
 
                 For i2 = 0 To contConduccT2 - 1

@@ -113,7 +113,7 @@ Public Class EscrituraGescal
             DatTemperatura = CL.LeerTabla("MC_Temperatura", -1, "")
             DatElem = CL.LeerTabla("TAuxEscElem", -1, "")
             DatCont1Orden = CL.LeerTabla("MC_ctmt1orden", -1, "")
-            DatGeneralCont1Orden = CL.LeerTabla("MCDatosGeneralesContaminantes", -1, "")
+            DatGeneralCont1Orden = CL.LeerTabla("MCDatosGeneralesContaminantes", -1, "IdCont")
             DatModOxigDisuelto = CL.LeerTabla("MC_OxigenoDisuelto", -1, "")
 
             DatGeneralConducc = CL.LeerTabla("MC_DGConducciones", -1, "")
