@@ -90,8 +90,12 @@ Partial Friend Class ClaseEscrituraGesCal
                     datosCondInicporTipo += CStr(i)
                     For nt = 0 To aiCods.Length - 1
                         If aiCods(nt) > 0 Then
-                            drCarga = adtCarga.Select("CodOrigen=" + CStr(icodElem) + " and TipoContam=" + CStr(aiCods(nt)))(0)
-                            datosCondInicporTipo &= " " & drCarga.Item("carga")
+                            Try
+                                drCarga = adtCarga.Select("CodOrigen=" + CStr(icodElem) + " and TipoContam=" + CStr(aiCods(nt)))(0)
+                                datosCondInicporTipo &= " " & drCarga.Item("carga")
+                            Catch ex As Exception
+                                datosCondInicporTipo += " 0"
+                            End Try
                         End If
                     Next
                     If anTox > 0 Then 'añade las toxicidades
@@ -276,8 +280,8 @@ Partial Friend Class ClaseEscrituraGesCal
             npc = npc + 8
         End If
         ' Upper bound is 9 + numContArbi - npc. With numContArbi = 2 and npc = 3 this gives 9
-        ' slots (0..8). It is sized once, so a slot not set by an indicator keeps the value from
-        ' the previous one.
+        ' slots (0..8). It is sized once and cleared for each indicator, so a slot not set by an
+        ' indicator stays 0.
         ReDim IAlarm.vecUmbral(9 + numContArbi - npc)
         '1      OD
         '2      DBO5
@@ -317,6 +321,7 @@ Partial Friend Class ClaseEscrituraGesCal
                     End If
                     wr.Write(" ")
                     wr.Write(dr.Item("tipo")) : wr.WriteLine()
+                    Array.Clear(IAlarm.vecUmbral, 0, IAlarm.vecUmbral.Length)
                     For Each dr1 In datUmbral.Rows
 
 
