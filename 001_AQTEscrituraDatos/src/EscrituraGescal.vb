@@ -50,6 +50,7 @@ Public Class EscrituraGescal
         CL.AbrirBDA()
         Dim mdtEscen As DataTable = CL.dtConsultaBD("select * from Escenario where CodEscenario=" & CodEscenario)
         If mdtEscen.Rows.Count = 0 Then
+            CL.CerrarBDA()
             Throw New Exception(My.Resources.Err_NoEscen)
         End If
         ' This flag decides whether GesArch.cal names OPTIGES or SIMGES as the driving model.
@@ -59,6 +60,7 @@ Public Class EscrituraGescal
         ' This must run before EscribeDatosGenerales, because EscSimges is read again there for
         ' the element code text.
         If Not escribeDatosSimges(NombreBDA, CodEscenario) Then
+            CL.CerrarBDA()
             Return 0
         End If
         ' The scenario folder is relative to the database folder. A trailing backslash is forced
@@ -67,8 +69,8 @@ Public Class EscrituraGescal
         If Right(GlobalGescal.msPathEsc, 1) <> "\" Then GlobalGescal.msPathEsc = GlobalGescal.msPathEsc & "\"
         GlobalGescal.mNVERSIBD = CType(CL.sConsultaBD("select BaseDatos from Version"), Single)
         GlobalGescal.mNVERSIGESCAL = CType(CL.sConsultaBD("select Gescal from Version"), Single)
-        If Not escGesArchCal(mbParaOptiges) Then Return 0
-        If Not compruebaArchCoef(CodEscenario) Then Return 0
+        If Not escGesArchCal(mbParaOptiges) Then CL.CerrarBDA() : Return 0
+        If Not compruebaArchCoef(CodEscenario) Then CL.CerrarBDA() : Return 0
         If Not EscribeDatosGenerales(NombreBDA, CodEscenario) Then Return 0
         ' The inflow quality file is only written from database version 2.5 on.
         If GlobalGescal.mNVERSIBD >= 2.5 Then
@@ -176,8 +178,9 @@ Public Class EscrituraGescal
             CE = New ClaseEscrituraGesCal(lsFichResul)
             CE.refClaseLectura = CL
             CE.AbrirFE()
-            ' An error here only shows a message. The results file and the database are still
-            ' closed, and True is still returned.
+            ' An error here shows a message and makes the function return False. The results
+            ' file and the database are still closed.
+            Dim lbOk As Boolean = True
             Try
                 CE.ContT1 = ContT1
                 CE.ContT2 = ContT2
@@ -217,10 +220,11 @@ Public Class EscrituraGescal
                 CE.EscribeEsto(EscSimges.dame_texto_CodElementos)
             Catch ex As Exception
                 MsgBox(My.Resources.Err_EscrDatosGenCalidad & vbCrLf & ex.Message, MsgBoxStyle.Critical, Nothing)
+                lbOk = False
             End Try
             CE.CerrarFE()
             CL.CerrarBDA()
-            Return True
+            Return lbOk
         Catch ex As Exception
             MsgBox(My.Resources.Err_EscrDatosGenCalidad & vbCrLf & ex.Message, MsgBoxStyle.Critical, Nothing)
             Return False
@@ -244,7 +248,7 @@ Public Class EscrituraGescal
             mlVersion = GlobalGescal.mNVERSIBD
             ' Databases below 2.8 have no DatosAportacionesGescal field and never write the inflow
             ' file. A value of 1 or 2 enables it.
-            If mlVersion >= 2.8 Then
+            If mlVersion >= 2.8F Then
                 miParaOptiges = mdts.Rows(0)("DatosAportacionesGescal")
                 mbParaOptiges = IIf(miParaOptiges = 1 Or miParaOptiges = 2, True, False)
             Else
