@@ -131,7 +131,8 @@ Friend Class clsManejaXML
 
     ''' <summary>
     ''' Returns the next token and leaves aStr starting at the separator after it, which the next
-    ''' call trims. The last token of the line is not removed from aStr.
+    ''' call trims. A quoted token is returned without its quotes, and aStr then starts after the
+    ''' closing quote. The last token of the line is not removed from aStr.
     ''' </summary>
     Private Function SigValor(ByRef aStr As String) As String
         Dim n As Integer = 1, ch As Char, s As String = "", bQuote As Boolean
@@ -142,9 +143,9 @@ Friend Class clsManejaXML
         For n = 1 To aStr.Length
             ch = CChar(Mid(aStr, n, 1))
             If (Not bQuote And (ch = " " Or ch = ";" Or ch = ControlChars.Tab Or ch = vbCr Or ch = vbLf Or ch = vbCrLf)) _
-                Or (bQuote And ch <> """"c) Then
+                Or (bQuote And ch = """"c) Then
                 If Len(s) > 0 Then
-                    aStr = Mid(aStr, n)
+                    aStr = Mid(aStr, If(bQuote, n + 1, n))
                     Return s
                 End If
             Else
