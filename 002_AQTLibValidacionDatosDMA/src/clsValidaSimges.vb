@@ -136,8 +136,8 @@ Friend Class clsValidaSimges
 
         End With
         ' The loop below expects 48 rows ordered by Mes then TipoDato, four per month. For llm=2
-        ' it reads rows 8 to 11. Fewer rows throw, and the empty Catch then skips the rest of the
-        ' monthly checks and all the geometry checks without any message.
+        ' it reads rows 8 to 11. Fewer rows throw, and the Catch then skips the rest of the
+        ' monthly checks and all the geometry checks, reporting fatal message 0.
         Dim drs As DataTable = mCL.LeerTabla("TAuxMensualMedio", agfCodSIG, "Mes, TipoDato")
         Try
             Dim lqu As Double
@@ -179,7 +179,8 @@ Friend Class clsValidaSimges
                     lpcot = lpreco
                 End With
             Next
-        Catch
+        Catch ex As Exception
+            Me.RevisaError(TipoResultadoRevision.ErroresFatales, 0)
         End Try
 
         ' msMsgErr is never cleared, so the text returned here also holds messages from elements
@@ -360,7 +361,7 @@ Friend Class clsValidaSimges
 
                 ElseIf aTipoTR = 52 Then
                     '' Chequea las filtraciones al acuífero
-                    compruebaAcuiferoConexion(Val(.Item("pCodAcuifInfilt")), Val(.Item("pAccElemInfilt")), Val(.Item("pParControl")))
+                    compruebaAcuiferoConexionTR3(Val(.Item("pCodAcuifInfilt")), Val(.Item("pAccElemInfilt")), Val(.Item("pParControl")))
 
                     '' Chequea el coeficienteRepartoConAcu esté entre 0 y 1
                     If mCF.Entre2(Val(.Item("coefRepConAcu")), 0, 1) = False Then

@@ -49,6 +49,10 @@ Public Class ValidacionTests
     Public Sub SimGesEscenarioCorrectoYEmbalseConVolumenMaximoBajoElMinimo()
         Dim msg As String = Nothing
         Assert.Equal(TipoResultadoRevision.SinErrores, New clsValidador(mBD, 1).Escenario(msg, eModelos.SimGes))
+        ' Sin un mes de una serie la revisión del embalse no acaba en silencio.
+        Ejecuta(mBD, "delete from TAuxMensualMedio where CodElemento=1 and TipoDato=121 and Mes=12")
+        Assert.Equal(TipoResultadoRevision.ErroresFatales, New clsValidador(mBD, 1).Elemento(1, msg))
+        Fila("TAuxMensualMedio", "CodElemento", 1, "TipoDato", 121, "Mes", 12, "Valor", 0)
         Ejecuta(mBD, "update TAuxMensualMedio set Valor=? where CodElemento=1 and TipoDato=101 and Mes=3", 50)
         Assert.Equal(TipoResultadoRevision.ErroresFatales, New clsValidador(mBD, 1).Escenario(msg))
         Assert.Contains("Error: E1: Volúmenes mensuales del embalse incorrectos", msg)
