@@ -43,9 +43,12 @@ Public Class ImportarEsquema
             frmSeleccionarEscenario = New SeleccionarEscenario
             frmSeleccionarEscenario.Escenarios = ModeloImportar.Escenarios
             frmSeleccionarEscenario.ShowDialog()
-            ' A result of -1 from the dialog leaves the code at the -1 passed to the constructor.
+            ' A result of -1 from the dialog means no scenario was chosen, so nothing is imported.
             If frmSeleccionarEscenario.CodEscenario <> -1 Then
                 ModeloImportar.CodEscenario = frmSeleccionarEscenario.CodEscenario
+            Else
+                frmSeleccionarEscenario.Dispose()
+                Return
             End If
             frmSeleccionarEscenario.Dispose()
         ElseIf NEsc = 1 Then
@@ -1108,6 +1111,7 @@ Public Class ImportarEsquema
         ' The scale factor is typed by the user. Val returns 0 for text without a leading number,
         ' which would collapse every imported point onto the shifted corner.
         Esc = Val(frm.txtDeltaL.Text.Replace(",", "."))
+        frm.Dispose()
 
         RaiseEvent ProgresoAbrir()
         RaiseEvent Progreso("Actualizando grafo topología...")
