@@ -46,9 +46,10 @@ Public Class BuscarElemento
 
         If Me.txtBuscar.Text <> "" Then
 
-            ' Single quotes are doubled so a name containing an apostrophe does not break the
-            ' filter expression; the asterisks make it a match anywhere in the name.
-            Me.m_Elem.DefaultView.RowFilter = "NomElem like '*" + Me.txtBuscar.Text.Replace("'", "''") + "*'"
+            ' Single quotes are doubled and wildcard or bracket characters are enclosed in brackets
+            ' so the typed text does not break the filter expression; the asterisks make it a match
+            ' anywhere in the name.
+            Me.m_Elem.DefaultView.RowFilter = "NomElem like '*" + EscaparLike(Me.txtBuscar.Text.Replace("'", "''")) + "*'"
 
             If Me.cmbTipoElemento.SelectedValue IsNot Nothing Then
                 ' The type code is appended unquoted and combined with AND, so both conditions
@@ -69,6 +70,18 @@ Public Class BuscarElemento
         Me.CodEscenario.Visible = False
 
     End Sub
+
+    Private Function EscaparLike(ByVal texto As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In texto
+            If c = "*"c OrElse c = "%"c OrElse c = "["c OrElse c = "]"c Then
+                sb.Append("[").Append(c).Append("]")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 
     Public ReadOnly Property CodElem() As Long
         Get

@@ -177,6 +177,22 @@ Public Class ProgramaTests
     End Sub
 
     <Fact>
+    Public Sub BuscarUnElementoAdmiteComodinesYCorchetesEnElTexto()
+        NuevoProyecto()
+        Llama("ch_NuevoElemento", 10, 1, "Nudo [A]*1", 0, 0, 1)
+        NuevoElemento(10, 2)
+        Using frm As New BuscarElemento
+            frm.TiposElem = AqtData.DameListaTiposElementos
+            frm.Elementos = AqtData.DameListaElementos
+            frm.Show()
+            CType(frm.Controls.Find("cmbTipoElemento", True)(0), ComboBox).SelectedValue = 10
+            CType(frm.Controls.Find("txtBuscar", True)(0), TextBox).Text = "[A]*1"
+            CType(frm.Controls.Find("btnBuscar", True)(0), Button).PerformClick()
+            Assert.Equal({"Nudo [A]*1"}, frm.Elementos.DefaultView.Cast(Of DataRowView).Select(Function(r) CStr(r("NomElem"))))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RenumerarCambiaLosNombresPorDefectoYDejaLosDelUsuario()
         Dim bda As String = NuevoProyecto()
         NuevoElemento(10, 1)
