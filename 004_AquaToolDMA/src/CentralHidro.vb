@@ -38,7 +38,7 @@ Public Class CentralHidro
             ' Null or 0 is stored in the row as -1 before binding, so the combo binds to a number
             ' and shows no alarm indicator. This writes to the row itself, even if the dialog is
             ' later cancelled.
-            If Me.m_Elemento.IsgtIndAlarmaNull Or Me.m_Elemento.gtIndAlarma = 0 Then
+            If Me.m_Elemento.IsgtIndAlarmaNull OrElse Me.m_Elemento.gtIndAlarma = 0 Then
                 Me.m_Elemento.gtIndAlarma = -1
             End If
 
@@ -47,7 +47,7 @@ Public Class CentralHidro
 
             ' Same rule for the reservoir at the foot: -1 means none. It also sets the meaning of
             ' the head field; see cmbEmbalseAPie_SelectedIndexChanged.
-            If Me.m_Elemento.IspCodEmbalsePieNull Or Me.m_Elemento.pCodEmbalsePie = 0 Then
+            If Me.m_Elemento.IspCodEmbalsePieNull OrElse Me.m_Elemento.pCodEmbalsePie = 0 Then
                 Me.m_Elemento.pCodEmbalsePie = -1
             End If
 
