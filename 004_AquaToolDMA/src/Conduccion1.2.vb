@@ -132,7 +132,7 @@ Partial Public Class Conduccion1
             cmbIndicadores.DataBindings.Clear()
             ' A null or zero alarm indicator is rewritten to -1 on the row itself before binding,
             ' so assigning a row changes it even if the user edits nothing.
-            If m_Elemento.IsgtIndAlarmaNull = True Or m_Elemento.gtIndAlarma = 0 Then m_Elemento.gtIndAlarma = -1
+            If m_Elemento.IsgtIndAlarmaNull = True OrElse m_Elemento.gtIndAlarma = 0 Then m_Elemento.gtIndAlarma = -1
 
 
             cmbIndicadores.DataBindings.Add("selectedvalue", m_Elemento, "gtIndAlarma")
