@@ -27,6 +27,8 @@ Partial Public Class Data
                 ' another Case label, because the Single value is matched exactly. A value below
                 ' Version with no matching Case would never be advanced.
                 Do While CType(dsVersion.Rows(0), AQTDataSet.VersionRow).BaseDatos < Version
+                    ' Stores the label reached so far, so steps already completed are not run again.
+                    dtaVersion.ActualizaBaseDatos(CType(dsVersion.Rows(0), AQTDataSet.VersionRow).BaseDatos)
                     ' Empiezan los update -------------------------------------------------------------
                     Select Case CType(dsVersion.Rows(0), AQTDataSet.VersionRow).BaseDatos
                         Case 1.0F
@@ -47,9 +49,8 @@ Partial Public Class Data
                                     bdcmd.ExecuteNonQuery()
                                 Catch Ex As Exception
                                     MsgBox(Ex.Message, MsgBoxStyle.Critical)
-                                    ' Returning here skips ActualizaBaseDatos, so this call never
-                                    ' writes the stored version, not even for steps that already
-                                    ' completed.
+                                    ' Returning here skips the final ActualizaBaseDatos; the stored
+                                    ' version keeps the label written at the start of this pass.
                                     Return False
                                 End Try
                             End Using
@@ -705,8 +706,7 @@ Partial Public Class Data
                                 End If
                             Next
                             ' The settings are saved at once and apart from the database. This
-                            ' change stays even if a later step fails and the stored version is
-                            ' never updated.
+                            ' change stays even if a later step fails.
                             hdsAqt.AcceptChanges()
                             My.Settings.HerramientasExternas = hdsAqt.GetXml
                             My.Settings.Save()
