@@ -635,9 +635,11 @@ Partial Public Class Data
             ' Update writes the changes pending in the DataTable (added, modified and deleted
             ' rows) through the adapter's commands.
             dtaRKIsoP.Update(Elem)
+            Return True
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return False
         End Try
     End Function
 
@@ -678,9 +680,11 @@ Partial Public Class Data
             ' Changes are written from the table the caller passes in. This method does not
             ' refetch or merge anything.
             dtaRKEstadisticas.Update(Elem)
+            Return True
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return False
         End Try
     End Function
 
