@@ -79,7 +79,7 @@ Partial Public Class Data
 
         dtaDGEmbalses.Insert(CodElemento, True, False, False, 1, 1, 1, 1, 1, 1, 1, 0, 1, m_praCodEscenario, False, 30)
 
-        Return False
+        Return True
     End Function
 
 #Region "Control calidad"
