@@ -254,8 +254,8 @@ Partial Public Class Data
                 ' selection dialog, and zero only shows a message before the topology check.
                 m_praNumEscenarios = dsEscenarios.Rows.Count
                 If m_praNumEscenarios = 1 Then
-                    ' A failure while copying the scenario fields is only shown to the user.
-                    ' Loading then goes on with whatever fields were set before the error.
+                    ' A failure while copying the scenario fields is shown to the user.
+                    ' Loading then stops and the function returns False.
                     Try
                         Me.praPathEscenario = dsEscenarios(0).PathEscenario
                         Me.praTopologia = dsEscenarios(0).ArchTopo
@@ -286,6 +286,9 @@ Partial Public Class Data
 
                     Catch ex As Exception
                         MsgBox(ex.Message)
+                        m_praBaseDatos = bd_dir
+                        ConnectString()
+                        Return False
                     End Try
                 ElseIf m_praNumEscenarios > 1 Then
 ' The topology check below jumps back here, so even a single-scenario project reaches this dialog
@@ -296,8 +299,8 @@ Label_Recargar_Seleccionar_Escenario:
                     My.Forms.SeleccionarEscenario.CodEscenario = 0
                     My.Forms.SeleccionarEscenario.ShowDialog(Main)
                    
-                    ' If the user cancels, none of the scenario fields change and the topology
-                    ' check runs with the previous m_praTopologia.
+                    ' If the user cancels, none of the scenario fields change and the open
+                    ' returns False.
                     If My.Forms.SeleccionarEscenario.DialogResult = DialogResult.OK Then
 
                         Dim vRowEscenario As AQTDataSet.EscenarioRow
@@ -334,6 +337,10 @@ Label_Recargar_Seleccionar_Escenario:
 
                         ActualizarMRU(FileName)
 
+                    Else
+                        m_praBaseDatos = bd_dir
+                        ConnectString()
+                        Return False
                     End If
                 Else
                     ' With no scenarios the open still goes on, and it can succeed with the
@@ -352,7 +359,7 @@ Label_Recargar_Seleccionar_Escenario:
                             ' Yes goes back to scenario selection, so the user can pick a scenario
                             ' whose topology file exists. No returns False, leaving m_SysFileName
                             ' unchanged.
-                            If MsgBox(My.Resources.errNoExisteElArchivoTopologia, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question) = MsgBoxResult.Yes Then
+                            If MsgBox(My.Resources.errNoExisteElArchivoTopologia, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical) = MsgBoxResult.Yes Then
 
                                 GoTo Label_Recargar_Seleccionar_Escenario
 
@@ -373,12 +380,17 @@ Label_Recargar_Seleccionar_Escenario:
                 m_SysFileName = FileName
 
                 Return True
+            Else
+                m_praBaseDatos = bd_dir
+                ConnectString()
             End If
 
         Catch ex As Exception
             ' Any exception after the connection strings were changed is shown here. The function
-            ' then returns False, while the adapters still point at the new file.
+            ' then returns False, with the previous database path and connections restored.
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+            m_praBaseDatos = bd_dir
+            ConnectString()
         End Try
 
     End Function

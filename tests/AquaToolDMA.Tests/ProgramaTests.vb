@@ -149,6 +149,13 @@ Public Class ProgramaTests
         ' El mismo proyecto no se abre dos veces.
         Assert.False(AqtData.AbrirProyecto(bda, -1))
         Assert.Single(mMensajes)
+        ' Un proyecto cuya versión no se comprueba deja abierto este, también para sus datos.
+        Dim otro As String = CopiaPlantilla()
+        Ejecuta(otro, "DELETE FROM Version")
+        Assert.False(AqtData.AbrirProyecto(otro, -1))
+        Assert.Equal(bda, AqtData.praBaseDatos)
+        NuevoElemento(10, 1)
+        Assert.Equal(1, Cuenta(bda, "SELECT COUNT(*) FROM TAuxEscElem WHERE CodEscenario=1"))
     End Sub
 
     <Fact>
