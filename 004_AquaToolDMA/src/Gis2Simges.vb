@@ -57,13 +57,12 @@ Public Class Gis2Simges
 
         'Comprobar que todos los elementos existen, sinó lis incluimos en muestra tabla
         praCodEscenario = Main.AqtData.praCodEscenario
-        ' Missing features are looked for only when the layer has more distinct features than
-        ' stored rows.
-        If DBFElementos.Count > m_GistoSimges.Rows.Count Then
+        ' Missing features are looked for whenever the layer has features.
+        If DBFElementos.Count > 0 Then
             For Each elemRowView In DBFElementos
                 Try
                     ' elemRowView(0) is CampoID, the first column of CamposActu. If a lookup
-                    ' fails, that feature is skipped.
+                    ' fails, its message is shown and that feature is skipped.
                     GistoSimGesRow = m_GistoSimges.FindByCodEscenarioCapaIdGis(praCodEscenario, _
                                                         m_Capa, elemRowView(0))
                     If GistoSimGesRow Is Nothing Then
@@ -84,7 +83,7 @@ Public Class Gis2Simges
                         End Try
                     End If
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
             Next
         End If
