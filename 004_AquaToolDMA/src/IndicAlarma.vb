@@ -1,5 +1,6 @@
 Public Class IndicAlarma
-    Dim m_index As Integer
+    Dim m_IndicBorrado As AQTDataSet.IndicAlarmaRow
+    Dim m_CodBorrado As Integer
     Dim m_Indic As AQTDataSet.IndicAlarmaDataTable
     Dim m_ElementosCalculo As AQTDataSet.TAuxIAEmbalsesDataTable
     Dim m_Curvas As AQTDataSet.TAuxIAVolCoefDataTable
@@ -157,9 +158,9 @@ Public Class IndicAlarma
         ' CheckedChanged fires for the button being cleared as well, so only the newly checked one
         ' writes to the row.
         If sender.Checked Then
-            ' Tags hold the criterion number as a string; late binding converts it. Rows(Position)
-            ' assumes the binding position equals the row's index in the table.
-            CType(IndicAlarmaBindingSource.DataSource.Rows(IndicAlarmaBindingSource.Position), AQTDataSet.IndicAlarmaRow).tipoCurva = sender.tag
+            ' Tags hold the criterion number as a string; late binding converts it. The row is
+            ' taken from the binding source's current item.
+            CType(CType(IndicAlarmaBindingSource.Current, DataRowView).Row, AQTDataSet.IndicAlarmaRow).tipoCurva = sender.tag
             Select Case sender.tag
                 Case 1 'Por volumen
                     listMeses.Visible = False
@@ -196,7 +197,7 @@ Public Class IndicAlarma
 
     Private Sub rbTipo1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbTipo2.CheckedChanged, rbTipo1.CheckedChanged
         If sender.Checked Then
-            CType(IndicAlarmaBindingSource.DataSource.Rows(IndicAlarmaBindingSource.Position), AQTDataSet.IndicAlarmaRow).tipoAccion = sender.tag
+            CType(CType(IndicAlarmaBindingSource.Current, DataRowView).Row, AQTDataSet.IndicAlarmaRow).tipoAccion = sender.tag
         End If
     End Sub
 
@@ -253,7 +254,7 @@ Public Class IndicAlarma
         If e.Row.IsNewRow Then
             ' The new row takes the current indicator's code so that it still passes the
             ' CodElemento filter once committed; otherwise it would drop out of the view.
-            e.Row.Cells("CodElementoE").Value = CType(IndicAlarmaBindingSource.DataSource.Rows(IndicAlarmaBindingSource.Position), AQTDataSet.IndicAlarmaRow).CodElemento
+            e.Row.Cells("CodElementoE").Value = CType(CType(IndicAlarmaBindingSource.Current, DataRowView).Row, AQTDataSet.IndicAlarmaRow).CodElemento
             e.Row.Cells("codEscenarioE").Value = Main.AqtData.praCodEscenario
         End If
     End Sub
@@ -264,7 +265,7 @@ Public Class IndicAlarma
 
     Private Sub dgCurva_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgCurva.DefaultValuesNeeded
         If e.Row.IsNewRow Then
-            e.Row.Cells("CodElementoC").Value = CType(IndicAlarmaBindingSource.DataSource.Rows(IndicAlarmaBindingSource.Position), AQTDataSet.IndicAlarmaRow).CodElemento
+            e.Row.Cells("CodElementoC").Value = CType(CType(IndicAlarmaBindingSource.Current, DataRowView).Row, AQTDataSet.IndicAlarmaRow).CodElemento
             e.Row.Cells("codEscenarioC").Value = Main.AqtData.praCodEscenario
             If listMeses.SelectedIndex >= 0 Then
                 ' listMeses is 0-based and gtMes is 1-based; with no month selected the row goes
@@ -296,7 +297,7 @@ Public Class IndicAlarma
         'el cambio de tipo de elemento debe poder borrar elementos del calculo
         'asi que advertir antes al usuario.
         If sender.Checked Then
-            CType(IndicAlarmaBindingSource.DataSource.Rows(IndicAlarmaBindingSource.Position), AQTDataSet.IndicAlarmaRow).tipoElemento = 12
+            CType(CType(IndicAlarmaBindingSource.Current, DataRowView).Row, AQTDataSet.IndicAlarmaRow).tipoElemento = 12
             lblMesesAcumulados.Enabled = False
             txtMesesAportacion.Enabled = False
             m_ListaElemento.DefaultView.RowFilter = "CodTipoElem=12"
@@ -306,7 +307,7 @@ Public Class IndicAlarma
             If m_ElementosCalculo.DefaultView.Count > 0 Then
                 ' The prompt and deletion only apply while the stored type is still 12. The rows
                 ' removed are those visible through the CodElemento filter.
-                If CType(IndicAlarmaBindingSource.DataSource.Rows(IndicAlarmaBindingSource.Position), AQTDataSet.IndicAlarmaRow).tipoElemento = 12 Then
+                If CType(CType(IndicAlarmaBindingSource.Current, DataRowView).Row, AQTDataSet.IndicAlarmaRow).tipoElemento = 12 Then
                     If MsgBox(My.Resources.msgIndicadorBorrarElementos, MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                         Dim i As Integer
                         Try
@@ -332,7 +333,7 @@ Public Class IndicAlarma
         'el cambio de tipo de elemento debe poder borrar elementos del calculo
         'asi que advertir antes al usuario.
         If sender.Checked Then
-            CType(IndicAlarmaBindingSource.DataSource.Rows(IndicAlarmaBindingSource.Position), AQTDataSet.IndicAlarmaRow).tipoElemento = 20
+            CType(CType(IndicAlarmaBindingSource.Current, DataRowView).Row, AQTDataSet.IndicAlarmaRow).tipoElemento = 20
             lblMesesAcumulados.Enabled = True
             txtMesesAportacion.Enabled = True
             m_ListaElemento.DefaultView.RowFilter = "CodTipoElem=20"
@@ -341,7 +342,7 @@ Public Class IndicAlarma
             'consultar si el anterior <>20 y bórrar
             If m_ElementosCalculo.DefaultView.Count > 0 Then
                 ' This mirrors the type-12 handler for the stored type 20.
-                If CType(IndicAlarmaBindingSource.DataSource.Rows(IndicAlarmaBindingSource.Position), AQTDataSet.IndicAlarmaRow).tipoElemento = 20 Then
+                If CType(CType(IndicAlarmaBindingSource.Current, DataRowView).Row, AQTDataSet.IndicAlarmaRow).tipoElemento = 20 Then
                     If MsgBox(My.Resources.msgIndicadorBorrarElementos, MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                         Dim i As Integer
                         Try
@@ -360,7 +361,7 @@ Public Class IndicAlarma
     End Sub
 
     Private Sub listMeses_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles listMeses.ItemCheck
-        If e.CurrentValue = CheckState.Checked Then
+        If e.NewValue = CheckState.Checked Then
             Panel1.Enabled = True
         Else
             Panel1.Enabled = False
@@ -386,26 +387,30 @@ Public Class IndicAlarma
     Private Sub dgIndic_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgIndic.UserDeletedRow
         'Eliminamos todos los elementos del calculo y las curvas relacionadas con el indicador de alarma
         Dim i As Integer
-        ' This deletes whatever both views show under the filters last applied for the selected
-        ' indicator.
+        ' Both views are filtered by the deleted indicator's code while its rows are deleted, and
+        ' the previous filters are restored afterwards.
+        Dim filtroE As String = m_ElementosCalculo.DefaultView.RowFilter
+        Dim filtroC As String = m_Curvas.DefaultView.RowFilter
+        m_ElementosCalculo.DefaultView.RowFilter = "CodElemento=" & m_CodBorrado
+        m_Curvas.DefaultView.RowFilter = "CodElemento=" & m_CodBorrado
         For i = m_ElementosCalculo.DefaultView.Count - 1 To 0 Step -1
             m_ElementosCalculo.DefaultView(i).Row.Delete()
         Next
         For i = m_Curvas.DefaultView.Count - 1 To 0 Step -1
             m_Curvas.DefaultView(i).Row.Delete()
         Next
-        ' m_index was captured in UserDeletingRow, because the grid row no longer exists here.
-        ' AcceptChanges removes the deleted row outright and also commits every other pending
-        ' change in m_Indic.
-        m_Indic.Rows(m_index).Delete()
-        m_Indic.AcceptChanges()
-        dgIndic.DataSource = m_Indic
+        m_ElementosCalculo.DefaultView.RowFilter = filtroE
+        m_Curvas.DefaultView.RowFilter = filtroC
+        ' The row was captured in UserDeletingRow, because the grid row no longer exists here;
+        ' the grid has normally deleted it already.
+        If m_IndicBorrado.RowState <> DataRowState.Deleted AndAlso m_IndicBorrado.RowState <> DataRowState.Detached Then m_IndicBorrado.Delete()
 
     End Sub
 
     Private Sub dgIndic_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgIndic.UserDeletingRow
-        ' The index is saved now because the row is gone by the time UserDeletedRow runs.
-        m_index = e.Row.Index
+        ' The row is saved now because it is gone by the time UserDeletedRow runs.
+        m_IndicBorrado = CType(CType(e.Row.DataBoundItem, DataRowView).Row, AQTDataSet.IndicAlarmaRow)
+        m_CodBorrado = m_IndicBorrado.CodElemento
         If MsgBox(My.Resources.msgEliminarIndicadorAlarma, MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
             e.Cancel = False
         Else
