@@ -48,6 +48,7 @@ Partial Public Class Main
                 ' On OK the edited values are copied over the added row before the three tables
                 ' are saved. On cancel no Update call is made.
                 IndicadoresAlarmasAux.DefaultView(0).Row.ItemArray = ReglasOperacionEditar.Indicador.ItemArray
+                AqtData.SinCambios = False
 
                 AqtData.UpdateIndicadoresAlarma(IndicadoresAlarmasAux)
                 AqtData.UpdateIndicadoresElementos(ReglasOperacionEditar.ElementosCalculo)
