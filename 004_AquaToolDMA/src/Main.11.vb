@@ -44,7 +44,7 @@ Partial Public Class Main
                             Me.Enabled = False
                             ' The file is loaded only when a file name is set. The source flag
                             ' below is written either way.
-                            If CType(lvarDatosGeneralesGesCal.Rows(0), AQTDataSet.MC_DatosGeneralesRow).ArchAport <> "" Then
+                            If lvarDatosGeneralesGesCal.Rows.Count > 0 AndAlso CType(lvarDatosGeneralesGesCal.Rows(0), AQTDataSet.MC_DatosGeneralesRow).ArchAport <> "" Then
                                 mensaje.Show()
                                 mensaje.Label1.Text = "Cargando datos de aportaciones GESCAL en el proyecto. Esto puede tardar varios minutos..."
                                 My.Application.DoEvents()
@@ -72,6 +72,8 @@ Partial Public Class Main
                                     lOleDbComm.CommandText = "update MC_DatosGenerales set ArchAport='gescal.apo' where ArchAport is null and CodEscenario=?"
                                     lOleDbComm.ExecuteNonQuery()
                                 Catch ex As Exception
+                                    MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
+                                    OpcionesProyecto.Escenario.DatosAportacionesGesCal = lOldirgescal
 
                                 End Try
                             End Using
@@ -88,6 +90,8 @@ Partial Public Class Main
                                     lOleDb.Open()
                                     lOleDbComm.ExecuteNonQuery()
                                 Catch ex2 As Exception
+                                    MsgBox(ex2.Message, MsgBoxStyle.Critical, Nothing)
+                                    OpcionesProyecto.Escenario.DatosAportacionesGesCal = lOldirgescal
 
                                 End Try
                             End Using
@@ -134,6 +138,8 @@ Partial Public Class Main
                                 lOleDbComm.CommandText = "update Escenario set ArchAport='simges.apo' where ArchAport is null and CodEscenario=?"
                                 lOleDbComm.ExecuteNonQuery()
                             Catch ex2 As Exception
+                                MsgBox(ex2.Message, MsgBoxStyle.Critical, Nothing)
+                                OpcionesProyecto.Escenario.DatosAportacionesSimGes = lOldirosim
 
                             End Try
                         End Using
@@ -149,6 +155,8 @@ Partial Public Class Main
                                 lOleDb.Open()
                                 lOleDbComm.ExecuteNonQuery()
                             Catch ex2 As Exception
+                                MsgBox(ex2.Message, MsgBoxStyle.Critical, Nothing)
+                                OpcionesProyecto.Escenario.DatosAportacionesSimGes = lOldirosim
 
                             End Try
                         End Using
@@ -384,12 +392,12 @@ Partial Public Class Main
             AqtData.SinCambios = False
             ParametrosOptiGes.Escenario = AqtData.DameEscenarioActual
             If ParametrosOptiGes.ShowDialog = DialogResult.OK Then
+                Dim lCurrentDir As String = Directory.GetCurrentDirectory
                 Try
                     ' The model type is stored before the data file is written, so it is saved
                     ' even if writing fails below.
                     ParametrosOptiGes.Escenario.TipoModelo = 2
                     AqtData.UpdateEscenario(ParametrosOptiGes.Escenario)
-                    Dim lCurrentDir As String = Directory.GetCurrentDirectory
                     Directory.SetCurrentDirectory(AqtData.praPathBaseDatos & AqtData.praPathEscenario)
                     Dim cOptiGes As New optiges
                     Dim lError As String = cOptiGes.EscribeOptiges(AqtData.praBaseDatos, AqtData.praCodEscenario)
@@ -408,6 +416,7 @@ Partial Public Class Main
                     Directory.SetCurrentDirectory(lCurrentDir)
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
+                    Directory.SetCurrentDirectory(lCurrentDir)
                 End Try
             End If
         Else
