@@ -57,12 +57,12 @@ Partial Public Class Main
                                 Exit Sub
                             End If
 
-                            sSintaxis = sSintaxis & "<NombreElemento>" & AqtData.DameNombreElemento(Me.chVisor.AxEsquema1.CodigoElemento) & "</NombreElemento>"
+                            sSintaxis = sSintaxis & "<NombreElemento>" & System.Security.SecurityElement.Escape(AqtData.DameNombreElemento(Me.chVisor.AxEsquema1.CodigoElemento)) & "</NombreElemento>"
                         End If
 
 
                         If i.Proyecto Then
-                            sSintaxis = sSintaxis & "<ArchivoProy>" & AqtData.praBaseDatos & "</ArchivoProy>"
+                            sSintaxis = sSintaxis & "<ArchivoProy>" & System.Security.SecurityElement.Escape(AqtData.praBaseDatos) & "</ArchivoProy>"
                         End If
                         If i.TipoModelo Then
                             sSintaxis = sSintaxis & "<Modelo>" & TipoModelo_ToString(AqtData.praTipoModelo).ToUpper & "</Modelo>"
@@ -270,6 +270,7 @@ Partial Public Class Main
                     AqtData.SinCambios = False
 
                 Catch ex As Exception
+                    mensaje.Close()
                     MsgBox(ex.Message)
                 End Try
 
