@@ -74,9 +74,9 @@ Partial Public Class Main
             Try
                 Dim CadenaComandos As String
                 CadenaComandos = "<Comandos><Tipo>" & AqtData.DameTipoElemento(CodElemento) & "</Tipo>" & _
-                    "<NombreElemento>" & AqtData.DameNombreElemento(CodElemento) & "</NombreElemento>" & _
-                    "<ArchivoProy>" & AqtData.praBaseDatos & "</ArchivoProy>" & _
-                    "<Directorio>" & AqtData.praPathBaseDatos & AqtData.praPathEscenario & "</Directorio>"
+                    "<NombreElemento>" & System.Security.SecurityElement.Escape(AqtData.DameNombreElemento(CodElemento)) & "</NombreElemento>" & _
+                    "<ArchivoProy>" & System.Security.SecurityElement.Escape(AqtData.praBaseDatos) & "</ArchivoProy>" & _
+                    "<Directorio>" & System.Security.SecurityElement.Escape(AqtData.praPathBaseDatos & AqtData.praPathEscenario) & "</Directorio>"
                 CadenaComandos = CadenaComandos & "<Modelo>" & TipoModelo_ToString(AqtData.praTipoModelo).ToUpper & "</Modelo>" & _
                     "<Escenario>" & AqtData.praCodEscenario & "</Escenario>"
                 ' With Ventana = 2 the string built so far is discarded, not extended. The model
@@ -85,8 +85,8 @@ Partial Public Class Main
                 If Ventana = 2 Then
                     CadenaComandos = "<Comandos><CodElem>" & gfCodSig & "</CodElem>" & _
                        "<Escenario>" & AqtData.praCodEscenario & "</Escenario>" & _
-                       "<ArchivoProy>" & AqtData.praBaseDatos & "</ArchivoProy>" & _
-                       "<Directorio>" & AqtData.praPathBaseDatos & AqtData.praPathEscenario & "</Directorio>" & _
+                       "<ArchivoProy>" & System.Security.SecurityElement.Escape(AqtData.praBaseDatos) & "</ArchivoProy>" & _
+                       "<Directorio>" & System.Security.SecurityElement.Escape(AqtData.praPathBaseDatos & AqtData.praPathEscenario) & "</Directorio>" & _
                        "<Modelo>GESCAL</Modelo>"
                     CadenaComandos = CadenaComandos & "<ArchivoSimges>" & AqtData.praArchResul & "</ArchivoSimges>" & _
                     "<ArchivoGescal>" & AqtData.praArchGescal & "</ArchivoGescal>" & _
