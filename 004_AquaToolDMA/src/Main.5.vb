@@ -212,8 +212,10 @@ Partial Public Class Main
             If BombeoAdicional.ShowDialog() = DialogResult.OK Then
                 UpdateEscElem_y_Topologia(BombeoAdicional.Escenario)
                 AqtData.UpdateBombeoAdicionalRow(BombeoAdicional.Elemento)
+                BombeoAdicional.Dispose()
                 EditarBombeoAdicional = ValidarElemento(CodElemento)
             Else
+                BombeoAdicional.Dispose()
                 EditarBombeoAdicional = False
             End If
         Catch ex As Exception
@@ -259,8 +261,10 @@ Partial Public Class Main
 
                 End Try
 
+                CentralHidro.Dispose()
                 EditarCentralHidro = ValidarElemento(CodElemento)
             Else
+                CentralHidro.Dispose()
                 EditarCentralHidro = False
             End If
 
@@ -330,7 +334,7 @@ Partial Public Class Main
                     Conduccion1.ToxicosInicial = AqtData.CalidadDameConcentracionesToxicos(CodElemento)
 
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
             Else
                 Conduccion1.TabControl1.TabPages.RemoveByKey("tbCalidad")
