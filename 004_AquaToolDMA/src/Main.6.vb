@@ -19,8 +19,8 @@ Partial Public Class Main
             Conduccion2.Elemento = AqtData.DameConduccionRow(CodElemento)
             Conduccion2.CaudalMaximo = AqtData.DameCaudalMaximoConduccion(CodElemento)
             Conduccion2.CaudalMinimo = AqtData.DameCaudalMinimoConduccion(CodElemento)
-            ' An exception anywhere in this block is swallowed, so the remaining quality fields
-            ' stay unloaded and the dialog still opens with whatever was set before the failure.
+            ' If loading quality data fails, the message is shown but the dialog still opens with
+            ' whatever quality fields were set before the failure.
             If AqtData.praModelarGesCal = True Then
                 Try
                     Conduccion2.ListaCurvasModulacion()
@@ -43,6 +43,7 @@ Partial Public Class Main
                     Conduccion2.ToxicosInicial = AqtData.CalidadDameConcentracionesToxicos(CodElemento)
 
                 Catch ex As Exception
+                    MsgBox(ex.Message)
                 End Try
             Else
                 ' With quality modelling off, the quality tab is removed and none of the quality
@@ -122,6 +123,7 @@ Partial Public Class Main
             Conduccion2.Dispose()
             Return False
         Catch e As Exception
+            Conduccion2.Dispose()
             MsgBox(e.Message, MsgBoxStyle.Critical)
             Return False
         End Try
@@ -142,8 +144,8 @@ Partial Public Class Main
             Conduccion3.Elemento = AqtData.DameConduccionRow(CodElemento)
             Conduccion3.CaudalMaximo = AqtData.DameCaudalMaximoConduccion(CodElemento)
             Conduccion3.CaudalMinimo = AqtData.DameCaudalMinimoConduccion(CodElemento)
-            ' An exception anywhere in this block is swallowed, so the remaining quality fields
-            ' stay unloaded and the dialog still opens with whatever was set before the failure.
+            ' If loading quality data fails, the message is shown but the dialog still opens with
+            ' whatever quality fields were set before the failure.
             If AqtData.praModelarGesCal = True Then
                 Try
                     Conduccion3.ListaCurvasModulacion()
@@ -165,7 +167,7 @@ Partial Public Class Main
                     Conduccion3.ToxicosInicial = AqtData.CalidadDameConcentracionesToxicos(CodElemento)
 
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
             Else
                 Conduccion3.TabControl1.TabPages.RemoveByKey("tbCalidad")
@@ -237,6 +239,7 @@ Partial Public Class Main
             Conduccion3.Dispose()
             Return False
         Catch e As Exception
+            Conduccion3.Dispose()
             MsgBox(e.Message, MsgBoxStyle.Critical)
             Return False
         End Try
