@@ -123,13 +123,6 @@ Partial Public Class Main
                 AqtData.UpdateTauxMensualMedio(Embalse.TasaEvaporacion)
                 AqtData.UpdateGeometriaEmbalse(Embalse.Geometria)
 
-#If Not DemoAquatool = 2 Then
-                ' Mirrors the load conditions, so only tables that were actually loaded into the
-                ' dialog are written back.
-                If AqtData.praModelarOptiGes = False Then
-#Else
-                If True Then
-#End If
                     If AqtData.praModelarGesCal Then
 #If DemoAquatool <> 2 Then
                         ' Each quality table is saved in its own Try, so one failing update does
@@ -188,6 +181,13 @@ Partial Public Class Main
                         End Try
 #End If
                     End If
+#If Not DemoAquatool = 2 Then
+                ' Mirrors the load conditions, so only tables that were actually loaded into the
+                ' dialog are written back.
+                If AqtData.praModelarOptiGes = False Then
+#Else
+                If True Then
+#End If
                     If AqtData.praModelarSimRisk Then
                         AqtData.UpdateRKEstadisticas(Embalse.SimRiskRiesgoEmbalse)
                         AqtData.UpdateRKEstadisticas(Embalse.SimRiskCalcProb)
@@ -323,6 +323,7 @@ Partial Public Class Main
                 End If
 #End If
 
+                Retorno.Dispose()
                 Return ValidarElemento(CodElemento)
             Else
                 Retorno.Dispose()
@@ -483,9 +484,10 @@ Partial Public Class Main
                 UpdateEscElem_y_Topologia(Recarga.Escenario)
                 AqtData.UpdateRecargaRow(Recarga.Elemento)
 
+                Recarga.Dispose()
                 Return ValidarElemento(CodElemento)
             Else
-
+                Recarga.Dispose()
                 Return False
             End If
         Catch ex As Exception
