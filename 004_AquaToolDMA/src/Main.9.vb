@@ -236,6 +236,7 @@ Partial Public Class Main
                         ' Restores the previous directory before leaving, otherwise the process
                         ' stays in the scenario folder.
                         Directory.SetCurrentDirectory(StrPathActual)
+                        EscSimges.Dispose()
                         Exit Sub
                     End If
 
@@ -245,6 +246,12 @@ Partial Public Class Main
 
                     EscSimges.Dispose()
                 Catch ex As Exception
+                    If StrPathActual IsNot Nothing Then
+                        Directory.SetCurrentDirectory(StrPathActual)
+                    End If
+                    If EscSimges IsNot Nothing Then
+                        EscSimges.Dispose()
+                    End If
                     MsgBox(ex.Message, MsgBoxStyle.Critical)
                 End Try
             End If
@@ -264,6 +271,7 @@ Partial Public Class Main
             OpcionesCalidad.DatosGeneralesToxicos = AqtData.CalidadDameDatosGeneralesToxicos()
             Dim EscenarioActual As AQTDataSet.EscenarioRow = AqtData.DameEscenarioActual()
             If (OpcionesCalidad.ShowDialog() = Windows.Forms.DialogResult.OK) Then
+                Dim StrPathActual As String = Directory.GetCurrentDirectory
                 Try
                     ' The scenario is saved with 6 before the quality data and the run.
                     EscenarioActual.TipoModelo = 6
@@ -278,7 +286,6 @@ Partial Public Class Main
                     ' Here the data files are written before the directory is changed, unlike in
                     ' mnuEjecutarSimges_Click.
                     EscGesCal.GenerarDatosGesCal(AqtData.praBaseDatos, AqtData.praCodEscenario)
-                    Dim StrPathActual As String = Directory.GetCurrentDirectory
                     Directory.SetCurrentDirectory(AqtData.praPathBaseDatos + AqtData.praPathEscenario)
                     ' Same wait rule as for simges: at most 60 s, then execution goes on even if
                     ' gescal is still running.
@@ -286,6 +293,7 @@ Partial Public Class Main
                     Directory.SetCurrentDirectory(StrPathActual)
                     EscGesCal.Dispose()
                 Catch ex As Exception
+                    Directory.SetCurrentDirectory(StrPathActual)
                     MsgBox(ex.Message, MsgBoxStyle.Critical)
                 End Try
             End If
