@@ -25,6 +25,7 @@ Public Class OpcionesSimRisk
             Dim mensaje As String = miSimRisk.EscribeSimrisk(Main.AqtData.praBaseDatos, Main.AqtData.praCodEscenario)
             If mensaje <> "" Then
                 MsgBox(mensaje, MsgBoxStyle.Information)
+                System.IO.Directory.SetCurrentDirectory(PathAct)
                 Exit Sub
             End If
             ' Shell waits for the tool to exit, but for at most 60000 ms (60 s). After that the
@@ -168,7 +169,7 @@ Public Class OpcionesSimRisk
 
             ' After extracting a single series, the series count becomes 1. TextBox4 and
             ' RKNumeroSimulacionesTextBox are bound to this same column.
-            CType(mArchivosSimulacion.Rows(0), AQTDataSet.ArchivosSimulacionRow).RKNumeroSimulaciones = 1
+            If mensaje = "" Then CType(mArchivosSimulacion.Rows(0), AQTDataSet.ArchivosSimulacionRow).RKNumeroSimulaciones = 1
             ArchivosSimulacionBindingSource.ResetCurrentItem()
         Else
             MsgBox(My.Resources.errSeleccionarModelo, MsgBoxStyle.Information)
@@ -196,11 +197,13 @@ Public Class OpcionesSimRisk
 
             System.IO.Directory.SetCurrentDirectory(PathAct)
 
-            'llegir numero de series
-            Dim conteniOrigen As String = My.Computer.FileSystem.ReadAllText(System.IO.Path.Combine(Main.AqtData.praPathBaseDatos & Main.AqtData.praPathEscenario, "punteo.num"))
-            ' Val takes the leading number of the file text, so text with no number gives 0.
-            ' ReadAllText throws if punteo.num is missing.
-            CType(mArchivosSimulacion.Rows(0), AQTDataSet.ArchivosSimulacionRow).RKNumeroSimulaciones = Val(conteniOrigen)
+            If mensaje = "" Then
+                'llegir numero de series
+                Dim conteniOrigen As String = My.Computer.FileSystem.ReadAllText(System.IO.Path.Combine(Main.AqtData.praPathBaseDatos & Main.AqtData.praPathEscenario, "punteo.num"))
+                ' Val takes the leading number of the file text, so text with no number gives 0.
+                ' ReadAllText throws if punteo.num is missing.
+                CType(mArchivosSimulacion.Rows(0), AQTDataSet.ArchivosSimulacionRow).RKNumeroSimulaciones = Val(conteniOrigen)
+            End If
             ArchivosSimulacionBindingSource.ResetCurrentItem()
         Else
             MsgBox(My.Resources.errSeleccionarModelo, MsgBoxStyle.Information)
