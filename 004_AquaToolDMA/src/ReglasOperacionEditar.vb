@@ -435,7 +435,7 @@ Public Class ReglasOperacionEditar
 
     Private Sub listMeses_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles listMeses.ItemCheck
 
-        If e.CurrentValue = CheckState.Checked Then
+        If e.NewValue = CheckState.Checked Then
             Panel1.Enabled = True
         Else
             Panel1.Enabled = False
