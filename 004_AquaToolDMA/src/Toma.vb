@@ -70,7 +70,7 @@ Public Class Toma
             End If
 
             If EsOptiGes = False Then
-                If Not m_Elemento.IsgtIndAlarmaNull Then
+                If Not m_Elemento.IsgtQAnualMensualNull Then
                     Select Case m_Elemento.gtQAnualMensual
                         Case 0
                             rbCaudalMensual.Checked = True
