@@ -27,7 +27,6 @@ Public Class Visor
 
         If dlgAdjuntarArchivo.ShowDialog() = Windows.Forms.DialogResult.OK Then
             RaiseEvent AdjuntarArchivo(AxEsquema1.CodigoElemento, dlgAdjuntarArchivo.FileName)
-            Process.Start(dlgAdjuntarArchivo.FileName)
         End If
 
     End Sub
