@@ -61,7 +61,8 @@ Partial Friend Class ClaseEscrituraGesCal
             Dim i As Integer
             Dim masAlto As Integer = 0
             ' Only pollutants with IdCont above 9 are arbitrary; ContArbi keeps them in DatGeneral
-            ' row order, while ordenado collects their codes for sorting.
+            ' row order, which the caller reads by IdCont, while ordenado collects their codes for
+            ' sorting.
             For Each dRow In DatGeneral.Rows
                 'Identificamos los contaminantes arbitrarios.
                 If dRow("IdCont") > 9 Then
@@ -211,10 +212,7 @@ Partial Friend Class ClaseEscrituraGesCal
             ' constants and one line of settling velocities across types 1 to 5, then the same two
             ' lines for reservoirs when there are any.
             For i = 0 To numContArbi - 1
-                For i2 = 0 To ContArbi.Count - 1
-                    If ContArbi(i2).cod = ordenado(i) Then _
-                        wr.WriteLine(cCom(ContArbi(i2).cad))
-                Next
+                wr.WriteLine(cCom(ContArbi(i).cad))
                 wr.WriteLine(msNombresConducciones)
 
                 'VOY A RECORRER LOS ELEMENTOS Y RECUPERAR LOS VALORES
