@@ -11,6 +11,7 @@ Public Class CurvasModulacion
     Dim mc As AQTDataSet.MC_curvasModulacionDataTable
     Dim m_NumCurva As Integer
     Dim m_index As Integer
+    Dim m_FilaBorrada As DataRow
     Dim m_CurvasBorradas As New ArrayList
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
@@ -42,7 +43,6 @@ Public Class CurvasModulacion
             ' Setting NumCurva reloads the curves and preselects its row; if the id is not found,
             ' m_index keeps its previous value.
             mc = Main.AqtData.DameCurvasEscenario()
-            Me.GridBindingSource.DataSource = mc
 
             For i = 0 To mc.Rows.Count - 1
                 If mc.Rows.Item(i).Item("id") = m_NumCurva Then
@@ -50,6 +50,7 @@ Public Class CurvasModulacion
                     Exit For
                 End If
             Next
+            Me.GridBindingSource.DataSource = mc
 
         End Set
     End Property
@@ -108,8 +109,9 @@ Public Class CurvasModulacion
 
     Private Sub dwCurva_UserDeletedRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dwCurva.UserDeletedRow
 
-        ' Grid rows map to mc rows by position, which holds because every column is NotSortable.
-        mc.Rows.Item(m_index).Delete()
+        ' The row kept by UserDeletingRow: grid positions skip the deleted rows that mc still holds.
+        ' If the grid's own removal has already deleted it, Delete does nothing.
+        m_FilaBorrada.Delete()
 
     End Sub
 
@@ -135,8 +137,9 @@ Public Class CurvasModulacion
             Exit Sub
         End If
 
-        ' UserDeletedRow runs after this and deletes the table row at this index.
+        ' UserDeletedRow runs after this and deletes this table row.
         m_index = e.Row.Index
+        m_FilaBorrada = CType(e.Row.DataBoundItem, DataRowView).Row
 
     End Sub
 
