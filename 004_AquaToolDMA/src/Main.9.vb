@@ -24,8 +24,6 @@ Partial Public Class Main
             OpcionesCalidad.Contaminantes = AqtData.CalidadDameContaminantesEspecificos()
             OpcionesCalidad.ArchivosSimulacion = AqtData.DameCalidadArchivosSimulacion()
             OpcionesCalidad.DatosGeneralesToxicos = AqtData.CalidadDameDatosGeneralesToxicos()
-            ' mnuEjecutarGesCal_Click shows the same dialog without setting this, so there the
-            ' button keeps the visibility last set.
             OpcionesCalidad.Cancel_Button.Visible = True
             If (OpcionesCalidad.ShowDialog() = Windows.Forms.DialogResult.OK) Then
                 AqtData.UpdateDatosGeneralesCalidad(OpcionesCalidad.DatosGenerales)
@@ -265,22 +263,16 @@ Partial Public Class Main
 
         If AqtData.praBaseDatos <> "" Then
 
-            AqtData.SinCambios = False
-            OpcionesCalidad.DatosGenerales = AqtData.DameDatosGeneralesCalidad()
-            OpcionesCalidad.Contaminantes = AqtData.CalidadDameContaminantesEspecificos()
-            OpcionesCalidad.DatosGeneralesToxicos = AqtData.CalidadDameDatosGeneralesToxicos()
             Dim EscenarioActual As AQTDataSet.EscenarioRow = AqtData.DameEscenarioActual()
-            If (OpcionesCalidad.ShowDialog() = Windows.Forms.DialogResult.OK) Then
+            ' The dialog is shown and its data saved as from the quality parameters menu, so added or
+            ' deleted contaminants and toxics also get or lose their per-element rows.
+            mnuCalidadParametros_Click(sender, e)
+            If (OpcionesCalidad.DialogResult = Windows.Forms.DialogResult.OK) Then
                 Dim StrPathActual As String = Directory.GetCurrentDirectory
                 Try
-                    ' The scenario is saved with 6 before the quality data and the run.
+                    ' The scenario is saved with 6 before the run.
                     EscenarioActual.TipoModelo = 6
                     AqtData.UpdateEscenario(EscenarioActual)
-                    AqtData.UpdateDatosGeneralesCalidad(OpcionesCalidad.DatosGenerales)
-                    ' Unlike mnuCalidadParametros_Click, this path saves the contaminant tables
-                    ' without creating or deleting per-element rows.
-                    AqtData.UpdateCalidadContaminantes(OpcionesCalidad.Contaminantes)
-                    AqtData.UpdateDatosGeneralesToxicos(OpcionesCalidad.DatosGeneralesToxicos)
                     'Cambia el directorio por defecto de la b.d. para crear o editar sin problemas, luego se cambia al directorio anterior
                     Dim EscGesCal As New AQTEscrituraDatos.EscrituraGescal
                     ' Here the data files are written before the directory is changed, unlike in
