@@ -683,7 +683,7 @@ Public Class Simrisk
             Next
 
         Catch ex As Exception
-            apot_1 = apot_1 & ex.ToString
+            aMSG = aMSG & vbCrLf & ex.ToString
         End Try
 
     End Function
