@@ -225,6 +225,11 @@ Public Class EscrituraDatosTests
             Assert.Equal("", sr.EscribeGenesis(mBD, 1, 1981, 1, 12, 1))
             Assert.Equal({"""genesis.gen""", """genesis.ini""", """simrisk.apo"""}, Lee("GENESIS.dat", mLatin1))
             Assert.Equal({"1 1981 1 12 0", "8.5 7.5"}, Lee("GENESIS.ini", mLatin1).Take(2))
+            ' La única aportación en la columna 2 del archivo de aportaciones: su lectura falla y lo dice el mensaje, no GENESIS.ini.
+            Ejecuta(mBD, "update Escenario set DatosAportacionesSimGes=3")
+            Ejecuta(mBD, "update TAuxArchivos set Columna=2 where CodDato=4")
+            Assert.Contains("IndexOutOfRangeException", sr.EscribeGenesis(mBD, 1, 1981, 1, 12, 1))
+            Assert.DoesNotContain(Lee("GENESIS.ini", mLatin1), Function(l) l.Contains("Exception"))
         End Using
     End Sub
 

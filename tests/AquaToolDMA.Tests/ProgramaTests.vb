@@ -258,6 +258,13 @@ Public Class ProgramaTests
         ' El nombre que la escritura de GesCal lee para el bloque de cada contaminante en gescal.apo.
         Assert.Equal({"Cloruros", "Coliformes"}, Consulta(bda, "SELECT TipoDato FROM TAuxTipoDato WHERE CodTipoDato IN " &
                      "(SELECT 1000 + IdCont FROM MCDatosGeneralesContaminantes WHERE CodEscenario=1 AND IdCont > 9) ORDER BY CodTipoDato").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        ' Los contaminantes añadidos al ejecutar GesCal también dan al embalse su condición inicial.
+        NuevoElemento(12, 1)
+        ' Mono no devuelve a None el DialogResult del diálogo que se vuelve a mostrar.
+        Dim formularios As Object = GetType(Main).Assembly.GetType("AquaToolDMA.My.MyProject").GetProperty("Forms", Privado).GetValue(Nothing)
+        CType(formularios.GetType().GetProperty("OpcionesCalidad").GetValue(formularios), Form).DialogResult = DialogResult.None
+        Llama("mnuEjecutarGesCal_Click", Nothing, EventArgs.Empty)
+        Assert.Equal({12, 13}, Consulta(bda, "SELECT TipoContam FROM MC_CondInicial WHERE CodEscenario=1 AND codOrigen=1 AND TipoContam > 11 ORDER BY TipoContam").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
     End Sub
 
     ' Tres zonas enlazadas; en la fila actual al abrir el diálogo, la de Z1, se abre la lista sin elegir y se pasa a
@@ -359,6 +366,30 @@ Public Class ProgramaTests
         End Using
         Assert.Equal(1, Cuenta(bda, "SELECT COUNT(*) FROM MC_curvasModulacion WHERE CodEscenario=1 AND id=1"))
         Assert.Single(mMensajes)
+    End Sub
+
+    <Fact>
+    Public Sub BorrarDosCurvasQuitaLasDosElegidas()
+        Dim bda As String = NuevoProyecto()
+        AqtData.NuevoEscenarioCalidad(1)
+        For id As Integer = 2 To 4
+            Ejecuta(bda, "INSERT INTO MC_curvasModulacion (id, NomCurva, CodEscenario) VALUES (?,?,?)", id, "Curva " & id, 1)
+        Next
+        Using dlg As New CurvasModulacion
+            dlg.NumCurva = 3
+            dlg.Show()
+            Dim rejilla As DataGridView = CType(dlg.Controls.Find("dwCurva", True)(0), DataGridView)
+            Assert.Equal(2, rejilla.CurrentRow.Index)
+            ' Suprimir como en .NET: UserDeletingRow, la fila sale de la lista enlazada, UserDeletedRow.
+            For Each i As Integer In {1, 2}
+                Dim fila As DataGridViewRow = rejilla.Rows(i)
+                GetType(DataGridView).GetMethod("OnUserDeletingRow", Privado).Invoke(rejilla, {New DataGridViewRowCancelEventArgs(fila)})
+                CType(rejilla.DataSource, BindingSource).RemoveAt(i)
+                GetType(DataGridView).GetMethod("OnUserDeletedRow", Privado).Invoke(rejilla, {New DataGridViewRowEventArgs(fila)})
+            Next
+            GetType(CurvasModulacion).GetMethod("OK_Button_Click", Privado).Invoke(dlg, {Nothing, EventArgs.Empty})
+        End Using
+        Assert.Equal({1, 3}, Consulta(bda, "SELECT id FROM MC_curvasModulacion WHERE CodEscenario=1 ORDER BY id").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
     End Sub
 
     <Fact>
