@@ -624,6 +624,21 @@ Public Class ImportarEsquema
         'Actualizar en la basde de datos inicial
         ModeloInicial.UpdateDataTable(ModeloInicial.MC_ctmt1Orden)
 
+        'Actualizar la tabla MC_curvasModulacion
+        RaiseEvent Progreso("Actualizando tabla 'MC_curvasModulacion'...")
+
+        For i = 0 To ModeloImportar.MC_curvasModulacion.Rows.Count - 1
+            ModeloImportar.MC_curvasModulacion.Rows(i).Item("CodEscenario") = ModeloInicial.CodEscenario
+            ' The curves take the MaxCurvasModulacion shift that the curve references below get.
+            ModeloImportar.MC_curvasModulacion.Rows(i).Item("id") += MaxCurvasModulacion
+
+            'Añadir también a la base de datos inicial
+            ModeloInicial.MC_curvasModulacion.Rows.Add(ModeloImportar.MC_curvasModulacion.Rows(i).ItemArray)
+        Next
+
+        'Actualizar en la basde de datos inicial
+        ModeloInicial.UpdateDataTable(ModeloInicial.MC_curvasModulacion)
+
         'Actualizar la tabla MC_Depuracion
         RaiseEvent Progreso("Actualizando tabla 'MC_Depuracion'...")
 

@@ -21,6 +21,8 @@ Public Class ImportarEsquemaTests
         Ejecuta(bda, "INSERT INTO Embalses (CodElemento, CodEscenario, pNVertidos) VALUES (?,?,?)", 2, esc, 1)
         Ejecuta(bda, "INSERT INTO Conducciones (CodElemento, CodEscenario, gtIndAlarma) VALUES (?,?,?)", 3, esc, 1)
         Ejecuta(bda, "INSERT INTO TAuxGeomEmb (pCota, CodElemento, CodEscenario) VALUES (?,?,?)", 10, 2, esc)
+        Ejecuta(bda, "INSERT INTO MC_curvasModulacion (id, NomCurva, CodEscenario) VALUES (?,?,?)", 2, "Curva " & dir, esc)
+        Ejecuta(bda, "INSERT INTO MC_DGEmbalses (gtCodOrigen, NumCurvaDisp, CodEscenario) VALUES (?,?,?)", 2, 2, esc)
 
         Dim reg = Function(cod As Integer, tipo As Integer, x As Single, y As Single, ori As Integer, des As Integer, traza As XElement) _
             New XElement("Elemento", New XElement("gfCodSig", cod), New XElement("Tipo", tipo), New XElement("posX", x + dx), New XElement("posY", y + dy), _
@@ -84,6 +86,9 @@ Public Class ImportarEsquemaTests
         Assert.Equal(4, CInt(Consulta(ini, "SELECT pNVertidos FROM Embalses WHERE CodElemento=5").Rows(0)(0)))
         ' La geometría importada lleva un id nuevo: el 1 ya lo tenía el embalse inicial.
         Assert.Equal({2, 5}, Consulta(ini, "SELECT CodElemento FROM TAuxGeomEmb ORDER BY id").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
+        ' La curva del embalse importado llega con él, desplazada tras las del escenario inicial.
+        Assert.Equal("Curva escenario001", Consulta(ini, "SELECT c.NomCurva FROM MC_curvasModulacion c, MC_DGEmbalses e " &
+                     "WHERE e.gtCodOrigen=5 AND e.CodEscenario=1 AND c.CodEscenario=1 AND c.id=e.NumCurvaDisp AND c.id > 2").Rows(0)(0))
 
         Assert.Equal(2, esquema.Root.Element("Elementos").Element("Nudo").Elements.Count)
         Dim embalse As XElement = Registro(esquema, 5), conduccion As XElement = Registro(esquema, 6)
