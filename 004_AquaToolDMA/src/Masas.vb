@@ -191,9 +191,9 @@ Partial Public Class Masas
             Dim Nombre2 As String = ""
             Try
                 Nombre2 = Path.GetFileName(openDialog.FileName)
+                ext = Path.GetExtension(Nombre2)
                 ' Every copy overwrites any existing file of the same name in the scenario folder.
                 File.Copy(openDialog.FileName, Main.AqtData.praPathBaseDatos & Main.AqtData.praPathEscenario & Nombre2, True)
-                ext = Path.GetExtension(Nombre2)
                 ' The sidecar files are copied in this order. The first missing one raises, the
                 ' later ones are skipped, and the catch carries on with whatever was copied.
                 File.Copy(openDialog.FileName.Replace(ext, ".shx"), Main.AqtData.praPathBaseDatos & Main.AqtData.praPathEscenario & Nombre2.Replace(ext, ".shx"), True)
@@ -381,7 +381,8 @@ Partial Public Class Masas
             ' runs exactly when no group has that name, including when there are no groups yet.
             If i = Legend1.Groups.Count Then
                 i = Legend1.Groups.Add(Grupo)
-                iLayerHandle = Legend1.Layers.Add(m_shapefile, True, Legend1.Groups(i).Handle)
+                ' Add returns the new group's handle, not its position.
+                iLayerHandle = Legend1.Layers.Add(m_shapefile, True, i)
             End If
             ' The layer name is the key that ties a map layer to its m_Capas row, to htDBFCapas
             ' and to the calls on Main.AqtData.
@@ -419,7 +420,7 @@ Partial Public Class Masas
                 ' group name from the dialog.
                 If i = Legend1.Groups.Count Then
                     i = Legend1.Groups.Add(Capa.GisCapa.Grupo)
-                    iLayerHandle = Legend1.Layers.Add(m_shapefile, True, Legend1.Groups(i).Handle)
+                    iLayerHandle = Legend1.Layers.Add(m_shapefile, True, i)
                 End If
                 Legend1.Map.LayerName(iLayerHandle) = Capa.CapaTextBox.Text
 
@@ -698,8 +699,8 @@ ErrHandler:
         pTable.AcceptChanges()
 
         nFieldCount = 2
-        ' An upper bound of 2 gives three slots, matched by position to the ShapeID column and the
-        ' two added columns.
+        ' An upper bound of 2 gives three slots, one for the ShapeID column and one for each added
+        ' column at its ordinal, as the two were added in the shapefile's field order.
         ReDim m_TVals(nFieldCount)
 
 
@@ -707,8 +708,8 @@ ErrHandler:
         For nIndex = 0 To sf.NumShapes - 1
             ' Slot 0 is the shape index, which SelecElems later uses as a shape index on the map.
             m_TVals(0) = nIndex
-            m_TVals(1) = sf.CellValue(pCampoID, nIndex).ToString()
-            m_TVals(2) = sf.CellValue(pCampoEtiqueta, nIndex).ToString()
+            m_TVals(pTable.Columns("CampoID").Ordinal) = sf.CellValue(pCampoID, nIndex).ToString()
+            m_TVals(pTable.Columns("CampoEtiqueta").Ordinal) = sf.CellValue(pCampoEtiqueta, nIndex).ToString()
 
 
             ' With True the row is accepted at once. Because ShapeID is the primary key, a

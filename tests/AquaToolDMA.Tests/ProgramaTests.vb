@@ -267,6 +267,32 @@ Public Class ProgramaTests
         Assert.Equal({12, 13}, Consulta(bda, "SELECT TipoContam FROM MC_CondInicial WHERE CodEscenario=1 AND codOrigen=1 AND TipoContam > 11 ORDER BY TipoContam").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
     End Sub
 
+    <Fact>
+    Public Sub UnaCapaGisSeCargaConSuTablaDeEnlace()
+        NuevoProyecto()
+        ' El campo de la etiqueta va antes que el del identificador.
+        Dim cuenca As New NetTopologySuite.Features.Feature(New NetTopologySuite.Geometries.Point(0, 0),
+            New NetTopologySuite.Features.AttributesTable From {{"NOMBRE", "Cuenca Alta"}, {"CODIGO", "C1"}})
+        Dim otra As String = Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(AqtData.praBaseDatos), "otra")).FullName
+        For Each carpeta As String In {AqtData.praPathBaseDatos & AqtData.praPathEscenario, otra & "/"}
+            NetTopologySuite.IO.Esri.Shapefile.WriteAllFeatures({cuenca}, carpeta & "cuencas.shp")
+        Next
+        Ejecuta(AqtData.praBaseDatos, "INSERT INTO GisCapas (CodEscenario, Capa, Shapefile, CampoID, CampoEtiqueta, Grupo, Orden, CodTipoMasa) " &
+                "VALUES (1, 'Cuencas', 'cuencas.shp', 'CODIGO', 'NOMBRE', 'Cuencas', 1, 1)")
+        Llama("MostrarVentanas")
+        Dim tabla As DataTable = AqtData.htDBFCapas("Cuencas")
+        Assert.Equal({"C1", "Cuenca Alta"}, {tabla.Rows(0)("CampoID"), tabla.Rows(0)("CampoEtiqueta")})
+        ' Añadida otra vez desde otra carpeta mientras otro programa la tiene abierta: la copia falla y los campos de
+        ' la del escenario llegan al diálogo de la capa.
+        mArchivoGuardar = otra & "/cuencas.shp"
+        mListaEditor = "CampoID"
+        mRespuestaEditor = DialogResult.Cancel
+        Using New FileStream(mArchivoGuardar, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            GetType(Masas).GetMethod("AddLayer", Privado).Invoke(GetType(Main).GetProperty("chMasas", Privado).GetValue(Principal), Nothing)
+        End Using
+        Assert.Equal(2, mElementosLista)
+    End Sub
+
     ' Tres zonas enlazadas; en la fila actual al abrir el diálogo, la de Z1, se abre la lista sin elegir y se pasa a
     ' otra celda; en otros dos, se elige la zona de Z2 y se pasa a otra celda (y Esc) o se cierra el diálogo: solo
     ' esto se rechaza, y la fila sigue en Z1.
