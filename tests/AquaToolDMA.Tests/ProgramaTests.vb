@@ -11,9 +11,14 @@ Public Class ProgramaTests
 
     Private Shared ReadOnly Privado As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.Static
 
-    Private Shared Function Principal() As Main
+    ' La instancia por defecto (My.Forms) del formulario de ese nombre.
+    Private Shared Function Formulario(ByVal nombre As String) As Form
         Dim formularios As Object = GetType(Main).Assembly.GetType("AquaToolDMA.My.MyProject").GetProperty("Forms", Privado).GetValue(Nothing)
-        Return CType(formularios.GetType().GetProperty("Main").GetValue(formularios), Main)
+        Return CType(formularios.GetType().GetProperty(nombre).GetValue(formularios), Form)
+    End Function
+
+    Private Shared Function Principal() As Main
+        Return CType(Formulario("Main"), Main)
     End Function
 
     Private Shared ReadOnly Property AqtData As Data
@@ -261,8 +266,7 @@ Public Class ProgramaTests
         ' Los contaminantes añadidos al ejecutar GesCal también dan al embalse su condición inicial.
         NuevoElemento(12, 1)
         ' Mono no devuelve a None el DialogResult del diálogo que se vuelve a mostrar.
-        Dim formularios As Object = GetType(Main).Assembly.GetType("AquaToolDMA.My.MyProject").GetProperty("Forms", Privado).GetValue(Nothing)
-        CType(formularios.GetType().GetProperty("OpcionesCalidad").GetValue(formularios), Form).DialogResult = DialogResult.None
+        Formulario("OpcionesCalidad").DialogResult = DialogResult.None
         Llama("mnuEjecutarGesCal_Click", Nothing, EventArgs.Empty)
         Assert.Equal({12, 13}, Consulta(bda, "SELECT TipoContam FROM MC_CondInicial WHERE CodEscenario=1 AND codOrigen=1 AND TipoContam > 11 ORDER BY TipoContam").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
     End Sub
